@@ -1,0 +1,126 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class Form2
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+	End Sub
+	'Form overrides dispose to clean up the component list.
+	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+	Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+	Public WithEvents CloseButton As System.Windows.Forms.Button
+	Public WithEvents SaveButton As System.Windows.Forms.Button
+	Public WithEvents PrintButton As System.Windows.Forms.Button
+	Public WithEvents Out2 As System.Windows.Forms.RichTextBox
+	'NOTE: The following procedure is required by the Windows Form Designer
+	'It can be modified using the Windows Form Designer.
+	'Do not modify it using the code editor.
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Me.components = New System.ComponentModel.Container
+		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
+		Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
+		Me.CloseButton = New System.Windows.Forms.Button
+		Me.SaveButton = New System.Windows.Forms.Button
+		Me.PrintButton = New System.Windows.Forms.Button
+		Me.Out2 = New System.Windows.Forms.RichTextBox
+		Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+		Me.Out = New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+		Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
+		Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+		Me.SuspendLayout()
+		Me.WebBrowser1.Location = New System.Drawing.Point(4, 47)
+		Me.WebBrowser1.Name = "WebBrowser1"
+		Me.WebBrowser1.Size = New System.Drawing.Size(1011, 382)
+		Me.WebBrowser1.TabIndex = 4
+		Me.CloseButton.BackColor = System.Drawing.SystemColors.Control
+		Me.CloseButton.Cursor = System.Windows.Forms.Cursors.Default
+		Me.CloseButton.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.CloseButton.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.CloseButton.Location = New System.Drawing.Point(229, 8)
+		Me.CloseButton.Name = "CloseButton"
+		Me.CloseButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.CloseButton.Size = New System.Drawing.Size(97, 26)
+		Me.CloseButton.TabIndex = 3
+		Me.CloseButton.Text = "&Close"
+		Me.CloseButton.UseVisualStyleBackColor = False
+		Me.SaveButton.BackColor = System.Drawing.SystemColors.Control
+		Me.SaveButton.Cursor = System.Windows.Forms.Cursors.Default
+		Me.SaveButton.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.SaveButton.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.SaveButton.Location = New System.Drawing.Point(120, 8)
+		Me.SaveButton.Name = "SaveButton"
+		Me.SaveButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.SaveButton.Size = New System.Drawing.Size(97, 26)
+		Me.SaveButton.TabIndex = 2
+		Me.SaveButton.Text = "&SaveReport"
+		Me.SaveButton.UseVisualStyleBackColor = False
+		Me.PrintButton.BackColor = System.Drawing.SystemColors.Control
+		Me.PrintButton.Cursor = System.Windows.Forms.Cursors.Default
+		Me.PrintButton.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PrintButton.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.PrintButton.Location = New System.Drawing.Point(12, 8)
+		Me.PrintButton.Name = "PrintButton"
+		Me.PrintButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.PrintButton.Size = New System.Drawing.Size(97, 26)
+		Me.PrintButton.TabIndex = 1
+		Me.PrintButton.Text = "&Print Report"
+		Me.PrintButton.UseVisualStyleBackColor = False
+		Me.Out2.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Out2.Location = New System.Drawing.Point(572, 10)
+		Me.Out2.Name = "Out2"
+		Me.Out2.ReadOnly = True
+		Me.Out2.RightMargin = 1
+		Me.Out2.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+		Me.Out2.Size = New System.Drawing.Size(24, 21)
+		Me.Out2.TabIndex = 0
+		Me.Out2.Text = ""
+		Me.Out2.Visible = False
+		Me.Out.Font = New System.Drawing.Font("Arial", 8!)
+		Me.Out.Location = New System.Drawing.Point(572, 594)
+		Me.Out.Name = "Out"
+		Me.Out.ReadOnly = True
+		Me.Out.RightMargin = 1
+		Me.Out.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+		Me.Out.Size = New System.Drawing.Size(24, 21)
+		Me.Out.TabIndex = 0
+		Me.Out.Text = ""
+		Me.Out.Visible = False
+		Me.PrintDialog1.Document = Me.PrintDocument1
+		Me.PrintDialog1.UseEXDialog = True
+		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+		Me.ClientSize = New System.Drawing.Size(1018, 456)
+		Me.Controls.Add(Me.Out)
+		Me.Controls.Add(Me.WebBrowser1)
+		Me.Controls.Add(Me.CloseButton)
+		Me.Controls.Add(Me.SaveButton)
+		Me.Controls.Add(Me.PrintButton)
+		Me.Controls.Add(Me.Out2)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+		Me.Location = New System.Drawing.Point(2, 18)
+		Me.MinimizeBox = False
+		Me.Name = "Form2"
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Text = "DALDAREL - Full analysis of Client/Seller"
+		Me.ResumeLayout(False)
+	End Sub
+	Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+	Public WithEvents Out As RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+	Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+	Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+#End Region 
+End Class

@@ -1,0 +1,77 @@
+Option Strict Off
+Option Explicit On
+Imports System.Windows.Forms
+Module modMDIMenu
+
+    Public Sub setNewQue()
+
+        cjrefresh()
+
+        frmPro.Hide()
+        Dim NumProCount As Short
+        ' RegAlloc -1 means unregistered; once gtTnUsed returns more than 10 the supervisor screen
+        ' opens instead.
+        If gSuperRec.RegAlloc = -1 Then 'Unregistered
+            NumProCount = 0
+            If gtTnUsed(NumProCount) > 10 Then
+                MsgBox("Maximum Number of Unregistered Profiles Reached - You must now register the software", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Warning")
+                SuperSet()
+                Exit Sub
+            End If
+        End If
+
+        If Not gUserRec.PresentQ Then
+            MsgBox("New Questionnaire For " & Trim(gUserRec.UName) & " Disabled By Supervisor", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Access Denied")
+        Else
+            ' Only -1 or a positive RegAlloc opens the form; other values show nothing.
+            Select Case gSuperRec.RegAlloc
+                Case -1
+
+                    MsgBox("Unregistered users will generate reports and graphs that contain built in random and non-constant errors." & Chr(13) & "After registration and from that time onwards all reports and graphs will be accurate.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Warning")
+
+                    infmNewProfile()
+                    PAction = 0
+                    upfmNewPRec()
+                    frmProfileDetails.Show()
+
+                Case Is > 0
+                    If CanAddProfiles() Then
+                        infmNewProfile()
+                        PAction = 0
+                        upfmNewPRec()
+                        frmProfileDetails.Show()
+                    End If
+            End Select
+        End If
+
+
+    End Sub
+
+    Public Sub EndDALDAREL()
+        ' Any error skips straight to End, so the program always terminates here.
+        On Error GoTo EndErr
+        ' Users are marked inactive only after a login without a password error; the name is
+        ' passed as a parameter, not spliced into the SQL.
+        If LoginPasswordErr = 0 Then
+            Dim sQue As String = "PARAMETERS [pUserName] Text ( 255 ); UPDATE [UserTable] SET [Active] = False WHERE [UserName] = [pUserName];"
+            Dim qdUpd As dao.QueryDef = LSSDB.CreateQueryDef("", sQue)
+            qdUpd.Parameters("pUserName").Value = gUserRec.UName
+            qdUpd.Execute()
+        End If
+        CloseDatabase()
+        SaveNewUserRec(gUserRec)
+EndErr:
+        End
+    End Sub
+
+
+    Public Sub setPrintAnalysis()
+        If Not gUserRec.PrintEnable Then
+            MsgBox("Printing For " & Trim(gUserRec.UName) & " Disabled By Supervisor", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Access Denied")
+        Else
+            PrintFocus()
+        End If
+    End Sub
+
+
+End Module
