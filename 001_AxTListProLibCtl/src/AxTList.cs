@@ -3,7 +3,7 @@ using System.ComponentModel;
 using System.Runtime.InteropServices;
 using System.Drawing;
 using System.Windows.Forms;
-using AxHost = System.Windows.Forms.AxHost;
+using AxHost = Stubs.ActiveX.AxHostStandIn;
 using TListProLibCtl;
 using StdType;
 

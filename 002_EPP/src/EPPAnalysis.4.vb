@@ -73,7 +73,7 @@ ErrHandler:
         PrintLine(1, "  Profile of: <i> " & HtmlText(Client) & " </i><br>")
         PrintLine(1, "")
         PrintLine(1, "  <b> Age: " & HtmlText(Age) & "<br>")
-        PrintLine(1, "  Gender: " & HtmlText(Sex) & "<br>")
+        PrintLine(1, "  Gender: " & HtmlText(CSex) & "<br>")
         ' The address is HTML-encoded both inside the mailto attribute and as the link text. The
         ' attribute is double-quoted, and an encoded quote cannot close it early.
         PrintLine(1, "  E-mail: <a href = ""mailto:" & HtmlText(ReplyTo) & """>" & HtmlText(ReplyTo) & "</a> ")
@@ -560,15 +560,15 @@ ErrHandler:
         PrintLine(1, "      <td colspan=2 bgcolor='lightblue' halign='middle' valign='left' width=""157""><b>Overall<br>")
         PrintLine(1, "        Extraversion</b></td>")
 
-        Select Case P_Section
+        Select Case E_Section
             Case Is < 50
-                If P_Section < 0 Then
+                If E_Section < 0 Then
                     PrintLine(1, "      <td>N/A</td><td><table width='100%' cellspacing=0 cellpadding=0 border=0><tr><tr><td width='50%' align='center' colspan=2><font size = 2><i>No Candidate value available for Scale:SE</font></td></tr></table></td> ")
                 Else
-                    PrintLine(1, "      <td>" & P_Section & "%</td><td>" & "<table width='100%' cellspacing=0 cellpadding=0 border=0>" & "<tr>" & "<tr>" & "<td width='50%' align='right'>" & "<img SRC=""" & ProgramPath & "\E1.JPG "" height=20 width=" & 250 - (500 * P_Section / 100) & ">" & "</td>" & "<td width='50%'> </td>" & "</table>" & "</td>")
+                    PrintLine(1, "      <td>" & E_Section & "%</td><td>" & "<table width='100%' cellspacing=0 cellpadding=0 border=0>" & "<tr>" & "<tr>" & "<td width='50%' align='right'>" & "<img SRC=""" & ProgramPath & "\E1.JPG "" height=20 width=" & 250 - (500 * E_Section / 100) & ">" & "</td>" & "<td width='50%'> </td>" & "</table>" & "</td>")
                 End If
             Case Else
-                PrintLine(1, "      <td>" & P_Section & "%</td><td>" & "<table width='100%' cellspacing=0 cellpadding=0 border=0>" & "<tr>" & "<tr>" & "<td width='50%' align='right'> </td>" & "<td width='50%'>" & "<img SRC=""" & ProgramPath & "\E1.JPG "" height=20 width=" & (500 * (P_Section - 50)) / 100 & ">" & "</td>" & "</tr>" & "</table>" & "</td>")
+                PrintLine(1, "      <td>" & E_Section & "%</td><td>" & "<table width='100%' cellspacing=0 cellpadding=0 border=0>" & "<tr>" & "<tr>" & "<td width='50%' align='right'> </td>" & "<td width='50%'>" & "<img SRC=""" & ProgramPath & "\E1.JPG "" height=20 width=" & (500 * (E_Section - 50)) / 100 & ">" & "</td>" & "</tr>" & "</table>" & "</td>")
         End Select
 
         ' These two cells complete the seven columns: two for the description and title slots, one

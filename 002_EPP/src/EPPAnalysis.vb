@@ -79,7 +79,7 @@ Partial Module EPPAnalysis
         ff = CShort(FreeFile())
         ' OpenMode.Output truncates any existing file, so each run replaces the previous keyword
         ' page. ff comes from FreeFile, so it does not clash with a file number already in use.
-        FileOpen(ff, ".\testoutput.html", OpenMode.Output, OpenAccess.Write)
+        FileOpen(ff, ProgramPath & "\testoutput.html", OpenMode.Output, OpenAccess.Write)
         PrintLine(ff, "<html><body>")
         Form2.Text = "EPP - Profile"
         Send("<b>")

@@ -57,13 +57,9 @@ Module EPPMain
     Const PHYSICALOFFSETY = 113
 
     Declare Function GetWindowsDirectory Lib "kernel32" Alias "GetWindowsDirectoryA" (ByVal lpBuffer As String, ByVal nSize As Integer) As Integer
-    Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByRef ByVallpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public Const SW_SHOWNORMAL As Short = 1
 
-    Public KeyDisplay As KeyDisplay = New KeyDisplay
-    Public Background As Background = New Background
-    Public QuestionaireMainScreen As QuestionaireMainScreen = New QuestionaireMainScreen
-    Public Question As Question = New Question
 
     Public aa, EE, G, ZZ As String
     Public back_prs As Boolean
@@ -220,6 +216,7 @@ Module EPPMain
         LoginForm.TestAdministrator()
 
         'Reset candidate selection list in main screen to show only those profiles under this administrator's control
+        ws = DAODBEngine_definst.Workspaces(0)
         db = ws.OpenDatabase(EPPMain.ProgramPath + "\epp.mdb", False, False)
         ' The password is bound as a parameter, so quote characters in it do not change the SQL
         ' text.
@@ -298,10 +295,6 @@ error_handler:
     'open questionnaire and set the sub logo and appropriate disclaimer text
     Public Sub gosupplier()
 
-        ' If the form was released, it is recreated before Background_Load is called directly.
-        If Background Is Nothing Then
-            Background = New Background
-        End If
         Background.Background_Load(Background, New EventArgs())
 
         Background.Picture1.Visible = False

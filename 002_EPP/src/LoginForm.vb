@@ -299,6 +299,7 @@ PWReadError:
 			End If
 		End If
 
+		KeyDisplay.ExtractKeyData()
 		If Val(KeyDisplay.ProfilesLabel.Text) = 0 And Dir(ProgramPath & "\eppkz.dll") = "" Then
 			newpin = InputBox("This program is running in DEMO mode." & vbCrLf & vbCrLf & "You may login on the following screen using the password 'DEMO' to try out all features of the program, however all profiles will have a certain random element built into the output to prevent them from being used for commercial purposes." & vbCrLf & vbCrLf & "You may recover all 'DEMO' profiles by registering the product with Brirolor." & vbCrLf & vbCrLf & "If you have already registered this program, please enter below the PIN number you received from Brirolor." & vbCrLf & vbCrLf & "LEAVE 'DEMO' IN THIS FIELD TO CONTINUE IN DEMO MODE", "Registration Check - Enter PIN number", "DEMO")
 			If Val(newpin) <> 0 Then

@@ -29,7 +29,7 @@ Friend Class MainForm
             db = DAODBEngine_definst.Workspaces(0).OpenDatabase(ProgramPath & "\EPP.mdb")
             If Not Candidate.Text = "none" Then
                 Client = Candidate.Text
-                c = InStr(1, Client, "'")
+                Dim c As Integer = InStr(1, Client, "'")
                 If c > 0 Then
                     Mid(Client, c, 1) = "="
                 End If
@@ -105,7 +105,7 @@ DoneWithDefault:
             db = DAODBEngine_definst.Workspaces(0).OpenDatabase(ProgramPath & "\EPP.mdb")
             If Not Candidate.Text = "none" Then
                 Client = Candidate.Text
-                c = InStr(1, Client, "'")
+                Dim c As Integer = InStr(1, Client, "'")
                 If c > 0 Then
                     Mid(Client, c, 1) = "="
                 End If

@@ -175,8 +175,8 @@ L0:
             Call scantext(NewFullname)
             Profiles.Edit()
             ' 61 is two 30-character name boxes plus the joining space, 30 + 1 + 30.
-            Profiles.Fields("FullName").Value = Left(Trim(NewFullname), 61)
-            Profiles.Fields("LastName").Value = Left(Trim(NewSirname), 30)
+            Profiles.Fields("FullName").Value = Strings.Left(Trim(NewFullname), 61)
+            Profiles.Fields("LastName").Value = Strings.Left(Trim(NewSirname), 30)
             Profiles.Fields("FirstName").Value = NewFirstname
             Profiles.Fields("Sex").Value = NewSex
             ' Empty age, occupation and ethnicity are stored as fixed "Not Provided" texts, never

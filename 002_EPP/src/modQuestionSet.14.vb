@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Module modQuestionSet
+Partial Module modQuestionSet
     ''' <summary>
     ''' Replaces entries 1 to 132 with the Indonesian texts, in order. Nothing is cleared first, so
     ''' index 0 and anything above 132 keep what they held before. QS must already accept index 132.

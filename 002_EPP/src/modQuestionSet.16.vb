@@ -7,9 +7,8 @@ Imports System.Drawing.Printing
 Partial Module modQuestionSet
 	
 	''' <summary>
-	''' Loads the 21 norm tables (E1-E7, N1-N7, P1-P7) into paired value/norm arrays and opens the
-	''' Profiles recordset for NewReplyTo. Each table file is named scale name + version suffix +
-	''' subscale code, in a folder chosen by Qtype2.
+	''' Loads the 21 norm tables (E1-E7, N1-N7, P1-P7) into paired value/norm arrays. Each table
+	''' file is named scale name + version suffix + subscale code, in a folder chosen by Qtype2.
 	''' </summary>
 	Public Sub NormalizeSubsections()
 		Dim CurrentScale As String
@@ -31,16 +30,6 @@ Partial Module modQuestionSet
 		  If Qtype2 = "06" Then strNormDir = "\norms06\"
 		  If Qtype2 = "6" Then strNormDir = "\norms06\"
 		  If Qtype2 = "12" Then strNormDir = "\norms12\"
-		' Opens epp.mdb in shared mode with write access (Exclusive and ReadOnly both False).
-		Dim db As DAO.Database = DAODBEngine_definst.Workspaces(0).OpenDatabase(ProgramPath + "\epp.mdb", False, False)
-		Dim rs As DAO.Recordset
-		' Single quotes are doubled so NewReplyTo cannot end the SQL string early. The query
-		' matches the exact value or any ReplyTo that starts with it, since "*" is the Access LIKE
-		' wildcard.
-		Querie = "SELECT * FROM Profiles WHERE ReplyTo ='" + Replace(NewReplyTo, "'", "''") + "' or ReplyTo LIKE '" + Replace(NewReplyTo, "'", "''") + "*'"
-		' The recordset is stored in Profiles, not a local, so it stays reachable after this
-		' method returns.
-		Profiles = db.OpenRecordset(Querie)
         ' Only versions 6 and 12 have their own folders. Version 20 and a cleared version both
         ' read from \norms\.
         If Qtype2 = "6" Then

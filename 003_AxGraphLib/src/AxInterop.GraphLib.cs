@@ -7,6 +7,7 @@ namespace AxGraphLib {
     using System.Runtime.InteropServices;
     using System.Security.Permissions;
     using System.Windows.Forms;
+    using AxHost = Stubs.ActiveX.AxHostStandIn;
     
     
     /// <summary>

@@ -79,11 +79,11 @@ Partial Module DALDARELMain
         Dim thN As String
         thN = "th"
         ' Right reads the norm as text, so the suffix follows its last digit: 41 gives "st" and 43
-        ' gives "rd". Any norm from 10 through 30 always gets "th".
+        ' gives "rd". Any norm from 10 through 20 always gets "th".
         If Right(ActivistNorm, 1) = "1" Then thN = "st"
         If Right(ActivistNorm, 1) = "2" Then thN = "nd"
         If Right(ActivistNorm, 1) = "3" Then thN = "rd"
-        If ActivistNorm >= 10 And ActivistNorm <= 30 Then thN = "th"
+        If ActivistNorm >= 10 And ActivistNorm <= 20 Then thN = "th"
 
         ' Str puts a leading space before a non-negative number, so this prints as "( 43rd
         ' percentile)".
@@ -101,7 +101,7 @@ Partial Module DALDARELMain
         If Right(GOAlNorm, 1) = "1" Then thN = "st"
         If Right(GOAlNorm, 1) = "2" Then thN = "nd"
         If Right(GOAlNorm, 1) = "3" Then thN = "rd"
-        If GOAlNorm >= 10 And GOAlNorm <= 30 Then thN = "th"
+        If GOAlNorm >= 10 And GOAlNorm <= 20 Then thN = "th"
         PrintLine(1, "<strong>(" & Str(GOAlNorm) & thN & " percentile) </strong>")
         PrintLine(1, "</td></tr>")
 
@@ -114,7 +114,7 @@ Partial Module DALDARELMain
         If Right(ReflectorNorm, 1) = "1" Then thN = "st"
         If Right(ReflectorNorm, 1) = "2" Then thN = "nd"
         If Right(ReflectorNorm, 1) = "3" Then thN = "rd"
-        If ReflectorNorm >= 10 And ReflectorNorm <= 30 Then thN = "th"
+        If ReflectorNorm >= 10 And ReflectorNorm <= 20 Then thN = "th"
         PrintLine(1, "<strong>(" & Str(ReflectorNorm) & thN & " percentile) </strong>")
         PrintLine(1, "</td></tr>")
 
@@ -127,7 +127,7 @@ Partial Module DALDARELMain
         If Right(TheoristNorm, 1) = "1" Then thN = "st"
         If Right(TheoristNorm, 1) = "2" Then thN = "nd"
         If Right(TheoristNorm, 1) = "3" Then thN = "rd"
-        If TheoristNorm >= 10 And TheoristNorm <= 30 Then thN = "th"
+        If TheoristNorm >= 10 And TheoristNorm <= 20 Then thN = "th"
         PrintLine(1, "<strong>(" & Str(TheoristNorm) & thN & " percentile) </strong>")
         PrintLine(1, "</td></tr>")
 
@@ -141,7 +141,7 @@ Partial Module DALDARELMain
         If Right(PragmatistNorm, 1) = "1" Then thN = "st"
         If Right(PragmatistNorm, 1) = "2" Then thN = "nd"
         If Right(PragmatistNorm, 1) = "3" Then thN = "rd"
-        If PragmatistNorm >= 10 And PragmatistNorm <= 30 Then thN = "th"
+        If PragmatistNorm >= 10 And PragmatistNorm <= 20 Then thN = "th"
         PrintLine(1, "<strong>(" & Str(PragmatistNorm) & thN & " percentile) </strong>")
         ' The percentile definition is printed only once, under the last score row.
         PrintLine(1, "<br><font size = -3>A percentile is % of people who get the same score or less</font>")

@@ -509,7 +509,7 @@ Partial Module DALDARELMain
             Normalizereflector(30) = 100
             Normalizetheorist(30) = 100
             Normalizepragmatist(30) = 100
-        ElseIf expl_mat = "IndonesianBCW" Then
+        ElseIf expl_mat = "Indonesianbcw" Then
             ' In the IndonesianBCW table, every scale starts at 0. NormalizeGoal and
             ' Normalizepragmatist stay 0 for raw scores 0 through 7, so low scores on those two
             ' scales all read the same.

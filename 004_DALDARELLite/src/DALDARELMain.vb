@@ -67,6 +67,7 @@ Module DALDARELMain
     Public AdjectiveActivist As String
     Public AdjectiveTheorist As String
     Public AdjectiveGOA As String
+    Public AdjectiveGoal, AdjectiveInterested As String
     Public AdjectivePonder As String
     Public AdjectiveInvolved As String
     Public AdjectiveTry As String
@@ -231,7 +232,7 @@ Module DALDARELMain
 
     Public Declare Function GetWindowsDirectory Lib "kernel32" Alias "GetWindowsDirectoryA" (ByVal lpBuffer As String, ByVal nSize As Integer) As Integer
     Public Const SW_SHOWNORMAL As Short = 1
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByRef ByVallpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public Declare Function GetDesktopWindow Lib "user32" () As Integer
 
     Sub DefineFields()

@@ -223,10 +223,10 @@ errh:
 				PrintLine(DALDARELMain.ff, PassCode)
 				FileClose(DALDARELMain.ff)
 				Me.Close()
-				Me.Show()
+				My.Forms.KeyDisplay.Show()
 				Exit Sub
 			End If
-			If (DALDARELMain.offset = 0) Or (Len(DALDARELMain.newkey) < 12) Or (DALDARELMain.newkey Like "[!0-9]") Then
+			If (DALDARELMain.offset = 0) Or (Len(DALDARELMain.newkey) < 12) Or (DALDARELMain.newkey Like "*[!0-9]*") Then
 				DALDARELMain.result = MsgBox("This is not a valid profile-release code.", MsgBoxStyle.Exclamation, "Invalid Code")
 				FileClose(DALDARELMain.ff)
 				If MainForm.Visible = False Then
@@ -266,7 +266,7 @@ errh:
 			DALDARELMain.offset = Microsoft.VisualBasic.Right(DALDARELMain.NewPass, 1)
 			DALDARELMain.NewProf = Mid(DALDARELMain.NewPass, 7, DALDARELMain.offset)
 			DALDARELMain.NewPass = Microsoft.VisualBasic.Left(DALDARELMain.NewPass, 6) & Mid(DALDARELMain.NewPass, 7 + DALDARELMain.offset, 6)
-			If (DALDARELMain.offset = 0) Or (Len(DALDARELMain.NewPass) < 12) Or (DALDARELMain.NewPass Like "[!0-9]") Then
+			If (DALDARELMain.offset = 0) Or (Len(DALDARELMain.NewPass) < 12) Or (DALDARELMain.NewPass Like "*[!0-9]*") Then
 				DALDARELMain.result = MsgBox("This is not a valid profile-release code.", MsgBoxStyle.Exclamation, "Invalid Code")
 				FileClose(DALDARELMain.ff)
 				If MainForm.Visible = False Then
@@ -295,6 +295,7 @@ errh:
 				Else
 					Exit Sub
 				End If
+				Exit Sub
 			End If
 
 			' Add record for new administrator
@@ -324,6 +325,7 @@ errh:
 				Else
 					Exit Sub
 				End If
+				Exit Sub
 			End If
 
 			' Request that user assign credits to a supervisor
@@ -414,6 +416,7 @@ errh:
 			Else
 				Exit Sub
 			End If
+			Exit Sub
 		End If
 		DALDARELMain.ff = FreeFile
 		FileOpen(DALDARELMain.ff, DALDARELMain.ProgramPath & "\lssinsky.dll", OpenMode.Input)

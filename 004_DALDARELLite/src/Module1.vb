@@ -212,7 +212,6 @@ Module Module1
     ''' 29, 30 to 69 and 70 to 100. A norm outside that range writes nothing.
     ''' </summary>
     Public Sub GetGoal1()
-        Dim AdjectiveGoal, AdjectiveInterested As String
         If GOAlNorm >= 0 And GOAlNorm <= 29 Then
             AdjectiveGoal = "low"
             AdjectiveInterested = "uninterested"
@@ -401,8 +400,8 @@ Module Module1
         Send("</strong>")
         Send("")
         Send("<font size =2>")
-        Dim AdjectiveActivist2
-        Dim AdjectiveInvolved2 As String
+        Dim AdjectiveActivist2 As String = AdjectiveGoal
+        Dim AdjectiveInvolved2 As String = AdjectiveInterested
         Send("<font size =2> Overall, " & Fname & " has a " + AdjectiveActivist + " preference for being a Sensation seeker. This instinctive urge to learn is expressed through a " & AdjectiveActivist2 & " preference")
         Send(" for being a Goal oriented achiever, a " + AdjectiveReflector + " preference")
         Send(" for being a Conscientious achiever, a " + AdjectiveTheorist + " preference for being an Emotionally intelligent achiever, and a " + AdjectivePragmatist)

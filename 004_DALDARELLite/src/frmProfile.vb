@@ -165,7 +165,7 @@ Errorr:
 			NewFirstname = FirstName.Text
 			NewSirname = Surname.Text
 			NewFullname = NewFirstname & " " & NewSirname
-			Querie = "SELECT * FROM Users WHERE Password = '" & Replace(Password, "'", "''") & "' and fullname = '" & Replace(OldFullname, "'", "''") & "'"
+			Querie = "SELECT * FROM Users WHERE Password = '" & Replace(Password, "'", "''") & "' and fullname = '" & Replace(OldFullname, "'", "=") & "'"
 			Profiles = db.OpenRecordset(Querie)
 			If Sex.Item(0).Checked = True Then
 				NewSex = "M"
@@ -184,8 +184,8 @@ Errorr:
 			Profiles.Edit()
 			' The 61-character limit is 30 for the first name, 1 for the space and 30 for the
 			' surname, matching the two boxes' MaxLength of 30.
-			Profiles.Fields("FullName").Value = Left(Trim(NewFullname), 61)
-			Profiles.Fields("LastName").Value = Left(Trim(NewSirname), 30)
+			Profiles.Fields("FullName").Value = Microsoft.VisualBasic.Left(Trim(NewFullname), 61)
+			Profiles.Fields("LastName").Value = Microsoft.VisualBasic.Left(Trim(NewSirname), 30)
 			Profiles.Fields("FirstName").Value = NewFirstname
 			Profiles.Fields("Sex").Value = NewSex
 			' Age is stored as text, so an empty box saves the placeholder phrase instead of a

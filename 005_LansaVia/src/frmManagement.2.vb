@@ -133,13 +133,13 @@ Partial Friend Class frmManagement
                         MsgBox("Number Of Profiles Ordered Must Be More than Zero" & Chr(13) & "Please Enter The Number of Profiles You Wish To Order" & Chr(13) & "Number Of Profiles Should Be A Multiple of 5 (e.g. 5, 10, 15, ... 85, 90)", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Update Error")
                         Exit Sub
                     ElseIf (Val(txtRegister(10).Text) Mod 5 > 0) Or (Val(txtRegister(10).Text) < 5) Then
-                        cmdUpdateResponse.GetItem(3).Enabled = False
+                        cmdUpdateResponse(3).Enabled = False
                         MsgBox("Number Of Profiles Ordered Must Be a Multiple Of 5", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Update Error")
 
                         Exit Sub
                     ElseIf Val(txtRegister(10).Text) < gtTnUsed(0) - gSuperRec.RegAlloc Then
                         'ensure that if total larger than 0, but less than teams have been uninstalled, that enough ordered as minimum.
-                        cmdUpdateResponse.GetItem(3).Enabled = False
+                        cmdUpdateResponse(3).Enabled = False
                         MsgBox("Number Of Profiles Ordered Must Be More The Profiles You Have In the Database Minus Already Ordered" & Chr(13) & Chr(13) & "Order More Profiles Or Delete Profiles In Database Before Making Order", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Update Error")
                         Exit Sub
                     End If
@@ -287,7 +287,7 @@ Partial Friend Class frmManagement
             iIndex = lstUser.ListIndex
             If iIndex < 0 Then
                 sName = gUserRec.UName
-            Else : sName = lstUser.List(iIndex)
+            Else : sName = lstUser.get_List(iIndex)
             End If
             gsUserRec = getSelUserRec(Trim(sName))
             updtRem()
@@ -377,7 +377,7 @@ Partial Friend Class frmManagement
 
     ''' <summary>
     ''' A user lives in three places: a row in UserTable, a table of the same name in HideDB and a
-    ''' .SET file under gpthSet. They are removed in that order with no error handling here, so if a
+    ''' .Set file under gpthSet. They are removed in that order with no error handling here, so if a
     ''' later step raises, the earlier deletes stay done.
     ''' </summary>
     Public Sub mnuUserDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuUserDelete.Click
@@ -385,7 +385,7 @@ Partial Friend Class frmManagement
         Dim sName As String
 
         iListItem = lstUser.ListIndex
-        sName = Trim(lstUser.List(iListItem))
+        sName = Trim(lstUser.get_List(iListItem))
         Dim tdfUser As DAO.TableDef
         ' The check ignores case, so "guest" and "Guest" are both kept. Guest is the default login
         ' named in the multi-user message.
@@ -408,7 +408,7 @@ Partial Friend Class frmManagement
             tdfUser = .TableDefs(sName)
             .TableDefs.Delete(sName)
         End With
-        Kill(gpthSet & Trim(sName) & ".SET")
+        Kill(gpthSet & Trim(sName) & ".Set")
         updtUserList()
     End Sub
 
@@ -422,7 +422,7 @@ Partial Friend Class frmManagement
 
         iListItem = lstUser.ListIndex
         ' PropUserName is set only for properties; editing sets no name here.
-        PropUserName = lstUser.List(iListItem)
+        PropUserName = lstUser.get_List(iListItem)
         PAction = 2
         frmUserInformation.ShowDialog()
     End Sub

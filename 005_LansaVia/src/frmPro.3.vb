@@ -49,7 +49,7 @@ Partial Friend Class frmPro
         ' whichever row was last selected in that list.
         Dim Idx As Short = TList(Index).ListIndex
         PropName = ""
-        PropName = TList(Index).List(Idx)
+        PropName = TList(Index).get_List(Idx)
         Call upfmNewPRec()
     End Sub
 
@@ -100,13 +100,13 @@ Partial Friend Class frmPro
             Case 0 ' I Teams
                 Dim ii As Short
                 For ii = 0 To TList(1).SelItemCount - 1
-                    itemIndex = TList(1).SelItemIndex(ii)
-                    If TList(1).Indent(itemIndex) = 1 Then
-                        LongName = TList(1).List(itemIndex)
+                    itemIndex = TList(1).get_SelItemIndex(ii)
+                    If TList(1).get_Indent(itemIndex) = 1 Then
+                        LongName = TList(1).get_List(itemIndex)
                         ' The parent team is found through the row's parent bookmark, so this
                         ' holds even when rows from several teams are selected.
-                        UpItemIndex = TList(1).IndexByBM(TList(1).ItemParentBM(itemIndex))
-                        UpName = TList(1).List(UpItemIndex)
+                        UpItemIndex = TList(1).IndexByBM(TList(1).get_ItemParentBM(itemIndex))
+                        UpName = TList(1).get_List(UpItemIndex)
                         remPfromT(LongName, UpName)
                         'warning teams unreferenced
                         If UpName = CompWithName Then
@@ -125,17 +125,17 @@ Partial Friend Class frmPro
                 ' selection again and takes teams out of their norm groups.
                 Dim ui As Short
                 For ui = 0 To TList(2).SelItemCount - 1
-                    itemIndex = TList(2).SelItemIndex(ui)
-                    If TList(2).Indent(itemIndex) = 0 Then
+                    itemIndex = TList(2).get_SelItemIndex(ui)
+                    If TList(2).get_Indent(itemIndex) = 0 Then
                         Call DelEntry(2)
                     End If
                 Next ui
                 For ui = 0 To TList(2).SelItemCount - 1
-                    itemIndex = TList(2).SelItemIndex(ui)
-                    If TList(2).Indent(itemIndex) = 1 Then
-                        UUName = TList(2).List(itemIndex)
-                        UpItemIndex = TList(2).IndexByBM(TList(2).ItemParentBM(itemIndex))
-                        UpUName = TList(2).List(UpItemIndex)
+                    itemIndex = TList(2).get_SelItemIndex(ui)
+                    If TList(2).get_Indent(itemIndex) = 1 Then
+                        UUName = TList(2).get_List(itemIndex)
+                        UpItemIndex = TList(2).IndexByBM(TList(2).get_ItemParentBM(itemIndex))
+                        UpUName = TList(2).get_List(UpItemIndex)
                         remTfromU(UUName, UpUName)
                         'warning Utreams unreferenced
                         If UpUName = CompWithName Then
@@ -157,7 +157,7 @@ Partial Friend Class frmPro
         ' This only starts in-place editing of the selected row; the new name is checked and saved
         ' in TList_AfterEditing.
         Dim ItemIndex As Short = TList(Index).ListIndex
-        TList(Index).ItemEditText(ItemIndex) = 2
+        TList(Index).set_ItemEditText(ItemIndex, 2)
     End Sub
 
     Public Sub mnuRevertToBackup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuRevertToBackup.Click
@@ -380,9 +380,9 @@ Partial Friend Class frmPro
             TList(Index).SelBackColor = System.Drawing.ColorTranslator.FromWin32((&H808080))
             TList(Index).SelForeColor = System.Drawing.ColorTranslator.FromWin32((&HFFFF))
 
-            Dim UL As Short = TList(Index).Indent(TList(Index).ListIndex)
+            Dim UL As Short = TList(Index).get_Indent(TList(Index).ListIndex)
             Dim oldName As String = getReName(Trim(eventArgs.editedText))
-            Dim oldLongName As String = TList(Index).List(eventArgs.itemIndex)
+            Dim oldLongName As String = TList(Index).get_List(eventArgs.itemIndex)
             ' If the edited text resolves to the current name, nothing is written.
             If oldName = oldLongName Then
                 Exit Sub
@@ -455,6 +455,7 @@ Partial Friend Class frmPro
                             Dim SqlStr As String
                             SqlStr = "UPDATE [ProfileTable] SET [FirstName] = '" _
                                      & Replace(newNm.Fst, "'", "''") & "' , [LastName] = '" & Replace(newNm.Lst, "'", "''") & "' WHERE ([FirstName]+[LastName]) = '" & Replace(oldNm.Fst & oldNm.Lst, "'", "''") & "';"
+                            LSSDB = LSSWS.OpenDatabase(gpthDB & gftlDB, False, False)
                             LSSDB.Execute(SqlStr)
                             SqlStr = "UPDATE [" & Replace(Trim(gUserRec.UName), "]", "]]") & "] SET [FirstName] = " _
                                      & "'" & Replace(NewFulLName, "'", "''") & "' WHERE [FirstName] = '" & Replace(longName, "'", "''") & "';"
@@ -502,22 +503,22 @@ Partial Friend Class frmPro
     Private Sub TList_Collapse(ByVal eventSender As System.Object, ByVal eventArgs As AxTListProLibCtl._DTList4Events_CollapseEvent) Handles TList.Collapse
         Dim Index As Short = TList.GetIndex(eventSender)
         ' Only top-level rows change icon on collapse, and only in the team and norm lists.
-        If TList(Index).Indent(eventArgs.i) <> 0 Then Exit Sub
+        If TList(Index).get_Indent(eventArgs.i) <> 0 Then Exit Sub
         Select Case Index
             Case 0
             Case 1
                 ' The icon depends on whether the row still has child rows, so a team or norm
                 ' group left empty shows a different image.
-                If TList(Index).HasSubItems(eventArgs.i) Then
-                    TList(Index).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(2).Picture
+                If TList(Index).get_HasSubItems(eventArgs.i) Then
+                    TList(Index).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(2).Picture)
                 Else
-                    TList(Index).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(10).Picture
+                    TList(Index).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(10).Picture)
                 End If
             Case 2
-                If TList(Index).HasSubItems(eventArgs.i) Then
-                    TList(Index).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(4).Picture
+                If TList(Index).get_HasSubItems(eventArgs.i) Then
+                    TList(Index).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(4).Picture)
                 Else
-                    TList(Index).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(1).Picture
+                    TList(Index).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(1).Picture)
                 End If
             Case 3
         End Select

@@ -2,6 +2,13 @@ Imports Microsoft.VisualBasic.Compatibility
 
 Partial Friend Class frmPro
 	Inherits System.Windows.Forms.Form
+	'the four lists, by TList index
+	Public Enum ListCode
+		Profiles = 0
+		Teams = 1
+		UNorms = 2
+		FNorms = 3
+	End Enum
 	
     Public Property IsInitializing() As Boolean
         Get
@@ -25,35 +32,35 @@ Partial Friend Class frmPro
 		iTemp = TList(CInt(TLName))
 		
 		'Determine the listkey for the selected item
-		PKey = iTemp.SelItemIndex(0)
+		PKey = iTemp.get_SelItemIndex(0)
 		ListKey = TList.GetIndex(iTemp)
 		' Panel 2 holds the person and panel 4 holds the comparison group. This Select must stay
 		' in step with the one in TList_DblClick, which repeats the same rules.
 		Select Case ListKey
 			Case ListCode.Profiles
                 'Get the profile name of this profile
-                CompProfileName = iTemp.List(PKey)
+                CompProfileName = iTemp.get_List(PKey)
 				SelPerson = -1
 				SetPnl(2, iTemp, PKey)
 			Case ListCode.Teams
 				'See if a team or profile was selected
-				If iTemp.Indent(PKey) = 1 Then 
-                    CompProfileName = iTemp.List(PKey)
+				If iTemp.get_Indent(PKey) = 1 Then 
+                    CompProfileName = iTemp.get_List(PKey)
 					SelPerson = -1
 					SetPnl(2, iTemp, PKey)
 					
 					'Get the team name of this profile
-                    Dim iPKey As Short = iTemp.IndexByBM(iTemp.ItemParentBM(PKey))
-                    CompWithName = iTemp.List(iPKey)
+                    Dim iPKey As Short = iTemp.IndexByBM(iTemp.get_ItemParentBM(PKey))
+                    CompWithName = iTemp.get_List(iPKey)
                     SelTeam = -1
 					SelUNorm = 0
 					SelFNorm = 0
 					SetPnl(4, iTemp, iPKey)
 				Else
 					'Must be a lone team drop
-					If (iTemp.HasSubItems(iTemp.SelItemIndex(0)) = False) Then Exit Sub 'On the drop the team must be selected
+					If (iTemp.get_HasSubItems(iTemp.get_SelItemIndex(0)) = False) Then Exit Sub 'On the drop the team must be selected
 					'Set this item as SelTeam=-1
-                    CompWithName = iTemp.List(PKey)
+                    CompWithName = iTemp.get_List(PKey)
                     SelTeam = -1
 					SelUNorm = 0
 					SelFNorm = 0
@@ -62,18 +69,18 @@ Partial Friend Class frmPro
 			Case ListCode.UNorms
                 'Team Unorms are Norm lists that have the same slctCode code as a team list
                 'so they must be graphed with a common Team Comparison
-				If iTemp.Indent(PKey) = 1 Then 
+				If iTemp.get_Indent(PKey) = 1 Then 
 					'show this team
-                    CompWithName = iTemp.List(PKey)
+                    CompWithName = iTemp.get_List(PKey)
                     SelTeam = -1
 					SelUNorm = 0
 					SelFNorm = 0
 					SetPnl(4, iTemp, PKey)
 				Else
 					'Must be a lone UNorm drop
-					If (iTemp.HasSubItems(iTemp.SelItemIndex(0)) = False) Then Exit Sub 'On the drop the UNorm must be selected
+					If (iTemp.get_HasSubItems(iTemp.get_SelItemIndex(0)) = False) Then Exit Sub 'On the drop the UNorm must be selected
 					'Set this item as UNorm
-                    CompWithName = iTemp.List(PKey)
+                    CompWithName = iTemp.get_List(PKey)
                     ' Each branch sets exactly one of SelTeam, SelUNorm and SelFNorm to -1 and
                     ' clears the other two. At most one comparison group is active at a time.
                     SelUNorm = -1
@@ -82,7 +89,7 @@ Partial Friend Class frmPro
 					SetPnl(4, iTemp, PKey)
 				End If
 			Case ListCode.FNorms
-                CompWithName = iTemp.List(PKey)
+                CompWithName = iTemp.get_List(PKey)
                 SelFNorm = -1
                 SelTeam = 0
 				SelUNorm = 0
@@ -126,10 +133,10 @@ Partial Friend Class frmPro
 			Case ListCode.Profiles
 				TPanel = 2
 			Case ListCode.Teams
-                PKey = iTemp.SelItemIndex(0)
+                PKey = iTemp.get_SelItemIndex(0)
                 ' Top-level team rows highlight the team panel, and member rows highlight the
                 ' person panel. The drop itself fills both panels for a member row.
-                If iTemp.Indent(PKey) = 0 Then
+                If iTemp.get_Indent(PKey) = 0 Then
                     TPanel = 4
                 Else
                     TPanel = 2
@@ -165,54 +172,54 @@ Partial Friend Class frmPro
         ListKey = TList.GetIndex(eventSender)
         TLName = TList(ListKey)
         PanelKey = TList.GetIndex(TLName)
-        PKey = TLName.SelItemIndex(0)
+        PKey = TLName.get_SelItemIndex(0)
 
         Select Case PanelKey
             Case ListCode.Profiles
-                CompProfileName = TLName.List(PKey)
+                CompProfileName = TLName.get_List(PKey)
                 SelPerson = -1
                 SetPnl(2, TLName, PKey)
             Case ListCode.Teams
-                If TLName.Indent(PKey) = 1 Then
-                    CompProfileName = TLName.List(PKey)
+                If TLName.get_Indent(PKey) = 1 Then
+                    CompProfileName = TLName.get_List(PKey)
                     SelPerson = -1
                     SetPnl(2, TLName, PKey)
-                    iTemp = TLName.IndexByBM(TLName.ItemParentBM(PKey))
-                    CompWithName = TLName.List(iTemp)
+                    iTemp = TLName.IndexByBM(TLName.get_ItemParentBM(PKey))
+                    CompWithName = TLName.get_List(iTemp)
                     SelTeam = -1 'SelTeam=-1
                     SelUNorm = 0
                     SelFNorm = 0
                     SetPnl(4, TLName, iTemp)
                 Else
                     ' This mirrors the drop rule: a team without members is ignored.
-                    If (TLName.HasSubItems(TLName.SelItemIndex(0)) = False) Then Exit Sub 'On the drop the team must be selected
+                    If (TLName.get_HasSubItems(TLName.get_SelItemIndex(0)) = False) Then Exit Sub 'On the drop the team must be selected
                     'Set this item as SelTeam=-1
-                    CompWithName = TLName.List(PKey)
+                    CompWithName = TLName.get_List(PKey)
                     SelTeam = -1
                     SelUNorm = 0
                     SelFNorm = 0
                     SetPnl(4, TLName, PKey)
                 End If
             Case ListCode.UNorms
-                If TLName.Indent(PKey) = 1 Then
+                If TLName.get_Indent(PKey) = 1 Then
                     'show this team
-                    CompWithName = TLName.List(PKey)
+                    CompWithName = TLName.get_List(PKey)
                     SelTeam = -1
                     SelUNorm = 0
                     SelFNorm = 0
                     SetPnl(4, TLName, PKey)
                 Else
                     'Must be a lone UNorm drop
-                    If (TLName.HasSubItems(TLName.SelItemIndex(0)) = False) Then Exit Sub 'On the drop the UNorm must be selected
+                    If (TLName.get_HasSubItems(TLName.get_SelItemIndex(0)) = False) Then Exit Sub 'On the drop the UNorm must be selected
                     'Set this item as UNorm
-                    CompWithName = TLName.List(PKey)
+                    CompWithName = TLName.get_List(PKey)
                     SelUNorm = -1
                     SelTeam = 0
                     SelFNorm = 0
                     SetPnl(4, TLName, PKey)
                 End If
             Case ListCode.FNorms
-                CompWithName = TLName.List(PKey)
+                CompWithName = TLName.get_List(PKey)
                 SelFNorm = -1
                 SelTeam = 0
                 SelUNorm = 0
@@ -245,21 +252,21 @@ Partial Friend Class frmPro
         Dim ListIndex As Short
         ListIndex = TList.GetIndex(eventSender)
         ' Only top-level rows get a new image. Any nonzero indent counts as a child row and exits.
-        If TList(ListIndex).Indent(eventArgs.i) Then Exit Sub
+        If TList(ListIndex).get_Indent(eventArgs.i) Then Exit Sub
         Select Case ListIndex
             Case ListCode.Profiles
             Case ListCode.Teams
                 ' The image index depends on whether the top-level row has child items.
-                If TList(ListIndex).HasSubItems(eventArgs.i) Then
-                    TList(ListIndex).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(12).Picture
+                If TList(ListIndex).get_HasSubItems(eventArgs.i) Then
+                    TList(ListIndex).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(12).Picture)
                 Else
-                    TList(ListIndex).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(9).Picture
+                    TList(ListIndex).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(9).Picture)
                 End If
             Case ListCode.UNorms
-                If TList(ListIndex).HasSubItems(eventArgs.i) Then
-                    TList(ListIndex).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(3).Picture
+                If TList(ListIndex).get_HasSubItems(eventArgs.i) Then
+                    TList(ListIndex).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(3).Picture)
                 Else
-                    TList(ListIndex).Image(eventArgs.i) = mdiDALDAREL.imlListImage.ListImages(11).Picture
+                    TList(ListIndex).set_Image(eventArgs.i, mdiDALDAREL.imlListImage.ListImages(11).Picture)
                 End If
         End Select
     End Sub
@@ -277,8 +284,8 @@ Partial Friend Class frmPro
             ' Only lists 1 and 2 toggle expansion from the picture, and only for top-level rows.
             Case 1, 2
                 'do expansion
-                If TList(Index).Indent(TList(Index).ListIndex) = 0 Then
-                    TList(Index).Expand(TList(Index).ListIndex) = Not TList(Index).Expand(TList(Index).ListIndex)
+                If TList(Index).get_Indent(TList(Index).ListIndex) = 0 Then
+                    TList(Index).set_Expand(TList(Index).ListIndex, Not TList(Index).get_Expand(TList(Index).ListIndex))
                 End If
         End Select
     End Sub
@@ -287,7 +294,7 @@ Partial Friend Class frmPro
         Dim Index As Short = TList.GetIndex(eventSender)
         ' 13 is Enter, which commits the edit of the current item.
         If eventArgs.keyAscii = 13 Then
-            TList(Index).ItemEditText(eventArgs.itemIndex) = 1
+            TList(Index).set_ItemEditText(eventArgs.itemIndex, 1)
         End If
     End Sub
 
@@ -318,7 +325,7 @@ Partial Friend Class frmPro
         Else
             If (eventArgs.shift And 3) > 0 Then Exit Sub
             ' A drag is armed only when the press lands on a row that is already selected.
-            If Not TList(Index).Selected(TList(Index).ListIndex) Then Exit Sub
+            If Not TList(Index).get_Selected(TList(Index).ListIndex) Then Exit Sub
             bMouseDownOnSelected = True
         End If
     End Sub
@@ -350,8 +357,8 @@ Partial Friend Class frmPro
         TNorm.Initialize()
         iKey = TList(Index).ListIndex
         ' CompNum is the parent row of the clicked item. It is used only for team member rows.
-        CompNum = TList(Index).IndexByBM(TList(Index).ItemParentBM(iKey))
-        CompProfileName = TList(Index).List(iKey)
+        CompNum = TList(Index).IndexByBM(TList(Index).get_ItemParentBM(iKey))
+        CompProfileName = TList(Index).get_List(iKey)
         Select Case Index
             Case ListCode.Profiles
                 'Gather the data
@@ -365,8 +372,8 @@ Partial Friend Class frmPro
                 recProfile = gtrecProfile(CompProfileName, CompWithName, TeamCompare, True, TNorm)
             Case ListCode.Teams
                 ' Only member rows are handled. Double-clicking a top-level team does nothing.
-                If TList(Index).Indent(iKey) = 1 Then
-                    CompWithName = TList(Index).List(CompNum)
+                If TList(Index).get_Indent(iKey) = 1 Then
+                    CompWithName = TList(Index).get_List(CompNum)
                     ' TeamCompare is set here, before gtrecProfile, so the profile is read as a
                     ' team comparison.
                     TeamCompare = True

@@ -63,7 +63,7 @@ Partial Friend Class frmPro
                             ' The norm name comes from the first selected item of the source list
                             ' only. Any other selected norms are ignored, here and at the update
                             ' below.
-                            iTmp = MsgBox("Nomalize Selected Profile(s) To '" & SrcList.List(SrcList.SelItemIndex(0)) & "' Norm?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Normalize Profile(s)")
+                            iTmp = MsgBox("Nomalize Selected Profile(s) To '" & SrcList.get_List(SrcList.get_SelItemIndex(0)) & "' Norm?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Normalize Profile(s)")
                             Select Case iTmp
                                 Case MsgBoxResult.Yes
                                     If TList(index).SelItemCount = 1 Then
@@ -77,8 +77,8 @@ Partial Friend Class frmPro
                                         Else
                                             Sprtr = ","
                                         End If
-                                        OrgProfList = TList(index).List(TList(index).SelItemIndex(Indx))
-                                        cNewNorm = SrcList.List(SrcList.SelItemIndex(0))
+                                        OrgProfList = TList(index).get_List(TList(index).get_SelItemIndex(Indx))
+                                        cNewNorm = SrcList.get_List(SrcList.get_SelItemIndex(0))
                                         Inrmz = gtrecProfile(OrgProfList, cNewNorm, False, True, Nm)
                                         Inrmz.INorm = cNewNorm
                                         rtnUpdtStmnt = "UPDATE [ProfileTable] SET [ActivistNorm] = '" & VB6.Format(Inrmz.NmScore(0)) & "', [ReflectorNorm] = '" & VB6.Format(Inrmz.NmScore(1)) & "', [TheoristNorm] = '" & VB6.Format(Inrmz.NmScore(2)) & "', [PragmatistNorm] = '" & VB6.Format(Inrmz.NmScore(3)) & "'" & _
@@ -159,12 +159,12 @@ Partial Friend Class frmPro
                             ' When the drop lands on a member, the update goes to its parent team.
                             ' When ItemParentBM leads to no parent (-1), the drop target is
                             ' already a top-level team and is used as it is.
-                            PrntIndx = TList(index).IndexByBM(TList(index).ItemParentBM(rtnVl))
+                            PrntIndx = TList(index).IndexByBM(TList(index).get_ItemParentBM(rtnVl))
                             If PrntIndx = -1 Then PrntIndx = rtnVl
                             ' The team's text is used as a column name in ProfileTable. Setting
                             ' that column True for the selected profiles is what adds them to the
                             ' team.
-                            Frmt = VB6.Format(TList(index).List(PrntIndx))
+                            Frmt = VB6.Format(TList(index).get_List(PrntIndx))
                             If TList(index).SelItemCount = 1 Then
                                 Sprtr = vbNullString
                             Else
@@ -176,7 +176,7 @@ Partial Friend Class frmPro
                                 Else
                                     Sprtr = ","
                                 End If
-                                OrgProfList = SrcList.List(SrcList.SelItemIndex(Indx))
+                                OrgProfList = SrcList.get_List(SrcList.get_SelItemIndex(Indx))
                                 UpdtSlct = UpdtSlct & Sprtr & "'" & SqlTxt(gtrecFullName(OrgProfList).Fst) & SqlTxt(gtrecFullName(OrgProfList).Lst) & "'"
                             Next
                             rtnUpdtStmnt = "UPDATE  [ProfileTable] SET [" & Frmt & "] = True WHERE ( [FirstName] + [LastName] ) IN ( " & UpdtSlct & " );"
@@ -184,39 +184,39 @@ Partial Friend Class frmPro
                             updtList(1)
                             ' The team is expanded after updtList(1), so the newly added members
                             ' are visible under it.
-                            TList(index).Expand(PrntIndx) = True
+                            TList(index).set_Expand(PrntIndx, True)
                             ' Clearing the source selection stops a later drop from reusing these
                             ' profiles.
-                            SrcList.SelectEx(-1) = False  ' Deselect All
+                            SrcList.set_SelectEx(-1, False)  ' Deselect All
                         End If
 
                     Case 2, 3
                         SlctCnt = TList(index).SelItemCount
-                        If SlctCnt < 1 Or TList(index).Indent(+fRrInL2Pos) > 0 Then
+                        If SlctCnt < 1 Or TList(index).get_Indent(+fRrInL2Pos) > 0 Then
                             MsgBox("No Team(s) Selected", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Normalize Team(s)")
                         Else
-                            iTmp = MsgBox("Nomalize Selected Team(s) To '" & SrcList.List(SrcList.SelItemIndex(0)) & "' Norm?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Normalize Team(s)")
+                            iTmp = MsgBox("Nomalize Selected Team(s) To '" & SrcList.get_List(SrcList.get_SelItemIndex(0)) & "' Norm?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Normalize Team(s)")
                             Select Case iTmp
                                 Case MsgBoxResult.Yes
                                     ' iCnt, not Indx, decides the comma, so the first appended
                                     ' team name has no leading comma.
                                     For Indx = 0 To SlctCnt - 1
-                                        fRrInL2Pos = TList(index).SelItemIndex(Indx)
+                                        fRrInL2Pos = TList(index).get_SelItemIndex(Indx)
                                         If iCnt = 0 Then
                                             Sprtr = vbNullString
                                         Else
                                             Sprtr = ","
                                         End If
-                                        UpdtSlct = UpdtSlct & Sprtr & "'" & SqlTxt(TList(index).List((+fRrInL2Pos))) & "'"
+                                        UpdtSlct = UpdtSlct & Sprtr & "'" & SqlTxt(TList(index).get_List((+fRrInL2Pos))) & "'"
                                         iCnt = iCnt + 1
                                     Next
                                     ' Team rows are matched on [Teams] against the exact text of
                                     ' the selected list items.
-                                    rtnUpdtStmnt = "UPDATE [TeamTable] SET [TeamNormName] = '" & SqlTxt(SrcList.List(SrcList.SelItemIndex(0))) & "' WHERE [Teams] IN ( " & UpdtSlct & " );"
+                                    rtnUpdtStmnt = "UPDATE [TeamTable] SET [TeamNormName] = '" & SqlTxt(SrcList.get_List(SrcList.get_SelItemIndex(0))) & "' WHERE [Teams] IN ( " & UpdtSlct & " );"
                                     LSSDB.Execute(rtnUpdtStmnt)
                                     updtList(1)
-                                    TList(index).Expand(PrntIndx) = True
-                                    SrcList.SelectEx(-1) = False  ' Deselect All
+                                    TList(index).set_Expand(PrntIndx, True)
+                                    SrcList.set_SelectEx(-1, False)  ' Deselect All
                                 Case MsgBoxResult.No
                             End Select
                         End If
@@ -225,17 +225,17 @@ Partial Friend Class frmPro
                 Select Case SrcIndx
                     Case 1
                         For Indx = 0 To SrcList.SelItemCount - 1
-                            fRrInL2Pos = SrcList.SelItemIndex((+Indx))
+                            fRrInL2Pos = SrcList.get_SelItemIndex((+Indx))
                             ' Only top-level items (Indent 0) are collected, so team names go in
                             ' and their indented members stay out. iCnt counts what was collected,
                             ' so the first name gets no leading comma.
-                            If SrcList.Indent((+fRrInL2Pos)) = 0 Then
+                            If SrcList.get_Indent((+fRrInL2Pos)) = 0 Then
                                 If iCnt = 0 Then
                                     Sprtr = vbNullString
                                 Else
                                     Sprtr = ","
                                 End If
-                                UpdtSlct = UpdtSlct & Sprtr & "'" & SqlTxt(SrcList.List((+fRrInL2Pos))) & "'"
+                                UpdtSlct = UpdtSlct & Sprtr & "'" & SqlTxt(SrcList.get_List((+fRrInL2Pos))) & "'"
                                 iCnt = iCnt + 1
                             End If
                         Next
@@ -271,17 +271,17 @@ Partial Friend Class frmPro
                                 End Select
                             End If
                         Else
-                            PrntIndx = TList(index).IndexByBM(TList(index).ItemParentBM(rtnVl))
+                            PrntIndx = TList(index).IndexByBM(TList(index).get_ItemParentBM(rtnVl))
                             If PrntIndx = -1 Then PrntIndx = rtnVl
 
-                            If SrcList.HasSubItems(SrcList.SelItemIndex(0)) Then
+                            If SrcList.get_HasSubItems(SrcList.get_SelItemIndex(0)) Then
                                 ' The target parent item's text names a TeamTable column, set True
                                 ' for every team collected above. This only runs when the first
                                 ' selected source item has sub-items.
-                                rtnUpdtStmnt = "UPDATE [TeamTable] SET [" & TList(index).List(PrntIndx) & "] = True WHERE [Teams] IN ( " & UpdtSlct & " );"
+                                rtnUpdtStmnt = "UPDATE [TeamTable] SET [" & TList(index).get_List(PrntIndx) & "] = True WHERE [Teams] IN ( " & UpdtSlct & " );"
                                 LSSDB.Execute(rtnUpdtStmnt)
                                 updtList(2)
-                                TList(index).Expand(PrntIndx) = True
+                                TList(index).set_Expand(PrntIndx, True)
                             End If
                         End If
                 End Select

@@ -7,6 +7,7 @@ Partial Friend Class frmPro
 	Inherits System.Windows.Forms.Form
 
 	Public WithEvents picIcon As System.Windows.Forms.PictureBox
+	Public picEmpty As New System.Windows.Forms.PictureBox 'blank picture of a cleared status panel (ClearPnl)
 
     Public Sub remPfromT(ByVal P As String, ByVal T As String)
 
@@ -353,10 +354,10 @@ ErrHandler:
 
     Private Sub frmPro_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         'Disable Drag and Drop Control - with "vb6NoOLEDrop"
-        TList(0).OLEDropMode = TListProLibCtl.EOLEDropMode.TxtNoOLEDrop
-        TList(1).OLEDropMode = TListProLibCtl.EOLEDropMode.TxtNoOLEDrop
-        TList(2).OLEDropMode = TListProLibCtl.EOLEDropMode.TxtNoOLEDrop
-        TList(3).OLEDropMode = TListProLibCtl.EOLEDropMode.TxtNoOLEDrop
+        TList(0).OLEDropMode = TListProLibCtl.EOLEDropMode.TLOLEDROPMODE_NONE
+        TList(1).OLEDropMode = TListProLibCtl.EOLEDropMode.TLOLEDROPMODE_NONE
+        TList(2).OLEDropMode = TListProLibCtl.EOLEDropMode.TLOLEDROPMODE_NONE
+        TList(3).OLEDropMode = TListProLibCtl.EOLEDropMode.TLOLEDROPMODE_NONE
 
         ' Button 2 and Show Teams are switched off on this form.
         tbrPro.Buttons.ControlDefault(2).Enabled = False

@@ -3,16 +3,7 @@ Option Explicit On
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Friend Class frmProfileDetails
 	Inherits System.Windows.Forms.Form
-	Dim SexOK As Short
-	Dim LastNameOK As Short
-	Dim firstNameOK As Short
-	Dim AgeOK As Short
-	Dim CategoryOK As Short
-	Dim ActScoreOK As Short
-	Dim PraScoreOK As Short
-	Dim RefScoreOK As Short
-	Dim TheScoreOK As Short
-	Dim INormOK As Short
+	' The field flags SexOK ... INormOK are modQ's, which infmNewProfile resets for each new profile.
 	Const clCancel As Short = 1
 	
 	Public Sub SetOkStatus()

@@ -8,6 +8,14 @@ Imports Microsoft.VisualBasic.Compatibility
 ''' </summary>
 Friend Class frmQ
 	Inherits System.Windows.Forms.Form
+	'the VB6 key codes of the answer keys
+	Private Enum KeyCodeConstants
+		vbKeySpace = 32
+		vbKey1 = 49
+		vbKey2 = 50
+		vbKeyF1 = 112
+		vbKeyF2 = 113
+	End Enum
 	'UPGRADE_NOTE: DefInt A-Z statement was removed. Variables were explicitly declared as type Short. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="92AFC2E9-313F-4261-B694-7D1D59891539"'
 	
 	
@@ -498,10 +506,11 @@ Friend Class frmQ
 		End Select
 	End Sub
 	''' <summary>
-	''' Runs on every activation, not only the first. Each run restarts at position 0 with a fresh
+	''' Runs each time the form is shown. Each run restarts at position 0 with a fresh
 	''' order from GetOrder and resets the furthest-reached mark.
 	''' </summary>
-	Private Sub frmQ_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub frmQ_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		If Not Me.Visible Then Exit Sub
 		
 		'   =========================================================================================
 		'        Module: frmQ.frm

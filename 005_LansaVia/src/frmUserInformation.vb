@@ -62,7 +62,8 @@ Friend Class frmUserInformation
 		
 	End Sub
 	
-	Private Sub frmUserInformation_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub frmUserInformation_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		If Not Me.Visible Then Exit Sub
 		UserInformationActive = True
 		If gsUserRec.PrintEnable = True Then
 			chkPrivileges(0).CheckState = System.Windows.Forms.CheckState.Checked

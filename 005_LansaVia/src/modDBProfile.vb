@@ -362,8 +362,8 @@ Public Sub upfmProperties(ByRef PNPR As NewProfileRecord)
     frmProfileDetails.txtLastName.Text = PNPR.PLastName
     frmProfileDetails.txtFirstName.Text = PNPR.PFirstName
     frmProfileDetails.txtAge.Text = CStr(PNPR.PAge)
-    frmProfileDetails.optSex(0).Checked = Not PNPR.PMale
-    frmProfileDetails.optSex(1).Checked = PNPR.PMale
+    frmProfileDetails.optSex(0).Checked = PNPR.PMale
+    frmProfileDetails.optSex(1).Checked = Not PNPR.PMale
     If Not WaitToOpenDB(1) Then Exit Sub
     tstrSQL_ = "SELECT DISTINCT [Category] FROM [ProfileTable] ;"
     trst = LSSDB.OpenRecordset(tstrSQL_)

@@ -130,6 +130,7 @@ Friend Module modDBTeam
 
         '   initialize
         ReDim SmCScore(4)
+        gtrecTeam.Initialize()
         ' ReDim gives six zeroed elements (0 to 5), although only 0 to 4 are filled. Hi starts
         ' at 0, so the first score always raises it.
         ReDim gtrecTeam.Av(5)

@@ -45,7 +45,7 @@ Module modFileIO
     Public Function getSelUserRec(ByVal UN As String) As UserRecord
         Dim TempUserRec As UserRecord
         Dim F As String
-        F = gpthSet & Trim(UN) & ".SET"
+        F = gpthSet & Trim(UN) & ".Set"
         FileOpen(1, F, OpenMode.Random, OpenAccess.Default, OpenShare.Default, Len(gUserRec))
         ' Errors from here on are ignored, so a failed read returns whatever TempUserRec holds,
         ' not an error.
@@ -246,7 +246,7 @@ Module modFileIO
         mdiDALDAREL.cdgOSPSave.Title = "Save" & sSaveMode & "As"
         mdiDALDAREL.cdgOSPOpen.Filter = sFilter
         mdiDALDAREL.cdgOSPSave.Filter = sFilter
-        mdiDALDAREL.cdgOSPSave.ShowDialog()
+        If mdiDALDAREL.cdgOSPSave.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The chosen name is copied to the Open dialog, whose FileName is what the saves below
         ' use.
         mdiDALDAREL.cdgOSPOpen.FileName = mdiDALDAREL.cdgOSPSave.FileName
@@ -266,7 +266,7 @@ Module modFileIO
                 iGUnSaved(iGFocus) = 0
                 mdiDALDAREL.ActiveMdiChild.Text = sLTTAFN & mdiDALDAREL.cdgOSPOpen.FileName
             Case "2D-Plot"
-                Call strTemp1.picH.Image.Save(mdiDALDAREL.cdgOSPOpen.FileName)
+                Call strTemp1.picH.Image.Save(mdiDALDAREL.cdgOSPOpen.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
                 iPUnSaved(iPFocus) = 0
                 mdiDALDAREL.ActiveMdiChild.Text = sLTTAFN & mdiDALDAREL.cdgOSPOpen.FileName
         End Select
@@ -326,7 +326,7 @@ HoldIt:
 
         mdiDALDAREL.cdgOSPOpen.Filter = sF2
         mdiDALDAREL.cdgOSPSave.Filter = sF2
-        mdiDALDAREL.cdgOSPOpen.ShowDialog()
+        If mdiDALDAREL.cdgOSPOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
         mdiDALDAREL.cdgOSPSave.FileName = mdiDALDAREL.cdgOSPOpen.FileName
         vR = mdiDALDAREL.cdgOSPOpen
         Select Case gtnExt(vR)

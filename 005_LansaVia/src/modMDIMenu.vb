@@ -9,11 +9,11 @@ Module modMDIMenu
 
         frmPro.Hide()
         Dim NumProCount As Short
-        ' RegAlloc -1 means unregistered; once gtTnUsed returns more than 10 the supervisor screen
+        ' RegAlloc -1 means unregistered; once gtTnUsed returns 10 or more the supervisor screen
         ' opens instead.
         If gSuperRec.RegAlloc = -1 Then 'Unregistered
             NumProCount = 0
-            If gtTnUsed(NumProCount) > 10 Then
+            If gtTnUsed(NumProCount) >= 10 Then
                 MsgBox("Maximum Number of Unregistered Profiles Reached - You must now register the software", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Warning")
                 SuperSet()
                 Exit Sub

@@ -175,10 +175,15 @@ Partial Module modPReport
         ElseIf RT = cpSummaryShortLong Then
             RTStr = "Profile (Long) :"
         End If
+        frmR(iRFocus) = New frmReport
+        frmR(iRFocus).Tag = VB6.Format(iRFocus, "")
+        frmR(iRFocus).Text = RTStr & Trim(CPN)
+        frmR(iRFocus).Show()
     End Sub
     ''' <summary>
-    ''' Ranks five trait scores, N(0) to N(4), with 0 as the best rank. Ties share a rank in Pri but
-    ''' never in TOdr or iTOdr.
+    ''' Ranks the four style scores, N(0) to N(3), with 0 as the best rank. Ties share a rank in Pri
+    ''' but never in TOdr or iTOdr. TStr holds the ranks in order, e.g. "0012", and iTOdr(3) is the
+    ''' best style, as the reports that read them expect.
     ''' </summary>
     Public Function GetPrefPTrait(ByRef N() As Short) As modNewReport.PriType
         Dim P As Short
@@ -190,17 +195,17 @@ Partial Module modPReport
         Dim K As Short
         Dim L As Short
         GetPrefPTrait.Initialize()
-        ' Arrays are sized 0 to 5 but only 0 to 4 are filled. TStr holds one digit per trait,
-        ' which works because a rank never exceeds 4.
+        ' Arrays are sized 0 to 5 but only 0 to 3 are filled. TStr holds one digit per style,
+        ' which works because a rank never exceeds 3.
         ReDim GetPrefPTrait.Pri(5)
         ReDim GetPrefPTrait.TOdr(5)
         ReDim GetPrefPTrait.iTOdr(5)
-        GetPrefPTrait.TStr = Space(5)
+        GetPrefPTrait.TStr = Space(4)
         'CALCULATE PRIORITY LIST WITHOUT TIES
         Tt = 100
         ' Walks every score value from 100 down to 0. Each score equal to the value gets the
         ' current rank S, and S rises once per distinct value found, so tied scores share a rank.
-        ' For N = {80, 55, 80, 40, 10} this gives Pri = {0, 1, 0, 2, 3}.
+        ' For N = {80, 55, 80, 40} this gives Pri = {0, 1, 0, 2}.
         Do
             I = 0
             Do
@@ -209,7 +214,7 @@ Partial Module modPReport
                     P = -1
                 End If
                 I = I + 1
-            Loop Until I > 4
+            Loop Until I > 3
             If P Then S = S + 1
             P = 0
             Tt = Tt - 1
@@ -217,7 +222,7 @@ Partial Module modPReport
         'CALCULATE THE PRIORITY ORDER OF THE T.ACTIONS
         J = 5
         For K = 0 To J - 1
-            For I = 0 To 4
+            For I = 0 To 3
                 If GetPrefPTrait.Pri(I) = K Then
                     GetPrefPTrait.TOdr(I) = P
                     Mid(GetPrefPTrait.TStr, P + 1, 1) = VB6.Format(GetPrefPTrait.Pri(I), "")
@@ -226,9 +231,9 @@ Partial Module modPReport
             Next I
         Next K
         'CALCULATE INVERTED TOO ORDER OF THE BEST T.ACTION IS :-:-:-:-: 5 AND WORST IS 1
-        Q = 4
+        Q = 3
         For L = 0 To J - 1
-            For I = 0 To 4
+            For I = 0 To 3
                 If GetPrefPTrait.TOdr(I) = L Then
                     GetPrefPTrait.iTOdr(Q) = I
                     Q = Q - 1
@@ -297,6 +302,12 @@ Partial Module modPReport
                     UKUS = "emphasizing"
                 Case "counselling"
                     UKUS = "counseling"
+                Case "analysing"
+                    UKUS = "analyzing"
+                Case "generalise"
+                    UKUS = "generalize"
+                Case "neighbours"
+                    UKUS = "neighbors"
             End Select
         End If
 

@@ -143,6 +143,7 @@ Module modPrint
                         blnPrintPicture = True
                         ActivePictureBox = frmActiveForm.picH
                 End Select
+                If blnPrintPicture Then PrintDocument1.Print()
             End If
         End If
         Exit Sub

@@ -198,7 +198,7 @@ Module modProfileManager
 
 	Public Sub setHelp()
 		Try
-			Diagnostics.Process.Start("http://www.support.example/softwaresupport.asp")
+			System.Diagnostics.Process.Start("http://www.support.example/softwaresupport.asp")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message & vbCrLf & ex.ToString())
 		End Try

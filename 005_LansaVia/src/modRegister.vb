@@ -22,7 +22,7 @@ Module modRegister
         Public QtyReqd As String
     End Structure
 
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Int32, _
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Int32, _
                                                                                  ByVal lpOperation As String, _
                                                                                  ByVal lpFile As String, _
                                                                                  ByVal lpParameters As String, _

@@ -38,6 +38,17 @@ Module modSettings
 	End Structure
 	
 	Public Const cpTnTabs As Short = 3
+	'list indexes (strList, TListVisible, TraitColor) and trait indexes (PT, PTb, colBar)
+	Public Const prProfile As Short = 0
+	Public Const prTeam As Short = 1
+	Public Const prUNorm As Short = 2
+	Public Const prFNorm As Short = 3
+	Public Const ppGlobal As Short = 4
+	Public Const pcSE As Short = 0
+	Public Const pcCA As Short = 1
+	Public Const pcEI As Short = 2
+	Public Const pcDL As Short = 3
+	Public Const pcGO As Short = 4
 	
 	'public vars
 	Public ManagementActive As Boolean

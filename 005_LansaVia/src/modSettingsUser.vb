@@ -2,6 +2,16 @@ Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Module modSettingsUser
+	'user menu states, as the cp menu states of modProfileManager
+	Public Const umDisabel As Short = 0
+	Public Const umNormal As Short = 1
+	Public Const umGuestEnb As Short = 2
+	Public Const umShow As Short = 3
+	Public Const umHide As Short = 4
+	'defaults: ImportTC, QReviewTp (index of optReview: 2 = None), QShuffle (-1 = shuffled)
+	Public Const htTeam As Short = 1
+	Public Const rvOff As Short = 2
+	Public Const shOn As Short = -1
 	
 	Public Function getDefUserRec(ByVal N As String) As UserRecord 'modSettingsuser
         'create a list of default settings

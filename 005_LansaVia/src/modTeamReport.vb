@@ -441,6 +441,7 @@ Module modTeamReport
         Else 'Low flag set
 
             Call RTFIntroLow(NPR, Gen)
+            Call WaitToOpenDB(1)
             Call RTFFalseQ4(NPR)
 
         End If

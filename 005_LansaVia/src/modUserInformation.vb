@@ -262,11 +262,12 @@ Module modUserInformation
 
         If Diagnostics = "true" Then MsgBox("Code 001: Supplier File is: " & Spname & vbCr & "Your Supplier name is: " & gSuperRec.Supplier)
         FileClose(9)
+        GetSupplierName = gSuperRec.Supplier
         Exit Function
 Err1:
         gSuperRec.Supplier = "SUPP_DEF"
         If Diagnostics = "true" Then MsgBox("Code 002: No Supplier Name Provided" & vbCr & vbCr & "Supplier Default File is: " & Spname & vbCr & "Your Default Supplier name is: " & gSuperRec.Supplier)
-        Resume Next
+        GetSupplierName = gSuperRec.Supplier
     End Function
 
     Public Function CheckPath() As Boolean

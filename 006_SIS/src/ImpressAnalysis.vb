@@ -548,7 +548,7 @@ Module ImpressAnalysis
 				Send("<p>")
 			End If
 			Send("<p>")
-			gname = ProgramPath & "\"
+			gname = ProgramPath & "/"
 			' An "f" prefix selects the female image. CHSU has just been set by SetSex from the
 			' person's Sex field.
 			If LCase(AnalysisType) = "c" And CHSU = "She" Then
@@ -635,7 +635,7 @@ Module ImpressAnalysis
 			Send("<b>")
 			Send(YourFullname)
 			Send("</b>")
-			Send("    " & cReplyTo & " - " & cComp & "; " & cAge & " yrs." & " (" & clDate & ")")
+			Send("    " & sReplyTo & " - " & sComp & "; " & sAge & " yrs." & " (" & slDate & ")")
 			Send("<p>")
 			Send("<p>")
 			Send("      when selling to ")
@@ -644,7 +644,7 @@ Module ImpressAnalysis
 			Send("<b>")
 			Send(Fullname)
 			Send("</b>")
-			Send("    " & cReplyTo & " - " & sComp & "; " & sAge & " yrs." & " (" & slDate & ")")
+			Send("    " & cReplyTo & " - " & cComp & "; " & cAge & " yrs." & " (" & clDate & ")")
 			Send("<p>")
 			Send("<p>")
 			If LCase(Password) = "demo" Then
@@ -667,14 +667,14 @@ Module ImpressAnalysis
 			Send("The character of " & Name & " " & Sirname & " (The Client)")
 			Send("</b>")
 			Send("<p>")
-			Send("When meeting with " & Name & ", " & YourName & " will need to be aware of " & HsHrL & " strengths and weaknesses. In particular, " & YourName & " needs to be aware of " & HsHrL & " nature. ")
+			Send("When meeting with " & Name & ", " & YourName & " will need to be aware of " & CHsHrL & " strengths and weaknesses. In particular, " & YourName & " needs to be aware of " & CHsHrL & " nature. ")
 			Send("<p>") 'extra space for line feed in disk version
 			Send("<p>")
 			
 			Form2.Label1.Text = Name
 			Form2.Label2.Text = YourName
 			
-			gname = ProgramPath & "\"
+			gname = ProgramPath & "/"
 			' In two-person mode, CHSU holds the client's pronoun and HSU holds the seller's, so
 			' each picture takes its own prefix.
 			If CHSU = "She" Then
@@ -701,7 +701,7 @@ Module ImpressAnalysis
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				DElAh()
 			End If
-			gname = ProgramPath & "\"
+			gname = ProgramPath & "/"
 			If HSU = "She" Then
 				gname = gname & "f"
 			End If

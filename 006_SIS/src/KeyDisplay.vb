@@ -246,7 +246,7 @@ OpenErr:
                 NewProf = Mid(NewPass, 7, offset)
                 NewPass = Microsoft.VisualBasic.Left(NewPass, 6) & Mid(NewPass, 7 + offset, 6)
                 For x = 1 To Len(NewPass)
-                    temp = temp + Chr(Asc(Mid(NewPass, x, 1)) + 80)  'scramble the data
+                    temp = temp & Chr(Asc(Mid(NewPass, x, 1)) + 80)  'scramble the data
                 Next x
                 PrintLine(ff, temp)
                 FileClose(ff)
@@ -261,18 +261,19 @@ OpenErr:
                 FileOpen(ff, ProgramPath & "\its.pin", OpenMode.Output)
                 PrintLine(ff, admin)
                 FileClose(ff)
-                Me.Close()
+                Me.Hide()
                 Me.Show()
                 Exit Sub
 
             End If
 
 
-            If offset = 0 Or Len(newkey) < 12 Or newkey Like "[!0-9]" Then
+            If offset = 0 Or Len(newkey) < 12 Or newkey Like "*[!0-9]*" Then
                 result = MsgBox("This is not a valid profile-release code.", 48, "Invalid Code")
                 FileClose(ff)
                 If MainForm.Visible = False Then
                     Call LoginForm.Show()
+                    Exit Sub
                 Else : Exit Sub
                 End If
             End If
@@ -311,7 +312,7 @@ OpenErr:
             offset = Microsoft.VisualBasic.Right(NewPass, 1)
             NewProf = Mid(NewPass, 7, offset)
             NewPass = Microsoft.VisualBasic.Left(NewPass, 6) & Mid(NewPass, 7 + offset, 6)
-            If offset = 0 Or newkey Like "[!0-9]" Then
+            If offset = 0 Or NewPass Like "*[!0-9]*" Then
                 result = MsgBox("This is not a valid profile-release code.", 48, "Invalid Code")
                 FileClose(ff)
                 If MainForm.Visible = False Then
@@ -454,7 +455,7 @@ OpenErr:
             NewProf = Mid(NewPass, 7, offset)
             NewPass = Microsoft.VisualBasic.Left(NewPass, 6) & Mid(NewPass, 7 + offset, 6)
             For x = 1 To Len(NewPass)
-                temp = temp + Chr(Asc(Mid(NewPass, x, 1)) + 80) 'scramble the data
+                temp = temp & Chr(Asc(Mid(NewPass, x, 1)) + 80) 'scramble the data
             Next x
             PrintLine(ff, temp)
             FileClose(ff)

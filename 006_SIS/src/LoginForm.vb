@@ -199,6 +199,7 @@ Partial Friend Class LoginForm
                     Exit Sub
                 End If
             End If
+            newpin = ""
             PasswordText.Text = "DEMO"
         End If
         Exit Sub

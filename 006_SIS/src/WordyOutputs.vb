@@ -23,12 +23,12 @@ Module WordyOutputs
         Send("<p>")
     End Sub
     Sub A3()
-        Send("Since " & Name & " is not a dogmatic person, " & CHSL & " is tolerant of uncertainty.  " & CHSU & " can compromise when necessary and is thus open to the views of others. " & HSU & " may need to improve " & HsHrL & " method of presentation in order for " & HHL & " to be successful in expressing " & HsHrL & " point of view.")
+        Send("Since " & Name & " is not a dogmatic person, " & CHSL & " is tolerant of uncertainty.  " & CHSU & " can compromise when necessary and is thus open to the views of others. " & CHSU & " may need to improve " & CHsHrL & " method of presentation in order for " & CHHL & " to be successful in expressing " & CHsHrL & " point of view.")
         Send("<p>")
         Send("<p>")
     End Sub
     Sub A4()
-        Send(Name & " tends to compromise and be open to persuasion. As a result, " & CHSL & " will be prepared to do things suggested by others, if it appears sensible.  This flexibility and tolerance of uncertainty indicates adaptability to change, but can also create some difficulty if " & HSL & " needs to provide guidance to others.")
+        Send(Name & " tends to compromise and be open to persuasion. As a result, " & CHSL & " will be prepared to do things suggested by others, if it appears sensible.  This flexibility and tolerance of uncertainty indicates adaptability to change, but can also create some difficulty if " & CHSL & " needs to provide guidance to others.")
         Send("<p>")
         Send("<p>")
     End Sub

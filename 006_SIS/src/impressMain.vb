@@ -30,10 +30,6 @@ Module impressMain
     Public Qn(80) As Short
     Public ClientAnswer(4) As Short
     Public SellerAnswer(4) As Short
-    Public KeyDisplay As New KeyDisplay
-    Public Background As New Background
-    Public QuestionaireMainScreen As New QuestionaireMainScreen
-    Public Question As New Question
     Public Const KeyFile As String = "\itsinsky.dll"
     Public Const InstallFile As String = "\itsinstd.dll"
     Public Const UsedKeys As String = "\itskz.dll"
@@ -100,7 +96,7 @@ Module impressMain
     ByVal lpOperation As String, _
     ByVal lpFile As String, _
     ByVal lpParameters As String, _
-    ByRef ByVallpDirectory As String, _
+    ByVal lpDirectory As String, _
     ByVal nShowCmd As Integer) _
     As Integer
 
@@ -278,7 +274,6 @@ Module impressMain
 
     Public Sub gosupplier()
 
-        If Background Is Nothing Then Background = New Background
         Background.Background_Load(Background, New System.EventArgs())
         Background.Picture1.Visible = False
 

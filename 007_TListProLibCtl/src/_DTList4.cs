@@ -17,7 +17,7 @@ namespace TListProLibCtl {
     [TypeLibType(((System.Int16)(4112)))]
     [Guid("9D998141-B884-11CE-8D47-444553540000")]
     [InterfaceType(((System.Int16)(2)))]
-    public interface _DTList4 {
+    public partial interface _DTList4 {
         
         /// <summary>
         /// DispId -552 is the standard DISPID_ABOUTBOX, so containers that look for the stock

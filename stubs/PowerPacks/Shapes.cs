@@ -1,0 +1,186 @@
+// Stands in for the Visual Basic PowerPacks line and shape controls (Shape, LineShape, RectangleShape, OvalShape, ShapeContainer).
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Drawing.Drawing2D;
+using System.Windows.Forms;
+
+namespace Microsoft.VisualBasic.PowerPacks
+{
+    public enum BackStyle { Transparent = 0, Opaque = 1 }
+    public enum FillStyle { Solid = 0, Transparent = 1 }
+
+    public abstract class Shape : Component
+    {
+        ShapeContainer parent;
+        bool visible = true;
+        Color borderColor = SystemColors.WindowText;
+        DashStyle borderStyle = DashStyle.Solid;
+        int borderWidth = 1;
+
+        public string Name { get; set; }
+        public ShapeContainer Parent
+        {
+            get { return parent; }
+            set { if (parent == value) return; if (parent != null) parent.Shapes.Remove(this); if (value != null) value.Shapes.Add(this); }
+        }
+        internal void SetParent(ShapeContainer p) { parent = p; }
+        public bool Visible { get { return visible; } set { visible = value; Invalidate(); } }
+        public Color BorderColor { get { return borderColor; } set { borderColor = value; Invalidate(); } }
+        public DashStyle BorderStyle { get { return borderStyle; } set { borderStyle = value; Invalidate(); } }
+        public int BorderWidth { get { return borderWidth; } set { borderWidth = value; Invalidate(); } }
+
+        public void Invalidate() { if (parent != null) parent.Repaint(); }
+
+        // Custom is the VB6 transparent border: nothing is drawn.
+        protected Pen MakePen()
+        {
+            if (borderStyle == DashStyle.Custom || borderWidth <= 0) return null;
+            var pen = new Pen(borderColor, borderWidth);
+            pen.DashStyle = borderStyle;
+            return pen;
+        }
+
+        protected internal abstract void Paint(Graphics g);
+
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && parent != null) parent.Shapes.Remove(this);
+            base.Dispose(disposing);
+        }
+    }
+
+    public class LineShape : Shape
+    {
+        int x1, y1, x2, y2;
+        public LineShape() { }
+        public LineShape(int x1, int y1, int x2, int y2) { this.x1 = x1; this.y1 = y1; this.x2 = x2; this.y2 = y2; }
+        public int X1 { get { return x1; } set { x1 = value; Invalidate(); } }
+        public int Y1 { get { return y1; } set { y1 = value; Invalidate(); } }
+        public int X2 { get { return x2; } set { x2 = value; Invalidate(); } }
+        public int Y2 { get { return y2; } set { y2 = value; Invalidate(); } }
+        protected internal override void Paint(Graphics g)
+        {
+            using (var pen = MakePen()) if (pen != null) g.DrawLine(pen, x1, y1, x2, y2);
+        }
+    }
+
+    public abstract class SimpleShape : Shape
+    {
+        Rectangle bounds = new Rectangle(0, 0, 75, 23);
+        Color backColor = SystemColors.Control, fillColor = Color.Black;
+        BackStyle backStyle = BackStyle.Transparent;
+        FillStyle fillStyle = FillStyle.Transparent;
+
+        public Point Location { get { return bounds.Location; } set { bounds.Location = value; Invalidate(); } }
+        public Size Size { get { return bounds.Size; } set { bounds.Size = value; Invalidate(); } }
+        public int Left { get { return bounds.X; } set { bounds.X = value; Invalidate(); } }
+        public int Top { get { return bounds.Y; } set { bounds.Y = value; Invalidate(); } }
+        public int Width { get { return bounds.Width; } set { bounds.Width = value; Invalidate(); } }
+        public int Height { get { return bounds.Height; } set { bounds.Height = value; Invalidate(); } }
+        public Color BackColor { get { return backColor; } set { backColor = value; Invalidate(); } }
+        public BackStyle BackStyle { get { return backStyle; } set { backStyle = value; Invalidate(); } }
+        public Color FillColor { get { return fillColor; } set { fillColor = value; Invalidate(); } }
+        public FillStyle FillStyle { get { return fillStyle; } set { fillStyle = value; Invalidate(); } }
+
+        protected abstract void Fill(Graphics g, Brush b, Rectangle r);
+        protected abstract void Outline(Graphics g, Pen p, Rectangle r);
+
+        protected internal override void Paint(Graphics g)
+        {
+            var r = bounds;
+            if (backStyle == BackStyle.Opaque) using (var b = new SolidBrush(backColor)) Fill(g, b, r);
+            if (fillStyle == FillStyle.Solid) using (var b = new SolidBrush(fillColor)) Fill(g, b, r);
+            using (var pen = MakePen())
+                if (pen != null)
+                {   // the border lies inside the bounds, as the original control draws it
+                    int w = BorderWidth;
+                    var o = new Rectangle(r.X + w / 2, r.Y + w / 2, Math.Max(0, r.Width - w), Math.Max(0, r.Height - w));
+                    Outline(g, pen, o);
+                }
+        }
+    }
+
+    public class RectangleShape : SimpleShape
+    {
+        public RectangleShape() { }
+        protected override void Fill(Graphics g, Brush b, Rectangle r) { g.FillRectangle(b, r); }
+        protected override void Outline(Graphics g, Pen p, Rectangle r) { g.DrawRectangle(p, r); }
+    }
+
+    public class OvalShape : SimpleShape
+    {
+        public OvalShape() { }
+        protected override void Fill(Graphics g, Brush b, Rectangle r) { g.FillEllipse(b, r); }
+        protected override void Outline(Graphics g, Pen p, Rectangle r) { g.DrawEllipse(p, r); }
+    }
+
+    public class ShapeCollection : IEnumerable
+    {
+        readonly ShapeContainer owner;
+        readonly List<Shape> list = new List<Shape>();
+        internal ShapeCollection(ShapeContainer owner) { this.owner = owner; }
+        public int Count { get { return list.Count; } }
+        public object this[int index] { get { return list[index]; } }
+        public void Add(Shape shape)
+        {
+            if (shape.Parent != null && shape.Parent != owner) shape.Parent.Shapes.Remove(shape);
+            if (!list.Contains(shape)) list.Add(shape);
+            shape.SetParent(owner);
+            owner.Repaint();
+        }
+        public void AddRange(Shape[] shapes) { foreach (var s in shapes) Add(s); }
+        public void Remove(Shape shape)
+        {
+            if (list.Remove(shape)) { shape.SetParent(null); owner.Repaint(); }
+        }
+        public void Clear()
+        {
+            foreach (var s in list) s.SetParent(null);
+            list.Clear();
+            owner.Repaint();
+        }
+        public bool Contains(Shape shape) { return list.Contains(shape); }
+        public IEnumerator GetEnumerator() { return list.ToArray().GetEnumerator(); }
+        public void Dispose() { foreach (var s in list.ToArray()) s.Dispose(); }
+        internal Shape[] ToArray() { return list.ToArray(); }
+    }
+
+    // Holds the shapes. Like the windowless VB6 shapes they paint on the parent's surface (from its Paint event),
+    // under the parent's controls and together with what the code draws there; the container itself has no window.
+    public class ShapeContainer : Control
+    {
+        readonly ShapeCollection shapes;
+        Control host;
+        public ShapeContainer() { shapes = new ShapeCollection(this); Visible = false; }
+        public ShapeCollection Shapes { get { return shapes; } }
+
+        protected override void SetVisibleCore(bool value) { base.SetVisibleCore(false); }
+
+        internal void Repaint() { if (host != null) host.Invalidate(); }
+
+        protected override void OnParentChanged(EventArgs e)
+        {
+            base.OnParentChanged(e);
+            if (host != null) host.Paint -= PaintShapes;
+            host = Parent;
+            if (host != null) { host.Paint += PaintShapes; host.Invalidate(); }
+        }
+
+        void PaintShapes(object sender, PaintEventArgs e)
+        {
+            var state = e.Graphics.Save();
+            e.Graphics.TranslateTransform(Left, Top);
+            foreach (var s in shapes.ToArray()) if (s.Visible) s.Paint(e.Graphics);
+            e.Graphics.Restore(state);
+        }
+
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing) { shapes.Dispose(); if (host != null) host.Paint -= PaintShapes; host = null; }
+            base.Dispose(disposing);
+        }
+    }
+}
