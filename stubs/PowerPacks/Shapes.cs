@@ -1,4 +1,4 @@
-// Stands in for the Visual Basic PowerPacks line and shape controls (Shape, LineShape, RectangleShape, OvalShape, ShapeContainer).
+// Stands in for the Visual Basic PowerPacks line and shape controls (Shape, LineShape, RectangleShape, ShapeContainer).
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -110,20 +110,11 @@ namespace Microsoft.VisualBasic.PowerPacks
         protected override void Outline(Graphics g, Pen p, Rectangle r) { g.DrawRectangle(p, r); }
     }
 
-    public class OvalShape : SimpleShape
-    {
-        public OvalShape() { }
-        protected override void Fill(Graphics g, Brush b, Rectangle r) { g.FillEllipse(b, r); }
-        protected override void Outline(Graphics g, Pen p, Rectangle r) { g.DrawEllipse(p, r); }
-    }
-
     public class ShapeCollection : IEnumerable
     {
         readonly ShapeContainer owner;
         readonly List<Shape> list = new List<Shape>();
         internal ShapeCollection(ShapeContainer owner) { this.owner = owner; }
-        public int Count { get { return list.Count; } }
-        public object this[int index] { get { return list[index]; } }
         public void Add(Shape shape)
         {
             if (shape.Parent != null && shape.Parent != owner) shape.Parent.Shapes.Remove(shape);
@@ -142,7 +133,6 @@ namespace Microsoft.VisualBasic.PowerPacks
             list.Clear();
             owner.Repaint();
         }
-        public bool Contains(Shape shape) { return list.Contains(shape); }
         public IEnumerator GetEnumerator() { return list.ToArray().GetEnumerator(); }
         public void Dispose() { foreach (var s in list.ToArray()) s.Dispose(); }
         internal Shape[] ToArray() { return list.ToArray(); }

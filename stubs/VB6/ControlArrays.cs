@@ -78,7 +78,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(Button))]
     public class ButtonArray : BaseControlArray, IExtenderProvider
     {
-        public ButtonArray() { }
         public ButtonArray(IContainer container) : base(container) { }
         public event EventHandler Click;
         public event KeyEventHandler KeyDown, KeyUp;
@@ -103,7 +102,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(Label))]
     public class LabelArray : BaseControlArray, IExtenderProvider
     {
-        public LabelArray() { }
         public LabelArray(IContainer container) : base(container) { }
         public event EventHandler Click;
         public event MouseEventHandler MouseMove;
@@ -123,7 +121,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(TextBox))]
     public class TextBoxArray : BaseControlArray, IExtenderProvider
     {
-        public TextBoxArray() { }
         public TextBoxArray(IContainer container) : base(container) { }
         public event EventHandler TextChanged, Leave;
         public bool CanExtend(object target) { return BaseCanExtend(target); }
@@ -142,7 +139,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(RadioButton))]
     public class RadioButtonArray : BaseControlArray, IExtenderProvider
     {
-        public RadioButtonArray() { }
         public RadioButtonArray(IContainer container) : base(container) { }
         public event EventHandler CheckedChanged;
         public bool CanExtend(object target) { return BaseCanExtend(target); }
@@ -159,7 +155,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(CheckBox))]
     public class CheckBoxArray : BaseControlArray, IExtenderProvider
     {
-        public CheckBoxArray() { }
         public CheckBoxArray(IContainer container) : base(container) { }
         public event EventHandler CheckStateChanged;
         public bool CanExtend(object target) { return BaseCanExtend(target); }
@@ -176,7 +171,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(Panel))]
     public class PanelArray : BaseControlArray, IExtenderProvider
     {
-        public PanelArray() { }
         public PanelArray(IContainer container) : base(container) { }
         public bool CanExtend(object target) { return BaseCanExtend(target); }
         public short GetIndex(Panel o) { return BaseGetIndex(o); }
@@ -188,7 +182,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     [ProvideProperty("Index", typeof(ToolStripMenuItem))]
     public class ToolStripMenuItemArray : BaseControlArray, IExtenderProvider
     {
-        public ToolStripMenuItemArray() { }
         public ToolStripMenuItemArray(IContainer container) : base(container) { }
         public event EventHandler Click;
         public bool CanExtend(object target) { return BaseCanExtend(target); }

@@ -30,10 +30,9 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         public static double PixelsToTwipsX(double x) { Dpi(); return x * TwipsPerInch / dpiX; }
         public static double PixelsToTwipsY(double y) { Dpi(); return y * TwipsPerInch / dpiY; }
 
-        public static string GetItemString(ListControl list, int index)
+        public static string GetItemString(ComboBox list, int index)
         {
-            var items = list is ComboBox ? (System.Collections.IList)((ComboBox)list).Items : ((ListBox)list).Items;
-            return list.GetItemText(items[index]);
+            return list.GetItemText(list.Items[index]);
         }
 
         public static void ShowForm(Form form, int modal = 0, Form parentForm = null)
@@ -77,25 +76,12 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
                     return d.TimeOfDay.Ticks == 0 ? d.ToShortDateString() : d.Date.Ticks == 0 ? d.ToLongTimeString() : d.ToShortDateString() + " " + d.ToLongTimeString();
                 return FormatDate(d, style);
             }
-            if (expression is string && style.Length > 0 && IsDatePattern(style))
-            {
-                DateTime d;
-                if (DateTime.TryParse((string)expression, out d)) return FormatDate(d, style);
-            }
             if (style.Length == 0) return Conversions.ToString(expression);
             double num;
             if (expression is string && !Versioned.IsNumeric(expression)) return (string)expression;
             if (expression is bool) num = (bool)expression ? -1 : 0;
             else num = Conversions.ToDouble(expression);
-            if (num == Math.Floor(num) && Math.Abs(num) < 1e15 && style.IndexOf('.') < 0 && style.IndexOf('%') < 0 && style.IndexOf('E') < 0 && style.IndexOf('e') < 0)
-                return ((decimal)num).ToString(style, CultureInfo.CurrentCulture);
             return num.ToString(style, CultureInfo.CurrentCulture);
-        }
-
-        static bool IsDatePattern(string s)
-        {
-            foreach (char c in s.ToLowerInvariant()) if ("dmyhnsqw".IndexOf(c) >= 0) return true;
-            return false;
         }
 
         static string FormatDate(DateTime d, string style)
@@ -121,9 +107,7 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
                         if (n == 1) sb.Append(d.Day);
                         else if (n == 2) sb.Append(d.Day.ToString("00"));
                         else if (n == 3) sb.Append(ci.GetAbbreviatedDayName(d.DayOfWeek));
-                        else if (n == 4) sb.Append(ci.GetDayName(d.DayOfWeek));
-                        else if (n == 5) sb.Append(d.ToShortDateString());
-                        else sb.Append(d.ToLongDateString());
+                        else sb.Append(ci.GetDayName(d.DayOfWeek));
                         break;
                     case 'm':
                         bool minute = lastWasHour && n <= 2;
@@ -149,8 +133,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
                         break;
                     case 'n': sb.Append(n == 1 ? d.Minute.ToString() : d.Minute.ToString("00")); break;
                     case 's': sb.Append(n == 1 ? d.Second.ToString() : d.Second.ToString("00")); break;
-                    case 'w': sb.Append(n == 1 ? (int)d.DayOfWeek + 1 : ci.Calendar.GetWeekOfYear(d, CalendarWeekRule.FirstDay, DayOfWeek.Sunday)); break;
-                    case 'q': sb.Append((d.Month - 1) / 3 + 1); break;
                     case '/': sb.Append(ci.DateSeparator); n = 1; break;
                     case ':': sb.Append(ci.TimeSeparator); n = 1; break;
                     case '\\': if (i + 1 < style.Length) sb.Append(style[i + 1]); n = 2; break;
@@ -172,7 +154,6 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         readonly int length;
         string value;
         public FixedLengthString(int maxChars) { length = maxChars; value = new string(' ', maxChars); }
-        public FixedLengthString(int maxChars, string initialValue) : this(maxChars) { Value = initialValue; }
         public string Value
         {
             get { return value; }

@@ -1,15 +1,12 @@
 /* Stands in for the Windows DLL functions (kernel32, shell32, user32) that the programs' Declares reach. */
-#include <stdlib.h>
 #include <string.h>
 #include <unistd.h>
 
-/* kernel32 GetWindowsDirectoryA: the system folder of this machine (WINDIR if set). */
+/* kernel32 GetWindowsDirectoryA: the system folder of this machine, /usr. */
 int GetWindowsDirectoryA(char *buffer, int size)
 {
-    const char *dir = getenv("WINDIR");
-    int len;
-    if (dir == NULL || *dir == '\0') dir = "/usr";
-    len = (int)strlen(dir);
+    const char *dir = "/usr";
+    int len = (int)strlen(dir);
     if (buffer == NULL || size <= len) return len + 1;
     memcpy(buffer, dir, len + 1);
     return len;

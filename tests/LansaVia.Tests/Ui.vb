@@ -132,7 +132,7 @@ Friend Class Answers
         Try
             Dim message = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Dim text As String = If(message IsNot Nothing, CStr(message.GetValue(box)), String.Join(" ", box.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-            Seen.Add(box.Text & "|" & text)
+            Seen.Add(box.Text & "|" & text) : File.AppendAllText("/tmp/lvtest.log", box.GetType().Name & ":" & box.Text & "|" & text & vbLf)
             Dim reply = If(replies.Count > 0, replies.Dequeue(), "Cancel")
             If TypeOf reply Is Action(Of Form) Then
                 CType(reply, Action(Of Form))(box)
