@@ -21,18 +21,14 @@ namespace Microsoft.VisualBasic.PowerPacks
         int borderWidth = 1;
 
         public string Name { get; set; }
-        public ShapeContainer Parent
-        {
-            get { return parent; }
-            set { if (parent == value) return; if (parent != null) parent.Shapes.Remove(this); if (value != null) value.Shapes.Add(this); }
-        }
+        public ShapeContainer Parent { get { return parent; } }
         internal void SetParent(ShapeContainer p) { parent = p; }
         public bool Visible { get { return visible; } set { visible = value; Invalidate(); } }
         public Color BorderColor { get { return borderColor; } set { borderColor = value; Invalidate(); } }
         public DashStyle BorderStyle { get { return borderStyle; } set { borderStyle = value; Invalidate(); } }
         public int BorderWidth { get { return borderWidth; } set { borderWidth = value; Invalidate(); } }
 
-        public void Invalidate() { if (parent != null) parent.Repaint(); }
+        internal void Invalidate() { if (parent != null) parent.Repaint(); }
 
         // Custom is the VB6 transparent border: nothing is drawn.
         protected Pen MakePen()
@@ -56,7 +52,6 @@ namespace Microsoft.VisualBasic.PowerPacks
     {
         int x1, y1, x2, y2;
         public LineShape() { }
-        public LineShape(int x1, int y1, int x2, int y2) { this.x1 = x1; this.y1 = y1; this.x2 = x2; this.y2 = y2; }
         public int X1 { get { return x1; } set { x1 = value; Invalidate(); } }
         public int Y1 { get { return y1; } set { y1 = value; Invalidate(); } }
         public int X2 { get { return x2; } set { x2 = value; Invalidate(); } }
@@ -76,8 +71,6 @@ namespace Microsoft.VisualBasic.PowerPacks
 
         public Point Location { get { return bounds.Location; } set { bounds.Location = value; Invalidate(); } }
         public Size Size { get { return bounds.Size; } set { bounds.Size = value; Invalidate(); } }
-        public int Left { get { return bounds.X; } set { bounds.X = value; Invalidate(); } }
-        public int Top { get { return bounds.Y; } set { bounds.Y = value; Invalidate(); } }
         public int Width { get { return bounds.Width; } set { bounds.Width = value; Invalidate(); } }
         public int Height { get { return bounds.Height; } set { bounds.Height = value; Invalidate(); } }
         public Color BackColor { get { return backColor; } set { backColor = value; Invalidate(); } }
@@ -85,20 +78,17 @@ namespace Microsoft.VisualBasic.PowerPacks
         public Color FillColor { get { return fillColor; } set { fillColor = value; Invalidate(); } }
         public FillStyle FillStyle { get { return fillStyle; } set { fillStyle = value; Invalidate(); } }
 
-        protected abstract void Fill(Graphics g, Brush b, Rectangle r);
-        protected abstract void Outline(Graphics g, Pen p, Rectangle r);
-
         protected internal override void Paint(Graphics g)
         {
             var r = bounds;
-            if (backStyle == BackStyle.Opaque) using (var b = new SolidBrush(backColor)) Fill(g, b, r);
-            if (fillStyle == FillStyle.Solid) using (var b = new SolidBrush(fillColor)) Fill(g, b, r);
+            if (backStyle == BackStyle.Opaque) using (var b = new SolidBrush(backColor)) g.FillRectangle(b, r);
+            if (fillStyle == FillStyle.Solid) using (var b = new SolidBrush(fillColor)) g.FillRectangle(b, r);
             using (var pen = MakePen())
                 if (pen != null)
                 {   // the border lies inside the bounds, as the original control draws it
                     int w = BorderWidth;
                     var o = new Rectangle(r.X + w / 2, r.Y + w / 2, Math.Max(0, r.Width - w), Math.Max(0, r.Height - w));
-                    Outline(g, pen, o);
+                    g.DrawRectangle(pen, o);
                 }
         }
     }
@@ -106,8 +96,6 @@ namespace Microsoft.VisualBasic.PowerPacks
     public class RectangleShape : SimpleShape
     {
         public RectangleShape() { }
-        protected override void Fill(Graphics g, Brush b, Rectangle r) { g.FillRectangle(b, r); }
-        protected override void Outline(Graphics g, Pen p, Rectangle r) { g.DrawRectangle(p, r); }
     }
 
     public class ShapeCollection : IEnumerable

@@ -128,30 +128,30 @@ Friend Class Answers
         If busy Then Exit Sub
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If box Is Nothing Then Exit Sub
+        ' The reply runs after this tick returns: it may open the next box.
         busy = True
-        Try
-            Dim message = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-            Dim text As String = If(message IsNot Nothing, CStr(message.GetValue(box)), String.Join(" ", box.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-            Seen.Add(box.Text & "|" & text) : File.AppendAllText("/tmp/lvtest.log", box.GetType().Name & ":" & box.Text & "|" & text & vbLf)
-            Dim reply = If(replies.Count > 0, replies.Dequeue(), "Cancel")
-            If TypeOf reply Is Action(Of Form) Then
-                CType(reply, Action(Of Form))(box)
-                Exit Sub
-            End If
-            Dim r = CStr(reply)
-            If r.StartsWith("=") Then
-                box.Controls.OfType(Of TextBox)().First().Text = r.Substring(1)
-                r = "OK"
-            End If
-            Dim button = If(message Is Nothing, Find(Of Button)(box).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = r), Nothing)
-            If button IsNot Nothing Then
-                button.PerformClick()
-            Else
-                box.DialogResult = CType([Enum].Parse(GetType(DialogResult), r), DialogResult)
-            End If
-        Finally
-            busy = False
-        End Try
+        Dim message = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim text As String = If(message IsNot Nothing, CStr(message.GetValue(box)), String.Join(" ", box.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+        Seen.Add(box.Text & "|" & text)
+        Dim reply = If(replies.Count > 0, replies.Dequeue(), "Cancel")
+        box.BeginInvoke(Sub()
+                            busy = False
+                            If TypeOf reply Is Action(Of Form) Then
+                                CType(reply, Action(Of Form))(box)
+                                Exit Sub
+                            End If
+                            Dim r = CStr(reply)
+                            If r.StartsWith("=") Then
+                                box.Controls.OfType(Of TextBox)().First().Text = r.Substring(1)
+                                r = "OK"
+                            End If
+                            Dim button = If(message Is Nothing, Find(Of Button)(box).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = r), Nothing)
+                            If button IsNot Nothing Then
+                                button.PerformClick()
+                            Else
+                                box.DialogResult = CType([Enum].Parse(GetType(DialogResult), r), DialogResult)
+                            End If
+                        End Sub)
     End Sub
 
     ''' <summary>Every control of type T on a form, at any depth.</summary>

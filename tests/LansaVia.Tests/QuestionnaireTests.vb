@@ -1,0 +1,94 @@
+Public Class QuestionnaireTests
+    <Fact>
+    Sub UserSettingsAreSaved()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   Dim mdi = Global.LansaVia.My.MyProject.Forms.mdiDALDAREL
+                   mdi.mnuUserSet_Click(Nothing, EventArgs.Empty)
+                   Dim s = Global.LansaVia.My.MyProject.Forms.frmUserSettings
+                   Assert.True(s.Visible)
+                   s.optReview(1).Checked = True
+                   s.chkShuffle.Checked = False
+                   s.chkShowInstructions.Checked = True
+                   s.optLanguage(1).Checked = True
+                   s.cmdUserSettings(0).PerformClick()
+                   Assert.False(s.Visible)
+                   Dim saved = modFileIO.getSelUserRec("GUEST")
+                   Assert.Equal(1S, saved.QReviewTp)
+                   Assert.Equal(0S, saved.QShuffle)
+                   Assert.Equal(-1S, saved.ShowInstructions)
+                   Assert.Equal(1S, saved.Language)
+               End Sub)
+    End Sub
+
+    ''' <summary>Answers the 75 statements: Can't Decide on the first, TRUE on the rest.</summary>
+    Shared ReadOnly AnswerAll As Action(Of Form) =
+        Sub(f)
+            Dim q = CType(f, frmQ)
+            q.cmdQResponse(2).PerformClick()
+            For i = 1 To 74
+                q.cmdQResponse(0).PerformClick()
+            Next
+        End Sub
+
+    <Fact>
+    Sub NewQuestionnaireAddsAScoredProfile()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   modUserInformation.gUserRec.QShuffle = 0
+                   modUserInformation.gUserRec.ShowInstructions = -1
+                   Dim mdi = Global.LansaVia.My.MyProject.Forms.mdiDALDAREL
+                   Dim before = Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count
+                   Using a As New Answers("OK", "Start Questionnaire Now", AnswerAll, "OK")
+                       mdi.mnuNewQue_Click(Nothing, EventArgs.Empty)
+                       Assert.True(a.Has("random and non-constant errors"))
+                       Dim d = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
+                       Assert.True(d.Visible)
+                       d.txtFirstName.Text = "Ann"
+                       d.txtLastName.Text = "Lee"
+                       d.optSex(0).Checked = True
+                       Assert.False(d.cmdResponse(0).Enabled) ' the age is still missing
+                       d.txtAge.Text = "34"
+                       Assert.True(d.cmdResponse(0).Enabled)
+                       d.cmdResponse(0).PerformClick()
+                       Assert.True(a.Has("The Questionnaire Is Complete"))
+                   End Using
+                   Dim norm = Ui.Rows("SELECT [Ap],[Rp],[Tp],[Pp],[Gp] FROM [Adults (default)] WHERE [Percentile] IN (29,30,0) ORDER BY [Percentile] ;")
+                   Dim n0 = norm(0).Split("|"c), n29 = norm(1).Split("|"c), n30 = norm(2).Split("|"c)
+                   Dim row = Ui.Rows("SELECT [Age],[Male],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm],[QResponse],[IconNormName] FROM [ProfileTable] WHERE [FirstName] = 'Ann' AND [LastName] = 'Lee' ;")
+                   Assert.Equal({String.Join("|", "34", "False", "29", "30", "0", "30", "30", n29(0), n30(1), n0(2), n30(3), n30(4), "C" & New String("Y"c, 74), "Adults (default)")}, row)
+                   Assert.Equal(before + 1, Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count)
+
+                   ' a second new profile starts with OK disabled again
+                   Using a As New Answers("OK")
+                       mdi.mnuNewQue_Click(Nothing, EventArgs.Empty)
+                   End Using
+                   Dim d2 = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
+                   d2.txtFirstName.Text = "Bob"
+                   Assert.False(d2.cmdResponse(0).Enabled)
+                   d2.cmdResponse(1).PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub UnregisteredCapStopsTheEleventhProfile()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   Dim used = Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count
+                   For i = used + 1 To 10
+                       modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[IconNormName]) VALUES ('Cap" & i & "','Test','Adults (default)') ;")
+                   Next
+                   Try
+                       Using a As New Answers("OK")
+                           Global.LansaVia.My.MyProject.Forms.mdiDALDAREL.mnuNewQue_Click(Nothing, EventArgs.Empty)
+                           Assert.True(a.Has("Maximum Number of Unregistered Profiles Reached"))
+                           Assert.False(a.Has("random and non-constant errors"))
+                       End Using
+                       Assert.True(Global.LansaVia.My.MyProject.Forms.frmManagement.Visible)
+                   Finally
+                       modProfileManager.LSSDB.Execute("DELETE FROM [ProfileTable] WHERE [FirstName] LIKE 'Cap*' ;")
+                       Global.LansaVia.My.MyProject.Forms.frmManagement.Close()
+                   End Try
+               End Sub)
+    End Sub
+End Class
