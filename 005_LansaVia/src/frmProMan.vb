@@ -215,7 +215,7 @@ Partial Friend Class frmPro
 			Else
 				MsgBox("Females should be coded as Female, female, F, or 1; Males should be coded as Male, male, M, or 0. Your input is not in this style and import is halted.")
 				' Halting here keeps the profiles already written by earlier passes of the P loop.
-				Exit Sub
+				FileClose(fn) : Exit Sub
 			End If
             NewPro.PCategory = arrImport(9, P)
 			' Read questions for default profile
@@ -284,7 +284,7 @@ Partial Friend Class frmPro
 					MsgBox("The format of the import is not as expected. Question scores must be in lines 12 - 86 of each imported profile and must be scored as 0,1 or 2 where 0 = Fale, 1 = Can't Decide, 2 = True (with no reverse scores).")
 					' Any answer other than 0, 1 or 2 stops the import at this profile, and
 					' earlier profiles stay written.
-					Exit Sub
+					FileClose(fn) : Exit Sub
 				End If
 				rsQ.MoveNext()
                 ct = ct + 1

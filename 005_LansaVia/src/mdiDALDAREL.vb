@@ -17,7 +17,19 @@ Friend Class mdiDALDAREL
         SupplierPage.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a modal dialog ended with Hide (no DialogResult) leaves the forms it disabled
+    ''' disabled; Windows enables them again. Runs when the program is idle.
+    ''' </summary>
+    Private Sub EnableAfterDialog(ByVal sender As Object, ByVal e As EventArgs)
+        If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.Visible) Then Exit Sub
+        For Each f As Form In Application.OpenForms
+            If Not f.Enabled Then f.Enabled = True
+        Next
+    End Sub
+
     Private Sub mdiDALDAREL_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        AddHandler Application.Idle, AddressOf EnableAfterDialog
         Dim sSql As String
         Dim rs As DAO.Recordset
         ' Each usage and unsaved-state array starts with a single element at index 0.
@@ -285,7 +297,7 @@ Friend Class mdiDALDAREL
                 NewPro.PMale = 1
             Else
                 MsgBox("Females should be coded as Female, female, F, or 1; Males should be coded as Male, male, M, or 0. Your input is not in this style and import is halted.")
-                Exit Sub
+                FileClose(FIn) : Exit Sub
             End If
             NewPro.PCategory = inData(9, X)
 
@@ -350,7 +362,7 @@ Friend Class mdiDALDAREL
                 Else
                     ' Any answer other than 0, 1 or 2 halts the import at this profile.
                     MsgBox("The format of the import is not as expected. Question scores must be in lines 12 - 86 of each imported profile and must be scored as 0,1 or 2 where 0 = Fale, 1 = Can't Decide, 2 = True (with no reverse scores).")
-                    Exit Sub
+                    FileClose(FIn) : Exit Sub
                 End If
                 rs.MoveNext()
                 X2 = X2 + 1

@@ -309,10 +309,10 @@ OpenErr:
             Key = Mid(Key, offset + 1, 10)
 
             NewPass = NewPassword.Text 'extract the number of new profiles from credit-code
-            offset = Microsoft.VisualBasic.Right(NewPass, 1)
+            offset = Val(Microsoft.VisualBasic.Right(NewPass, 1))
             NewProf = Mid(NewPass, 7, offset)
             NewPass = Microsoft.VisualBasic.Left(NewPass, 6) & Mid(NewPass, 7 + offset, 6)
-            If offset = 0 Or NewPass Like "*[!0-9]*" Then
+            If offset = 0 Or Len(NewPass) < 12 Or NewPass Like "*[!0-9]*" Then
                 result = MsgBox("This is not a valid profile-release code.", 48, "Invalid Code")
                 FileClose(ff)
                 If MainForm.Visible = False Then

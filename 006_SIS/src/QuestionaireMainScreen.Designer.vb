@@ -79,12 +79,14 @@ Imports Microsoft.VisualBasic.Compatibility
 		CType(Me.Sex, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.CSOption, System.ComponentModel.ISupportInitialize).BeginInit()
 		Me.SuspendLayout()
+		Me.ExitButton.BackColor = System.Drawing.SystemColors.Control
 		Me.ExitButton.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ExitButton.Location = New System.Drawing.Point(144, 348)
 		Me.ExitButton.Name = "ExitButton"
 		Me.ExitButton.Size = New System.Drawing.Size(105, 25)
 		Me.ExitButton.TabIndex = 11
 		Me.ExitButton.Text = "E&XIT"
+		Me.StartButton.BackColor = System.Drawing.SystemColors.Control
 		Me.StartButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.StartButton.Location = New System.Drawing.Point(128, 296)
 		Me.StartButton.Name = "StartButton"

@@ -16,7 +16,10 @@ namespace RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
             charTo = Math.Min(charTo, text.Length);
             if (charFrom >= charTo) return charTo;
             string part = text.Substring(charFrom, charTo - charFrom);
-            RectangleF area = e.MarginBounds;
+            // Margins are in hundredths of an inch; draw in points so that the text keeps inside them.
+            e.Graphics.PageUnit = GraphicsUnit.Point;
+            Rectangle m = e.MarginBounds;
+            var area = new RectangleF(m.X * 0.72f, m.Y * 0.72f, m.Width * 0.72f, m.Height * 0.72f);
             using (var format = new StringFormat(StringFormat.GenericTypographic))
             {
                 format.FormatFlags |= StringFormatFlags.LineLimit;

@@ -6,7 +6,7 @@ Public Class LoginTests
                    For i = 0 To boxes.Length - 1 Step 2
                        d.txtPassword(CShort(boxes(i))).Text = CStr(boxes(i + 1))
                    Next
-                   d.cmdResponse(0).PerformClick()
+                   Ui.Click(d.cmdResponse(0))
                End Sub
     End Function
 
@@ -21,16 +21,16 @@ Public Class LoginTests
                    Try
                        Using a As New Answers(Login(4, "nobody", 0, "x"), "OK", Login(4, "guest", 0, "wrong"), "OK", Login(4, "guest", 0, "guest"))
                            Assert.True(modUserInformation.DALDARELLoginPassword("GUEST", 20, 0, True))
-                           Assert.True(a.Has("User NOBODY Is Unknown"))
-                           Assert.True(a.Has("User GUEST Password Invalid"))
+                           a.Saw("User NOBODY Is Unknown")
+                           a.Saw("User GUEST Password Invalid")
                        End Using
                        Using a As New Answers(Login(1, "WRONG"), "OK", "OK", Login(1, "temp"), "OK")
                            Assert.True(modUserInformation.DALDARELLoginPassword("SUPERVISOR", 20, 1, True))
-                           Assert.True(a.Has("Supervisor Password Invalid"))
+                           a.Saw("Supervisor Password Invalid")
                        End Using
                        Using a As New Answers(Login(2, "secret", 3, "other"), "OK", Login(2, "secret", 3, "secret"))
                            Assert.True(modUserInformation.DALDARELLoginPassword("SUPERVISOR", 20, 2, True))
-                           Assert.True(a.Has("Does Not Match"))
+                           a.Saw("Does Not Match")
                            Assert.Equal("SECRET", Trim(modSettings.gSuperRec.SPassword))
                        End Using
                    Finally

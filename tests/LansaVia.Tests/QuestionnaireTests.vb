@@ -11,7 +11,7 @@ Public Class QuestionnaireTests
                    s.chkShuffle.Checked = False
                    s.chkShowInstructions.Checked = True
                    s.optLanguage(1).Checked = True
-                   s.cmdUserSettings(0).PerformClick()
+                   Ui.Click(s.cmdUserSettings(0))
                    Assert.False(s.Visible)
                    Dim saved = modFileIO.getSelUserRec("GUEST")
                    Assert.Equal(1S, saved.QReviewTp)
@@ -25,9 +25,9 @@ Public Class QuestionnaireTests
     Shared ReadOnly AnswerAll As Action(Of Form) =
         Sub(f)
             Dim q = CType(f, frmQ)
-            q.cmdQResponse(2).PerformClick()
+            Ui.Click(q.cmdQResponse(2))
             For i = 1 To 74
-                q.cmdQResponse(0).PerformClick()
+                Ui.Click(q.cmdQResponse(0))
             Next
         End Sub
 
@@ -41,7 +41,7 @@ Public Class QuestionnaireTests
                    Dim before = Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count
                    Using a As New Answers("OK", "Start Questionnaire Now", AnswerAll, "OK")
                        mdi.mnuNewQue_Click(Nothing, EventArgs.Empty)
-                       Assert.True(a.Has("random and non-constant errors"))
+                       a.Saw("random and non-constant errors")
                        Dim d = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
                        Assert.True(d.Visible)
                        d.txtFirstName.Text = "Ann"
@@ -50,8 +50,8 @@ Public Class QuestionnaireTests
                        Assert.False(d.cmdResponse(0).Enabled) ' the age is still missing
                        d.txtAge.Text = "34"
                        Assert.True(d.cmdResponse(0).Enabled)
-                       d.cmdResponse(0).PerformClick()
-                       Assert.True(a.Has("The Questionnaire Is Complete"))
+                       Ui.Click(d.cmdResponse(0))
+                       a.Saw("The Questionnaire Is Complete")
                    End Using
                    Dim norm = Ui.Rows("SELECT [Ap],[Rp],[Tp],[Pp],[Gp] FROM [Adults (default)] WHERE [Percentile] IN (29,30,0) ORDER BY [Percentile] ;")
                    Dim n0 = norm(0).Split("|"c), n29 = norm(1).Split("|"c), n30 = norm(2).Split("|"c)
@@ -66,7 +66,7 @@ Public Class QuestionnaireTests
                    Dim d2 = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
                    d2.txtFirstName.Text = "Bob"
                    Assert.False(d2.cmdResponse(0).Enabled)
-                   d2.cmdResponse(1).PerformClick()
+                   Ui.Click(d2.cmdResponse(1))
                End Sub)
     End Sub
 
@@ -76,12 +76,12 @@ Public Class QuestionnaireTests
                    Ui.Started()
                    Dim used = Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count
                    For i = used + 1 To 10
-                       modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[IconNormName]) VALUES ('Cap" & i & "','Test','Adults (default)') ;")
+                       modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[Age],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm],[IconNormName]) VALUES ('Cap" & i & "','Test',0,0,0,0,0,0,0,0,0,0,0,'Adults (default)') ;")
                    Next
                    Try
                        Using a As New Answers("OK")
                            Global.LansaVia.My.MyProject.Forms.mdiDALDAREL.mnuNewQue_Click(Nothing, EventArgs.Empty)
-                           Assert.True(a.Has("Maximum Number of Unregistered Profiles Reached"))
+                           a.Saw("Maximum Number of Unregistered Profiles Reached")
                            Assert.False(a.Has("random and non-constant errors"))
                        End Using
                        Assert.True(Global.LansaVia.My.MyProject.Forms.frmManagement.Visible)

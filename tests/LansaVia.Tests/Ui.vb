@@ -80,6 +80,7 @@ Friend Module Ui
                 Global.LansaVia.My.MyProject.Forms.mdiDALDAREL.Show()
                 startSeen = a.Seen
             End Using
+            Application.DoEvents()
         End If
         Return startSeen
     End Function
@@ -87,6 +88,17 @@ Friend Module Ui
     ''' <summary>Calls an event handler of a form, as its control would.</summary>
     Sub Raise(target As Object, handler As String, Optional sender As Object = Nothing, Optional e As EventArgs = Nothing)
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {sender, If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Clicks a button of the program as the user would (its Click handlers run).</summary>
+    Sub Click(b As ButtonBase)
+        Dim c As Control = b
+        Do While c IsNot Nothing AndAlso c.Enabled = False AndAlso c.Parent IsNot Nothing AndAlso Not c.Parent.Enabled
+            c = c.Parent
+        Loop
+        Assert.True(b.Enabled, b.Name & " is disabled (" & If(c Is Nothing, "", c.Name) & ")")
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Rows of a query on the program's database, as text.</summary>
@@ -154,6 +166,14 @@ Friend Class Answers
                         End Sub)
     End Sub
 
+    ''' <summary>Chooses a file in an open or save dialog: types its path and presses the dialog's button.</summary>
+    Shared Function PickFile(path As String) As Action(Of Form)
+        Return Sub(f)
+                   Find(Of ComboBox)(f).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = path
+                   Find(Of Button)(f).First(Function(b) b.Visible AndAlso (b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
+               End Sub
+    End Function
+
     ''' <summary>Every control of type T on a form, at any depth.</summary>
     Shared Function Find(Of T As Control)(parent As Control) As IEnumerable(Of T)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is T, {CType(c, T)}, Enumerable.Empty(Of T)()).Concat(Find(Of T)(c)))
@@ -162,6 +182,11 @@ Friend Class Answers
     Function Has(part As String) As Boolean
         Return Seen.Any(Function(s) s.Contains(part))
     End Function
+
+    ''' <summary>Asserts that a box with this text was seen.</summary>
+    Sub Saw(part As String)
+        Assert.True(Has(part), "not seen: " & part & " in: " & String.Join(" / ", Seen))
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()

@@ -90,7 +90,7 @@ Public Class JobTests
         Ui.Run(Sub()
                    Ui.Clean()
                    Using a = Start("=DEMO")
-                       Assert.True(a.Has("Registration Check"), String.Join(";", a.Seen) & " visible=" & F.LoginForm.Visible & " created=" & F.LoginForm.IsHandleCreated)
+                       Assert.True(a.Has("Registration Check"), String.Join(";", a.Seen))
                    End Using
                    For Each n In {"its.mdb", "its.pin", "itsinsky.dll", "itsinstd.dll"}
                        Assert.True(File.Exists(Path.Combine(Ui.Folder, n)), n)
@@ -362,6 +362,12 @@ Public Class JobTests
                        Assert.True(a.Has("PIN number updated!"))
                    End Using
                    Assert.StartsWith("TEI001 - 4321 - 1 - 5820193746", k.KeyField.Text)
+                   ' a code too short to hold the check digits
+                   k.NewPassword.Text = "1232"
+                   Using a As New Answers("OK")
+                       Ui.Raise(k, "AddProfsButton_Click")
+                       Assert.True(a.Has("This is not a valid profile-release code"))
+                   End Using
                    ' a code that does not fit the key
                    k.NewPassword.Text = "192832254051692"
                    Using a As New Answers("OK")
@@ -407,6 +413,52 @@ Public Class JobTests
                        F.MainForm.FindVideo_Click(Nothing, EventArgs.Empty)
                        Assert.True(a.Has("SIS is unable to launch Explorer"))
                    End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegisteredKeyWindowRefusesDemoAndHandlesSpecialCodes()
+        Ui.Run(Sub()
+                   Ui.Clean()
+                   Start("=DEMO").Dispose()
+                   File.WriteAllText(Path.Combine(Ui.Folder, "itskz.dll"), Ui.Shift("152832405169") & vbCrLf)
+                   File.WriteAllText(Path.Combine(Ui.Folder, "its.pwd"), "boss" & vbCrLf)
+                   ' after registration DEMO is refused and the password form stays open
+                   Login("DEMO", "OK")
+                   Assert.True(F.LoginForm.Visible)
+                   Assert.False(F.MainForm.Visible)
+                   Login("boss")
+                   ' an invalid code while the main screen is hidden goes back to the login form
+                   F.MainForm.Hide()
+                   F.MainForm.DisplayKey_Click(Nothing, EventArgs.Empty)
+                   F.KeyDisplay.NewPassword.Text = "1234567890120"
+                   Using a As New Answers("OK")
+                       Ui.Raise(F.KeyDisplay, "AddProfsButton_Click")
+                       Assert.True(a.Has("This is not a valid profile-release code"))
+                   End Using
+                   Assert.True(F.LoginForm.Visible)
+                   ' the zeroing code sets the credits to 0 and shows the key window again
+                   F.KeyDisplay.NewPassword.Text = "9999999999999"
+                   Using a As New Answers("OK", "OK")
+                       Ui.Raise(F.KeyDisplay, "AddProfsButton_Click")
+                       Assert.True(a.Has("Profiles remaining have been set to 0"))
+                   End Using
+                   Assert.True(F.KeyDisplay.Visible)
+                   Assert.Equal("0", F.KeyDisplay.ProfilesLabel.Text)
+                   Assert.Equal("9999", Ui.Unshift(Ui.ReadText("its.pin")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProfileOfOnePersonUsesThatPersonsPronouns()
+        Ui.Run(Sub()
+                   RegisteredWithProfiles()
+                   AddProfile("Fay", "Flex", "F", "S", String.Join(",", Enumerable.Repeat("1", 28)), "boss")
+                   Login("boss")
+                   F.MainForm.sellerData.SelectedItem = "Fay Flex"
+                   F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
+                   Assert.Equal("SIS - Profile", F.Form2.Text)
+                   Assert.Contains("can also create some difficulty if she needs to provide guidance", F.Form2.Out.Text)
                End Sub)
     End Sub
 End Class

@@ -1,0 +1,93 @@
+Public Class ProfileManagerTests
+    Shared Function Row(list As AxTListProLibCtl.AxTList, text As String) As Integer
+        For i = 0 To list.ListCount - 1
+            If list.get_List(i) = text Then Return i
+        Next
+        Return -1
+    End Function
+
+    Shared Function Names(list As AxTListProLibCtl.AxTList) As List(Of String)
+        Return Enumerable.Range(0, list.ListCount).Select(Function(i) list.get_List(i)).ToList()
+    End Function
+
+    <Fact>
+    Sub ProfileManagerListsAndEditsProfiles()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[Age],[Male],[Category],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm],[QResponse],[IconNormName]) VALUES ('Pat','Kim',50,True,'Staff',10,12,14,16,18,3,8,10,60,15,'','Adults (default)') ;")
+                   Dim mdi = Global.LansaVia.My.MyProject.Forms.mdiDALDAREL
+                   If Not modSettings.ProManActive Then mdi.mnuProfileManager_Click(Nothing, EventArgs.Empty)
+                   Dim p = Global.LansaVia.My.MyProject.Forms.frmPro
+                   Assert.True(p.Visible)
+                   p.mnuRefresh_Click(Nothing, EventArgs.Empty)
+                   Assert.Contains("Pat Kim", Names(p.TList(0)))
+                   Assert.Equal({"Adults (default)"}, Names(p.TList(3)))
+
+                   ' properties of a male profile
+                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kim")
+                   p.mnuProperties_Click(p.mnuProperties(0), EventArgs.Empty)
+                   Dim d = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
+                   Assert.True(d.optSex(1).Checked) ' Male
+                   ' the norm score of the raw score, with the unregistered random error (0.95-1.00)
+                   Dim pp = CInt(Ui.Rows("SELECT [Pp] FROM [Adults (default)] WHERE [Percentile] = 16 ;")(0))
+                   Assert.InRange(CInt(d.lblNormScore(3).Text), Int(pp * 0.95), pp)
+                   Ui.Click(d.cmdResponse(0))
+
+                   ' select person and comparison group
+                   p.mnuCompare_Click(p.mnuCompare(0), EventArgs.Empty)
+                   p.TList(3).ListIndex = 0
+                   p.mnuCompare_Click(p.mnuCompare(3), EventArgs.Empty)
+                   Assert.Equal("Pat Kim", modProfileManager.CompProfileName)
+                   Assert.Equal("Adults (default)", modProfileManager.CompWithName)
+
+                   ' rename in place
+                   Dim k = Row(p.TList(0), "Pat Kim")
+                   p.TList(0).ListIndex = k
+                   p.TList(0).set_ItemEditText(k, 2)
+                   Answers.Find(Of TextBox)(p.TList(0)).First().Text = "Pat Kimber"
+                   p.TList(0).set_ItemEditText(k, 1)
+                   Assert.Equal({"Kimber"}, Ui.Rows("SELECT [LastName] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))
+                   Assert.Contains("Pat Kimber", Names(p.TList(0)))
+
+                   ' drop the fixed norm on the selected profile
+                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kimber")
+                   Using a As New Answers("Yes")
+                       GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p.TList(0), {New DragEventArgs(New DataObject(DataFormats.Text, "3"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                       a.Saw("To 'Adults (default)' Norm?")
+                   End Using
+                   Dim n = Ui.Rows("SELECT [Pp] FROM [Adults (default)] WHERE [Percentile] = 16 ;")
+                   Assert.Equal(n, Ui.Rows("SELECT [PragmatistNorm] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))
+
+                   ' hide and show hidden
+                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kimber")
+                   p.mnuHide_Click(p.mnuHide(0), EventArgs.Empty)
+                   Assert.Equal({"Pat|Kimber"}, Ui.Rows("SELECT * FROM [GUEST] ;").Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
+                   Assert.DoesNotContain("Pat Kimber", Names(p.TList(0)))
+                   p.mnuShowHidden_Click(p.mnuShowHidden(0), EventArgs.Empty)
+                   Assert.Contains("Pat Kimber", Names(p.TList(0)))
+
+                   ' add a team (the unregistered allowance is one)
+                   p.mnuAddNew_Click(p.mnuAddNew(1), EventArgs.Empty)
+                   Assert.Equal({"NewTeam(1)|Adults (default)"}, Ui.Rows("SELECT [Teams],[TeamNormName] FROM [TeamTable] ;"))
+                   Using a As New Answers("OK")
+                       p.mnuAddNew_Click(p.mnuAddNew(1), EventArgs.Empty)
+                       a.Saw("Team Allocation Reached")
+                   End Using
+
+                   ' delete the profile
+                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kimber")
+                   p.mnuDelete_Click(p.mnuDelete(0), EventArgs.Empty)
+                   Assert.Empty(Ui.Rows("SELECT [LastName] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))
+                   Assert.DoesNotContain("Pat Kimber", Names(p.TList(0)))
+
+                   ' help and options
+                   Ui.Raise(p, "Command1_Click")
+                   Assert.True(Global.LansaVia.My.MyProject.Forms.frmProfileHelp.Visible)
+                   Global.LansaVia.My.MyProject.Forms.frmProfileHelp.Hide()
+                   Using a As New Answers("Close")
+                       p.mnuOptions_Click(Nothing, EventArgs.Empty)
+                       a.Saw("Options|")
+                   End Using
+               End Sub)
+    End Sub
+End Class
