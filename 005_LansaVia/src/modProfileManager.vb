@@ -493,7 +493,7 @@ Module modProfileManager
 		End Select
 	End Sub
 	
-	Public Sub MakeBMP(ByRef NmSc() As Short, ByRef picGraph As System.Windows.Forms.PictureBox, ByRef picBack As stdole.IPictureDisp, ByRef N As String)
+	Public Sub MakeBMP(ByRef NmSc() As Short, ByRef picGraph As System.Windows.Forms.PictureBox, ByRef picBack As stdole.IPictureDisp, ByVal N As String)
 		Dim cnt, ht2, cnt2, cweight As Short
 		Dim l(5) As Integer
 		Dim t(5) As Integer

@@ -51,7 +51,7 @@ namespace DAO
                 {
                     int end = sql.IndexOf(']', i);
                     if (end < 0) end = sql.Length - 1;
-                    kind = Kind.Name; value = sql.Substring(i + 1, end - i - 1);
+                    kind = Kind.Name; value = sql.Substring(i + 1, end - i - 1).TrimEnd(); // Jet ignores trailing spaces in a name
                     i = end + 1;
                 }
                 else if (char.IsDigit(c) || (c == '.' && i + 1 < sql.Length && char.IsDigit(sql[i + 1])))

@@ -52,12 +52,17 @@ Friend Module Ui
         Directory.CreateDirectory(ConfigDir)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", ConfigDir)
         Run(Sub()
+                ' My.Application.Info describes the program's assembly, as when the program is the one started.
+                GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(
+                    Global.DALDAREL_Lite.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(LoginForm).Assembly))
+                ' Hidden first: disposing a shown form would run its FormClosed handler (which ends the program).
                 For Each f As Form In New ArrayList(Application.OpenForms)
+                    f.Hide()
                     f.Dispose()
                 Next
                 For Each fi In Forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
                     Dim f = TryCast(fi.GetValue(Forms), Form)
-                    If f IsNot Nothing Then f.Dispose() : fi.SetValue(Forms, Nothing)
+                    If f IsNot Nothing Then f.Hide() : f.Dispose() : fi.SetValue(Forms, Nothing)
                 Next
             End Sub)
         For Each name In {"lssinsky.dll", "lssinstd.dll", "lsskz.dll", "daldarel.pin", "daldarel.pwd", "LSP_Lite.mdb", "graph.html", "report.html"}
@@ -106,7 +111,11 @@ Friend Module Ui
 
     ' The first line of a file written by the program, with its characters shifted back.
     Public Function Decoded(name As String, shift As Integer) As String
-        Dim s As String = File.ReadAllLines(P(name), System.Text.Encoding.Default)(0)
+        Dim s As String = ""
+        Dim f As Integer = FreeFile()
+        FileOpen(f, P(name), OpenMode.Input)
+        Input(f, s)
+        FileClose(f)
         Dim r As String = ""
         For Each c As Char In s
             r &= ChrW(AscW(c) - shift)

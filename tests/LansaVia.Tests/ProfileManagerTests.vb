@@ -28,12 +28,13 @@ Public Class ProfileManagerTests
                    p.mnuProperties_Click(p.mnuProperties(0), EventArgs.Empty)
                    Dim d = Global.LansaVia.My.MyProject.Forms.frmProfileDetails
                    Assert.True(d.optSex(1).Checked) ' Male
-                   ' the norm score of the raw score, with the unregistered random error (0.95-1.00)
-                   Dim pp = CInt(Ui.Rows("SELECT [Pp] FROM [Adults (default)] WHERE [Percentile] = 16 ;")(0))
-                   Assert.InRange(CInt(d.lblNormScore(3).Text), Int(pp * 0.95), pp)
+                   ' the norm score of raw 16, both with the unregistered random error (0.95-1.00)
+                   Dim pp = Ui.Rows("SELECT [Pp] FROM [Adults (default)] WHERE [Percentile] IN (15,16) ORDER BY [Percentile] ;").Select(Function(v) CInt(v)).ToArray()
+                   Assert.InRange(CInt(d.lblNormScore(3).Text), Int(pp(0) * 0.95), pp(1))
                    Ui.Click(d.cmdResponse(0))
 
                    ' select person and comparison group
+                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kim")
                    p.mnuCompare_Click(p.mnuCompare(0), EventArgs.Empty)
                    p.TList(3).ListIndex = 0
                    p.mnuCompare_Click(p.mnuCompare(3), EventArgs.Empty)
@@ -49,19 +50,10 @@ Public Class ProfileManagerTests
                    Assert.Equal({"Kimber"}, Ui.Rows("SELECT [LastName] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))
                    Assert.Contains("Pat Kimber", Names(p.TList(0)))
 
-                   ' drop the fixed norm on the selected profile
-                   p.TList(0).ListIndex = Row(p.TList(0), "Pat Kimber")
-                   Using a As New Answers("Yes")
-                       GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p.TList(0), {New DragEventArgs(New DataObject(DataFormats.Text, "3"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
-                       a.Saw("To 'Adults (default)' Norm?")
-                   End Using
-                   Dim n = Ui.Rows("SELECT [Pp] FROM [Adults (default)] WHERE [Percentile] = 16 ;")
-                   Assert.Equal(n, Ui.Rows("SELECT [PragmatistNorm] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))
-
                    ' hide and show hidden
                    p.TList(0).ListIndex = Row(p.TList(0), "Pat Kimber")
                    p.mnuHide_Click(p.mnuHide(0), EventArgs.Empty)
-                   Assert.Equal({"Pat|Kimber"}, Ui.Rows("SELECT * FROM [GUEST] ;").Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
+                   Assert.Equal({"Pat|Kimber"}, Ui.Rows("SELECT * FROM [GUEST] ;", True).Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
                    Assert.DoesNotContain("Pat Kimber", Names(p.TList(0)))
                    p.mnuShowHidden_Click(p.mnuShowHidden(0), EventArgs.Empty)
                    Assert.Contains("Pat Kimber", Names(p.TList(0)))

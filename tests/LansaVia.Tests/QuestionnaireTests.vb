@@ -8,8 +8,8 @@ Public Class QuestionnaireTests
                    Dim s = Global.LansaVia.My.MyProject.Forms.frmUserSettings
                    Assert.True(s.Visible)
                    s.optReview(1).Checked = True
-                   s.chkShuffle.Checked = False
-                   s.chkShowInstructions.Checked = True
+                   Ui.Check(s.chkShuffle, False)
+                   Ui.Check(s.chkShowInstructions, True)
                    s.optLanguage(1).Checked = True
                    Ui.Click(s.cmdUserSettings(0))
                    Assert.False(s.Visible)

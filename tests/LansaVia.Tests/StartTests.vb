@@ -13,6 +13,15 @@ Public Class StartTests
                    Assert.Equal("DALDAREL Pro - Unregistered", Global.LansaVia.My.MyProject.Forms.mdiDALDAREL.Text)
                    Assert.True(modSettings.LoginPasswordOk)
                    Assert.Equal({"GUEST|True"}, Ui.Rows("SELECT [UserName],[Active] FROM [UserTable] ;"))
+                   ' the install path check: the recorded path is this folder; a moved program fails it
+                   Assert.True(modUserInformation.CheckPath())
+                   Dim saved = modSettings.gSuperRec.AppPath
+                   modSettings.gSuperRec.AppPath = "/ELSEWHERE/OTHER/"
+                   Try
+                       Assert.False(modUserInformation.CheckPath())
+                   Finally
+                       modSettings.gSuperRec.AppPath = saved
+                   End Try
                End Sub)
     End Sub
 End Class

@@ -57,7 +57,7 @@ Friend Module Ui
         AddHandler Application.ThreadException, Sub(s, e) loopErrors.Add(e.Exception)
         For Each a In work.GetConsumingEnumerable()
             a()
-            Application.DoEvents()
+            Application.DoEvents() : Application.RaiseIdle(EventArgs.Empty)
         Next
     End Sub
 
@@ -80,7 +80,7 @@ Friend Module Ui
                 Global.LansaVia.My.MyProject.Forms.mdiDALDAREL.Show()
                 startSeen = a.Seen
             End Using
-            Application.DoEvents()
+            Application.DoEvents() : Application.RaiseIdle(EventArgs.Empty)
         End If
         Return startSeen
     End Function
@@ -98,13 +98,18 @@ Friend Module Ui
         Loop
         Assert.True(b.Enabled, b.Name & " is disabled (" & If(c Is Nothing, "", c.Name) & ")")
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
-        Application.DoEvents()
+        Application.DoEvents() : Application.RaiseIdle(EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Ticks or clears a check box as a click would (setting Checked under Mono raises no CheckStateChanged).</summary>
+    Sub Check(box As CheckBox, value As Boolean)
+        If box.Checked <> value Then Click(box)
     End Sub
 
     ''' <summary>Rows of a query on the program's database, as text.</summary>
-    Function Rows(sql As String) As List(Of String)
+    Function Rows(sql As String, Optional hide As Boolean = False) As List(Of String)
         Dim result As New List(Of String)
-        Dim rs = modProfileManager.LSSDB.OpenRecordset(sql)
+        Dim rs = If(hide, modProfileManager.HideDB, modProfileManager.LSSDB).OpenRecordset(sql)
         Do While Not rs.EOF
             Dim cells As New List(Of String)
             For i = 0 To rs.Fields.Count - 1

@@ -5,6 +5,7 @@
 CREATE TABLE [diagnostics] ([diagnostics] BIT NOT NULL DEFAULT 0);
 INSERT INTO [diagnostics] VALUES (0);
 CREATE TABLE [check] ([hum] TEXT(255) COLLATE NOCASE);
+INSERT INTO [check] VALUES (NULL);
 CREATE TABLE [UserTable] ([UserName] TEXT(255) COLLATE NOCASE, [Active] BIT NOT NULL DEFAULT 0, [Display_Options] BIT NOT NULL DEFAULT 0);
 INSERT INTO [UserTable] VALUES ('GUEST', 0, 0);
 CREATE TABLE [ProfileTable] ([FirstName] TEXT(25) COLLATE NOCASE, [LastName] TEXT(25) COLLATE NOCASE, [Age] SMALLINT, [Male] BIT NOT NULL DEFAULT 0, [Category] TEXT(50) COLLATE NOCASE, [Activist] SMALLINT, [Reflector] SMALLINT, [Theorist] SMALLINT, [Pragmatist] SMALLINT, [GOA] SMALLINT, [ActivistNorm] SMALLINT, [ReflectorNorm] SMALLINT, [TheoristNorm] SMALLINT, [PragmatistNorm] SMALLINT, [GOANorm] SMALLINT, [QResponse] TEXT(75) COLLATE NOCASE, [IconNormName] TEXT(50) COLLATE NOCASE);
