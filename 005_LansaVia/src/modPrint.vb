@@ -179,8 +179,8 @@ ErrTrap:
             End If
         Else
             If (blnPrintPicture) Then
-                ' Pictures are stretched to the printable area and always fit on one page.
-                e.Graphics.DrawImage(ActivePictureBox.Image, e.Graphics.VisibleClipBounds)
+                ' Pictures are stretched to the page margins and always fit on one page.
+                e.Graphics.DrawImage(ActivePictureBox.Image, e.MarginBounds)
                 e.HasMorePages = False
             End If
         End If

@@ -39,9 +39,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub J2_ValidPinAtStartIsWritten()
+        Answers.Enqueue("1234")
         Answers.Enqueue("OK")
-        Answers.Enqueue("OK")
-        StartProgram("1234")
+        StartProgram("OK")
         Assert.Equal("1234", Decoded("daldarel.pin", 80))
         Assert.Contains("PIN number updated!", Dialogs)
     End Sub

@@ -55,14 +55,15 @@ Friend Module Ui
                 ' My.Application.Info describes the program's assembly, as when the program is the one started.
                 GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(
                     Global.DALDAREL_Lite.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(LoginForm).Assembly))
-                ' Hidden first: disposing a shown form would run its FormClosed handler (which ends the program).
+                ' Hidden first: disposing a shown form runs its FormClosed handler. MainForm is only hidden:
+                ' disposing it ends the program (Form_Terminate), so the one main form lives on.
                 For Each f As Form In New ArrayList(Application.OpenForms)
                     f.Hide()
-                    f.Dispose()
+                    If TypeOf f IsNot MainForm Then f.Dispose()
                 Next
                 For Each fi In Forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
                     Dim f = TryCast(fi.GetValue(Forms), Form)
-                    If f IsNot Nothing Then f.Hide() : f.Dispose() : fi.SetValue(Forms, Nothing)
+                    If f IsNot Nothing AndAlso TypeOf f IsNot MainForm Then f.Dispose() : fi.SetValue(Forms, Nothing)
                 Next
             End Sub)
         For Each name In {"lssinsky.dll", "lssinstd.dll", "lsskz.dll", "daldarel.pin", "daldarel.pwd", "LSP_Lite.mdb", "graph.html", "report.html"}
@@ -118,13 +119,14 @@ Friend Module Ui
         FileClose(f)
         Dim r As String = ""
         For Each c As Char In s
-            r &= ChrW(AscW(c) - shift)
+            r &= Chr(Asc(c) - shift)
         Next
         Return r
     End Function
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() File.WriteAllText("/tmp/dexit.txt", Environment.StackTrace & vbLf & String.Join(vbLf, Dialogs))
         Dim t As New Thread(Sub()
                                 invoker = New Control()
                                 invoker.CreateControl()

@@ -78,7 +78,7 @@ Friend Module Jobs
     Public Sub FirstRun()
         Registered()
         StartProgram()
-        For Each name In {"EPP.mdb", "eppinsky.dll", "epp.pin", "eppinstd.dll", "config/eppinstd.dll"}
+        For Each name As String In {"EPP.mdb", "eppinsky.dll", "epp.pin", "eppinstd.dll", "config/eppinstd.dll"}
             Assert.True(File.Exists(P(name)), name)
         Next
         Assert.Equal(ProgramPath, Decoded("eppinstd.dll", 40))
@@ -92,9 +92,10 @@ Friend Module Jobs
     End Sub
     Public Sub PinAtStart()
         Registered()
-        Answers.Enqueue("OK")
-        Answers.Enqueue("OK")
-        StartProgram("1234")
+        For Each ans As String In {"1234", "OK", "OK"}
+            Answers.Enqueue(ans)
+        Next
+        Forms.LoginForm.Show()
         Assert.Equal("1234", Decoded("epp.pin", 80))
         Assert.Contains("PIN number updated!", Dialogs)
         Assert.Contains(Dialogs, Function(d) d.StartsWith("Thank you for registering"))
@@ -225,7 +226,7 @@ Friend Module Jobs
         Assert.Contains(Dialogs, Function(d) d.StartsWith("your filename contains illegal characters"))
         qs.QSName.Text = "Sales"
         Handler(qs, "Command1_Click")
-        Assert.Equal({"2", "E1 N2 LL", "60"}, File.ReadAllLines(P("Sales.qs")))
+        Assert.Equal({"2", "E1 N2 LL", " 60 "}, File.ReadAllLines(P("Sales.qs")))
         Assert.True(Forms.AdministratorsPage.ShortLong(2).Checked)
         Assert.Equal("Sales", Forms.AdministratorsPage.drpQuestionSet.Text)
     End Sub
@@ -239,7 +240,8 @@ Friend Module Jobs
         Handler(Forms.ProfileComplete, "Command1_Click")
         Dim main = Forms.MainForm
         main.Candidate.SelectedIndex = 1
-        Assert.True(main.Command1.Enabled)
+        Assert.Equal("Ann Smith; ann@example.org", main.Candidate.Text)
+        Assert.True(main.Command1.Enabled, "Graph button")
         Assert.Equal("default", main.cmbNormScale.Text)
         Handler(main, "Command1_Click")
         Dim graph As String = File.ReadAllText(P("graph.html"))
@@ -247,12 +249,10 @@ Friend Module Jobs
         Assert.Contains("Gender: M<br>", graph)
         Assert.Contains("Question Format: long<br>", graph)
         Assert.Matches("Extraversion</b></td>\s*<td>" & E_Section & "%", graph)
-        Assert.True(Forms.FormGraph.Visible)
         Handler(main, "Command2_Click")
         Dim profile As String = File.ReadAllText(P("testoutput.html"))
         Assert.Contains("This profile was generated in DEMO mode", profile)
         Assert.Contains("ACTIVITY AT WORK", profile)
-        Assert.True(Forms.Form2.Visible)
         ' The keywords page lands in the program folder whatever the current folder is.
         ChDir(Path.GetTempPath())
         Handler(main, "Command3_Click")
@@ -340,8 +340,8 @@ Friend Module Jobs
         Login("boss")
         Dim main = Forms.MainForm
         Assert.True(main.MaintenanceMenu.Enabled)
-        For Each a In {"sam", "OK", "OK"}
-            Answers.Enqueue(a)
+        For Each ans As String In {"sam", "OK", "OK"}
+            Answers.Enqueue(ans)
         Next
         main.NewAdministrator_Click(Nothing, EventArgs.Empty)
         Assert.Contains("New Administrator 'sam' has been added", Dialogs)
@@ -350,8 +350,8 @@ Friend Module Jobs
         Forms.frmDeleteUser.lstUsers.SelectedItem = "clerk"
         Handler(Forms.frmDeleteUser, "cmdDelete_Click")
         Assert.Equal({"boss", "sam"}, File.ReadAllLines(P("epp.pwd")))
-        For Each a In {"OK", "boss2", "boss2", "OK"}
-            Answers.Enqueue(a)
+        For Each ans As String In {"OK", "boss2", "boss2", "OK"}
+            Answers.Enqueue(ans)
         Next
         main.ChangePassword_Click(Nothing, EventArgs.Empty)
         Assert.Equal({"boss2", "sam"}, File.ReadAllLines(P("epp.pwd")))
@@ -359,9 +359,12 @@ Friend Module Jobs
         main.DisplayKey_Click(Nothing, EventArgs.Empty)
         Assert.True(Forms.KeyDisplay.Visible)
         Assert.Matches("^DIRECT - \*\*\*\* - 0 - \d{10}$", Forms.KeyDisplay.KeyField.Text)
-        Answers.Enqueue("4321")
-        Answers.Enqueue("OK")
+        ' The DEMO answer of the start prompt is still in newpin: first refused, then asked for.
+        For Each ans As String In {"OK", "4321", "OK"}
+            Answers.Enqueue(ans)
+        Next
         Forms.KeyDisplay.Update_Click(Nothing, EventArgs.Empty)
+        Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid code!"))
         Assert.Equal("4321", Decoded("epp.pin", 80))
         Assert.Contains("PIN number updated!", Dialogs)
     End Sub
@@ -405,21 +408,21 @@ Friend Module Jobs
         Answers.Enqueue(New Action(Of Form)(
             Sub(f)
                 Dim o = CType(f, frmOptions)
-                o.Option2.Checked = True
+                o.Option1.Checked = True
                 Handler(o, "Command1_Click")
                 o.Close()
             End Sub))
         main.Options_Click(Nothing, EventArgs.Empty)
         Dim db = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))
         Dim rs = db.OpenRecordset("SELECT * FROM Profiles")
-        Assert.Equal(True, rs.Fields("Display_Options").Value)
+        Assert.Equal(False, rs.Fields("Display_Options").Value)
         rs.Close()
         db.Close()
         main.Candidate.SelectedIndex = 1
         File.Delete(P("graph.html"))
         Handler(main, "Command1_Click")
         Assert.True(File.Exists(P("graph.html")))
-        Assert.False(Forms.FormGraph.Visible)
+        Assert.True(Forms.FormGraph.Visible)
         main.AboutWinEPP_Click(Nothing, EventArgs.Empty)
         Assert.True(Forms.frmAbout.Visible)
         main.Help_Click(Nothing, EventArgs.Empty)

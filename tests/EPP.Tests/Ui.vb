@@ -25,7 +25,9 @@ Public Module Sandbox
             For Each name In names
                 Dim domain = AppDomain.CreateDomain(name, Nothing, New AppDomainSetup With {.ApplicationBase = dir})
                 Dim runner = CType(domain.CreateInstanceAndUnwrap(GetType(Runner).Assembly.FullName, GetType(Runner).FullName), Runner)
-                Dim err As String = runner.Execute(name)
+                Dim err As String = Nothing
+                Dim work = Tasks.Task.Run(Sub() err = runner.Execute(name))
+                If Not work.Wait(TimeSpan.FromSeconds(60)) Then err = "did not end; dialogs seen: " & runner.Seen()
                 If err IsNot Nothing Then Assert.Fail(name & ": " & err)
             Next
         Finally
@@ -48,6 +50,10 @@ Public Class Runner
         Catch ex As Exception
             Return ex.ToString()
         End Try
+    End Function
+
+    Public Function Seen() As String
+        Return String.Join(" | ", Ui.Dialogs.ToArray())
     End Function
 End Class
 
@@ -176,7 +182,7 @@ Friend Module Ui
             If Not f.Modal OrElse Not f.Visible OrElse answering.Contains(f) Then Continue For
             answering.Add(f)
             Try
-                Dim answer As Object = If(Answers.Count > 0, Answers.Dequeue(), "OK")
+                Dim answer As Object = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
                 Dim work = TryCast(answer, Action(Of Form))
                 If work IsNot Nothing Then
                     Dialogs.Add(f.Name)
@@ -186,13 +192,15 @@ Friend Module Ui
                 End If
             Catch ex As Exception
                 uiErrors.Add(ex)
+                f.Close()
             Finally
                 answering.Remove(f)
             End Try
         Next
     End Sub
 
-    ' A message box is answered by the button with the text given, an input box gets the text.
+    ' A message box is answered by the button with the text given (else OK), an input box gets the
+    ' text (else none).
     Private Sub AnswerBox(f As Form, answer As String)
         Dim text As String = f.Text
         Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -201,9 +209,9 @@ Friend Module Ui
             If TypeOf c Is Label Then text = c.Text
         Next
         Dialogs.Add(text)
-        Dim buttonText As String = answer
+        Dim buttonText As String = If(answer, "OK")
         For Each c As Control In f.Controls
-            If TypeOf c Is TextBox Then c.Text = answer : buttonText = "OK"
+            If TypeOf c Is TextBox Then c.Text = If(answer, "") : buttonText = "OK"
         Next
         Dim button As Button = Nothing
         For Each c As Control In f.Controls
