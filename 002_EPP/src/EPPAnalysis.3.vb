@@ -67,7 +67,7 @@ Public Sub DefineFields()
             EPPMain.QuestionSet = "E1 E2 E3 E4 E5 E6 E7 N1 N2 N3 N4 N5 N6 N7 P1 P2 P3 P4 P5 P6 P7 L"
             EPPMain.ShortQ = False
         Else
-            qt = EPPMain.QType
+            qt = EPPMain.Profiles.Fields("Qtype").Value
             EPPMain.ff = FreeFile
             
             If Dir$(EPPMain.ProgramPath & "\" & qt & ".qs") = "" Then

@@ -78,7 +78,7 @@ ErrHandler:
         ' attribute is double-quoted, and an encoded quote cannot close it early.
         PrintLine(1, "  E-mail: <a href = ""mailto:" & HtmlText(ReplyTo) & """>" & HtmlText(ReplyTo) & "</a> ")
         PrintLine(1, "  <br>")
-        PrintLine(1, "  Ethnicity: +" & HtmlText(Ethnicity) & "<br>")
+        PrintLine(1, "  Ethnicity: " & HtmlText(Ethnicity) & "<br>")
         PrintLine(1, "  Occupation: " & HtmlText(Occupation) & "<br>")
         PrintLine(1, "  Question Format: " & HtmlText(QType) & "<br>")
         PrintLine(1, "  Question Set: " & HtmlText(QuestionSetGiven) & "<br>")

@@ -105,7 +105,7 @@ Friend Module WordyOutputs
         End If
         ' All three codes must be present, with E4 above 60, E2 above 70 and N_answers(1) at most
         ' 30.
-        If InStr(1, QuestionSet, "E4", CompareMethod.Binary) > 0 And InStr(1, QuestionSet, "E2", CompareMethod.Binary) > 0 And InStr(1, QuestionSet, "n2", CompareMethod.Binary) > 0 And E_answers(3) > 60 And E_answers(3) <= 100 And E_answers(1) > 70 And E_answers(1) <= 100 And N_answers(1) >= 0 And N_answers(1) <= 30 Then
+        If InStr(1, QuestionSet, "E4", CompareMethod.Binary) > 0 And InStr(1, QuestionSet, "E2", CompareMethod.Binary) > 0 And InStr(1, QuestionSet, "N2", CompareMethod.Binary) > 0 And E_answers(3) > 60 And E_answers(3) <= 100 And E_answers(1) > 70 And E_answers(1) <= 100 And N_answers(1) >= 0 And N_answers(1) <= 30 Then
             Send(Name + " is a charismatic person and tends to have quite a high level of social skills.  ")
         End If
         If InStr(1, QuestionSet, "E4", CompareMethod.Binary) > 0 And E_answers(3) > 75 And E_answers(3) <= 100 Then

@@ -17,5 +17,6 @@ Friend Class frmOptions
 		qd.Execute()
 		qd.Close()
 		db.Close()
+		Me.Close()
 	End Sub
 End Class

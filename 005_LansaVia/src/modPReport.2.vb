@@ -27,9 +27,9 @@ Partial Module modPReport
         send("<p><font size =2></p>")
         send("<p><font size =2></p>")
         For count = 1 To 75
-            ' A zero in Qn marks a low-scored question. Only those are listed, each as its number,
-            ' a colon and its text from QS.
-            If Qn(count) = 0 Then
+            ' A True (-1) in Qn marks a low-scored question. Only those are listed, each as its
+            ' number, a colon and its text from QS.
+            If Qn(count) = True Then
                 send("<br>")
                 send(count & ": " & QS(count))
                 send("")

@@ -74,9 +74,10 @@ Partial Module modPReport
             Send(the)
 
             ' Items 1 to 75 are read, so QS, Qn, loadingscale, comment and Reason need upper
-            ' bounds of at least 75. Only items with Qn(C) = 0, whose answer gave no score, are listed.
+            ' bounds of at least 75. Only items with Qn(C) True (-1), whose answer lowered the score, are
+            ' listed.
             For C = 1 To 75
-                If Qn(C) = 0 Then
+                If Qn(C) = True Then
                     ' Each listed loadingscale entry must hold "Scale,digit". With no comma, InStr
                     ' returns 0 and Left gets a length of -1, which throws.
                     Sc = Left(loadingscale(C), InStr(1, loadingscale(C), ",") - 1)

@@ -120,21 +120,27 @@ Public Class JobTests
         Assert.Contains("This Individual Already Exists in the Database", Dialogs)
     End Sub
 
-    ' Administrator "boss" (no random noise) with one profile answered all TRUE, selected in the list.
-    Private Sub ProfileSelected()
+    ' Administrator "boss" (no random noise) with one profile answered all TRUE, selected in the list;
+    ' internally: Options set to show the output in the program's own windows instead of the browser.
+    Private Sub ProfileSelected(Optional internally As Boolean = True)
         StartProgram()
         Administrators()
         Login("boss")
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue)
         Run(Sub()
                 Handler(Forms.ProfileComplete, "Command1_Click")
+                If internally Then
+                    Handler(Forms.MainForm, "OptionsMenu_Click")
+                    Forms.frmOptions.Option1.Checked = True
+                    Handler(Forms.frmOptions, "Command1_Click")
+                End If
                 Forms.MainForm.ClientData.SelectedIndex = 1
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub J5_J6_GraphScoresTheProfile()
-        ProfileSelected()
+    Public Sub J5_J6_GraphScoresTheProfileForTheBrowser()
+        ProfileSelected(internally:=False)
         Run(Sub() Handler(Forms.MainForm, "Command2_Click"))
         Dim html = File.ReadAllText(P("graph.html"))
         Assert.Contains("Sensation Seeker</em></font></td><td class=""tdnum"">&nbsp;&nbsp;30 (100%)", html)
@@ -142,7 +148,7 @@ Public Class JobTests
         Assert.Contains("( 100th percentile)", html)
         Assert.Contains("/images/lsp_css_scale.gif", html)
         Assert.False(File.Exists(P("report.html")))
-        Run(Sub() Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is GraphOutput AndAlso f.Visible))
+        Run(Sub() Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is GraphOutput))
     End Sub
 
     <Fact>
@@ -235,8 +241,8 @@ Public Class JobTests
         StartProgram()
         Administrators()
         Login("boss")
-        Answers.Enqueue("temp1")
         Answers.Enqueue("OK")
+        Answers.Enqueue("temp1")
         Run(Sub() Handler(Forms.MainForm, "NewAdministrator_Click"))
         Assert.Equal({"boss", "clerk", "temp1"}, File.ReadAllLines(P("daldarel.pwd")))
         Run(Sub()

@@ -9,6 +9,7 @@ Friend Module Ui
     Private ReadOnly uiErrors As New List(Of Exception)
     Public ReadOnly Answers As New Queue(Of String)
     Public ReadOnly Dialogs As New List(Of String)
+    Private ReadOnly answered As New List(Of Form)
     Public ReadOnly ProgramDir As String = Path.GetDirectoryName(GetType(LoginForm).Assembly.Location)
     Public ReadOnly ConfigDir As String = Path.Combine(Path.GetTempPath(), "DALDARELLite.Tests.config")
 
@@ -147,7 +148,8 @@ Friend Module Ui
     ' Answers an open message box (by its button text) or input box (with the text) from the queue; "OK" when empty.
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each f As Form In New ArrayList(Application.OpenForms)
-            If Not f.Modal OrElse Not f.Visible OrElse f.GetType().Namespace = GetType(LoginForm).Namespace Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse f.GetType().Namespace = GetType(LoginForm).Namespace OrElse answered.Contains(f) Then Continue For
+            answered.Add(f)
             Dim text As String = f.Text
             Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If msg IsNot Nothing Then text = CStr(msg.GetValue(f))

@@ -208,7 +208,7 @@ Friend Module Jobs
         Assert.Contains("Do you wish to end this profile session?", Dialogs)
         Assert.False(Forms.Question.Visible)
         Assert.True(Forms.MainForm.Visible)
-        Assert.False(File.Exists(P("EPP.mdb")) AndAlso Forms.MainForm.Candidate.Items.Count > 1)
+        Assert.Equal({"none"}, Forms.MainForm.Candidate.Items.Cast(Of String)())
     End Sub
 
     Public Sub NewQuestionSet()
@@ -229,6 +229,14 @@ Friend Module Jobs
         Assert.Equal({"2", "E1 N2 LL", " 60 "}, File.ReadAllLines(P("Sales.qs")))
         Assert.True(Forms.AdministratorsPage.ShortLong(2).Checked)
         Assert.Equal("Sales", Forms.AdministratorsPage.drpQuestionSet.Text)
+        ' A profile with the new set, and its keywords page.
+        NewProfile("Carl", "Diaz", "carl@example.org", "UK English (20)   (default)", 2, "Y")
+        Handler(Forms.ProfileComplete, "Command1_Click")
+        Forms.MainForm.Candidate.SelectedIndex = 1
+        Handler(Forms.MainForm, "Command3_Click")
+        Dim page As String = File.ReadAllText(P("testoutput.html"))
+        Assert.Contains("Keywords for:", page)
+        Assert.Contains("Question Set: UK English (20)", page)
     End Sub
 
     ' A candidate from the list with the default scale; each report button writes its page.
@@ -410,7 +418,6 @@ Friend Module Jobs
                 Dim o = CType(f, frmOptions)
                 o.Option1.Checked = True
                 Handler(o, "Command1_Click")
-                o.Close()
             End Sub))
         main.Options_Click(Nothing, EventArgs.Empty)
         Dim db = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))

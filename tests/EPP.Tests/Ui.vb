@@ -27,7 +27,7 @@ Public Module Sandbox
                 Dim runner = CType(domain.CreateInstanceAndUnwrap(GetType(Runner).Assembly.FullName, GetType(Runner).FullName), Runner)
                 Dim err As String = Nothing
                 Dim work = Tasks.Task.Run(Sub() err = runner.Execute(name))
-                If Not work.Wait(TimeSpan.FromSeconds(60)) Then err = "did not end; dialogs seen: " & runner.Seen()
+                If Not work.Wait(TimeSpan.FromSeconds(60)) Then err = "did not end within 60 s (a dialog left open?)"
                 If err IsNot Nothing Then Assert.Fail(name & ": " & err)
             Next
         Finally
@@ -50,10 +50,6 @@ Public Class Runner
         Catch ex As Exception
             Return ex.ToString()
         End Try
-    End Function
-
-    Public Function Seen() As String
-        Return String.Join(" | ", Ui.Dialogs.ToArray())
     End Function
 End Class
 
@@ -165,9 +161,13 @@ Friend Module Ui
                                 invoker.CreateControl()
                                 Dim h = invoker.Handle
                                 AddHandler Application.ThreadException, Sub(s, e) uiErrors.Add(e.Exception)
-                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                AddHandler timer.Tick, AddressOf AnswerDialogs
-                                timer.Start()
+                                ' Two timers: a Mono timer does not tick again while its handler runs, so
+                                ' the second answers the boxes that a worked program form opens.
+                                For Each interval In {50, 70}
+                                    Dim timer As New System.Windows.Forms.Timer With {.Interval = interval}
+                                    AddHandler timer.Tick, AddressOf AnswerDialogs
+                                    timer.Start()
+                                Next
                                 ready.Set()
                                 Application.Run()
                             End Sub)
