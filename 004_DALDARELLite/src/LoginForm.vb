@@ -290,6 +290,7 @@ Friend Class LoginForm
 			End If
 			MainForm.NewProfileButton.Enabled = False
 			PasswordText.Text = "DEMO"
+			DALDARELMain.newpin = ""
 		End If
 		Exit Sub
 		Resume Next

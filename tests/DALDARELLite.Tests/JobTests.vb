@@ -11,11 +11,6 @@ Public Class JobTests
         Fresh()
     End Sub
 
-    ' A registered administrator "boss" (first line of the password file) with "clerk" as second user.
-    Private Sub Administrators()
-        File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"})
-    End Sub
-
     <Fact>
     Public Sub J1_StartCreatesDatabaseKeyPinAndInstallFiles()
         StartProgram()
@@ -70,8 +65,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub J3_FirstAdministratorGetsMaintenance_RestrictedAndBadPasswordsDoNot()
-        StartProgram()
-        Administrators()
+        Registered()
         Login("a@b")
         Assert.Contains("Passwords may only contain letters and numbers.  ", Dialogs)
         Run(Sub() Assert.False(Forms.MainForm.Visible))
@@ -81,9 +75,8 @@ Public Class JobTests
                 Assert.Contains("Restricted login!", Dialogs)
                 Assert.False(Forms.MainForm.MaintenanceMenu.Enabled)
             End Sub)
-        Fresh()
-        StartProgram()
-        Administrators()
+        Restart()
+        StartProgram(Nothing)
         Login("boss")
         Run(Sub() Assert.True(Forms.MainForm.MaintenanceMenu.Enabled))
     End Sub
@@ -123,8 +116,7 @@ Public Class JobTests
     ' Administrator "boss" (no random noise) with one profile answered all TRUE, selected in the list;
     ' internally: Options set to show the output in the program's own windows instead of the browser.
     Private Sub ProfileSelected(Optional internally As Boolean = True)
-        StartProgram()
-        Administrators()
+        Registered()
         Login("boss")
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue)
         Run(Sub()
@@ -148,6 +140,7 @@ Public Class JobTests
         Assert.Contains("( 100th percentile)", html)
         Assert.Contains("/images/lsp_css_scale.gif", html)
         Assert.False(File.Exists(P("report.html")))
+        Assert.StartsWith("4", Decoded("lssinsky.dll", 80))
         Run(Sub() Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is GraphOutput))
     End Sub
 
@@ -238,8 +231,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub J12_MaintenanceAddChangeAndDeleteUsers()
-        StartProgram()
-        Administrators()
+        Registered()
         Login("boss")
         Answers.Enqueue("OK")
         Answers.Enqueue("temp1")
@@ -269,7 +261,7 @@ Public Class JobTests
                 Forms.KeyDisplay.Show()
                 Handler(Forms.KeyDisplay, "Update_Click")
                 Assert.Contains(" - 4321 - ", Forms.KeyDisplay.KeyField.Text)
-                Forms.KeyDisplay.NewPassword.Text = "12345x7890123"
+                Forms.KeyDisplay.NewPassword.Text = "12345x56789011"
                 Handler(Forms.KeyDisplay, "AddProfsButton_Click")
             End Sub)
         Assert.Contains("This is not a valid profile-release code.", Dialogs)
@@ -278,6 +270,18 @@ Public Class JobTests
                 Handler(Forms.KeyDisplay, "Label4_Click")
                 Assert.Equal(FullCode, Forms.InternetOrder.txtKey.Text)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_WrongReleaseCodeBeforeLoginRegistersNothing()
+        StartProgram()
+        Run(Sub()
+                Forms.KeyDisplay.NewPassword.Text = "12345657891231"
+                Handler(Forms.KeyDisplay, "AddProfsButton_Click")
+            End Sub)
+        Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid pass-code."))
+        Assert.False(File.Exists(P("daldarel.pwd")))
+        Assert.False(File.Exists(P("lsskz.dll")))
     End Sub
 
     <Fact>

@@ -26,13 +26,14 @@ Friend Module Ui
     Public Sub Run(action As Action)
         If invoker Is Nothing Then StartThread()
         Dim err As Exception = Nothing
-        invoker.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 action()
-                                             Catch ex As Exception
-                                                 err = ex
-                                             End Try
-                                         End Sub))
+        Dim done = invoker.BeginInvoke(New MethodInvoker(Sub()
+                                                             Try
+                                                                 action()
+                                                             Catch ex As Exception
+                                                                 err = ex
+                                                             End Try
+                                                         End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException(String.Join(" | ", Dialogs))
         If err Is Nothing AndAlso uiErrors.Count > 0 Then err = uiErrors(0)
         uiErrors.Clear()
         If err IsNot Nothing Then Throw New TargetInvocationException(err)
@@ -52,12 +53,23 @@ Friend Module Ui
     Public Sub Fresh()
         Directory.CreateDirectory(ConfigDir)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", ConfigDir)
+        For Each name In {"lssinsky.dll", "lssinstd.dll", "lsskz.dll", "daldarel.pin", "daldarel.pwd", "LSP_Lite.mdb", "graph.html", "report.html"}
+            File.Delete(P(name))
+        Next
+        File.Delete(Path.Combine(ConfigDir, "lssinstd.dll"))
+        ChDir(ProgramDir)
+        Restart()
+        DALDARELMain.Key = ""
+    End Sub
+
+    ' Closes the program's forms as ending the program does; the next StartProgram is a new start.
+    Public Sub Restart()
         Run(Sub()
                 ' My.Application.Info describes the program's assembly, as when the program is the one started.
                 GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(
                     Global.DALDAREL_Lite.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(LoginForm).Assembly))
-                ' Hidden first: disposing a shown form runs its FormClosed handler. MainForm is only hidden:
-                ' disposing it ends the program (Form_Terminate), so the one main form lives on.
+                ' Hidden first: disposing a shown form runs its FormClosed handler. MainForm is only hidden, and its
+                ' one setting that others change is put back as its designer has it: disposing it ends the program.
                 For Each f As Form In New ArrayList(Application.OpenForms)
                     f.Hide()
                     If TypeOf f IsNot MainForm Then f.Dispose()
@@ -66,13 +78,8 @@ Friend Module Ui
                     Dim f = TryCast(fi.GetValue(Forms), Form)
                     If f IsNot Nothing AndAlso TypeOf f IsNot MainForm Then f.Dispose() : fi.SetValue(Forms, Nothing)
                 Next
+                Forms.MainForm.NewProfileButton.Enabled = True
             End Sub)
-        For Each name In {"lssinsky.dll", "lssinstd.dll", "lsskz.dll", "daldarel.pin", "daldarel.pwd", "LSP_Lite.mdb", "graph.html", "report.html"}
-            File.Delete(P(name))
-        Next
-        File.Delete(Path.Combine(ConfigDir, "lssinstd.dll"))
-        ChDir(ProgramDir)
-        DALDARELMain.Key = ""
         DALDARELMain.newpin = ""
         DALDARELMain.Password = ""
         DALDARELMain.resLogin = False
@@ -80,9 +87,25 @@ Friend Module Ui
         Dialogs.Clear()
     End Sub
 
+    ' What a registration leaves behind (only here, in the test's program folder): administrators "boss"
+    ' (first line) and "clerk", a used release code file and 5 profile credits on the installation's key;
+    ' then the program is started again.
+    Public Sub Registered()
+        StartProgram()
+        File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"})
+        File.WriteAllText(P("lsskz.dll"), "")
+        Dim key As String = "5" & Mid(Decoded("lssinsky.dll", 80), 2)
+        Dim f As Integer = FreeFile()
+        FileOpen(f, P("lssinsky.dll"), OpenMode.Output)
+        PrintLine(f, String.Concat(key.Select(Function(c) Chr(Asc(c) + 80))))
+        FileClose(f)
+        Restart()
+        StartProgram(Nothing)
+    End Sub
+
     ' The program's start up to the login form; the DEMO/PIN prompt gets the answer given.
     Public Sub StartProgram(Optional pin As String = "DEMO")
-        Answers.Enqueue(pin)
+        If pin IsNot Nothing Then Answers.Enqueue(pin)
         Run(Sub() Forms.LoginForm.Show())
     End Sub
 
@@ -127,7 +150,6 @@ Friend Module Ui
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() File.WriteAllText("/tmp/dexit.txt", Environment.StackTrace & vbLf & String.Join(vbLf, Dialogs))
         Dim t As New Thread(Sub()
                                 invoker = New Control()
                                 invoker.CreateControl()
@@ -157,7 +179,7 @@ Friend Module Ui
                 If TypeOf c Is Label Then text = c.Text
             Next
             Dialogs.Add(text)
-            Dim answer As String = If(Answers.Count > 0, Answers.Dequeue(), "OK")
+            Dim answer As String = If(Answers.Count > 0, Answers.Dequeue(), If(Dialogs.Count > 50, "Cancel", "OK"))
             Dim buttonText As String = answer
             For Each c As Control In f.Controls
                 If TypeOf c Is TextBox Then c.Text = answer : buttonText = "OK"

@@ -5,12 +5,12 @@
 Public Class ReportTests
     Const Norm As String = "Adults (default)"
 
-    ''' <summary>Rita (high Sensation Seeker, GOA, DLA), Tom and Lou (all low) in team RepTeam, once.</summary>
+    ''' <summary>Rita (high Sensation Seeker and GOA), Tom and Lou (all low) in team RepTeam, once.</summary>
     Shared Sub Profiles()
         Ui.Started()
         modDBProfile.WaitToOpenDB(1)
         If Ui.Rows("SELECT [FirstName] FROM [ProfileTable] WHERE [LastName] = 'Rep' ;").Count > 0 Then Exit Sub
-        For Each p In {"'Rita','Rep',34,0,29,15,14,22,29,'" & New String("Y"c, 75), "'Tom','Rep',41,-1,14,29,29,0,20,'" & New String("C"c, 75),
+        For Each p In {"'Rita','Rep',34,0,29,15,14,10,29,'" & New String("Y"c, 75), "'Tom','Rep',41,-1,14,29,29,0,20,'" & New String("C"c, 75),
                        "'Lou','Rep',29,-1,0,0,0,0,0,'" & String.Concat(Enumerable.Range(1, 75).Select(Function(i) If(i Mod 5 = 3, "Y", "N")))}
             modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[Age],[Male],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[QResponse],[Category],[IconNormName],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm]) VALUES (" & p & "','Staff','" & Norm & "',50,50,50,50,50) ;")
         Next
@@ -263,7 +263,7 @@ Public Class ReportTests
                    ' row 20, Reflector column: label 20 * 4 + 1
                    Assert.Equal(Ui.Rows("SELECT [Rp] FROM [" & Norm & "] WHERE [Percentile] = 20 ;")(0), f.lblPcntl(81).Text)
                    Assert.True(f.shpPcntl(81).Width > 0)
-                   f.Hide()
+                   Ui.Click(f.cmdClose)
                    If Not modProfileManager.TableExists("TeamTable") Then modDBTeam.cre8TeamTable()
                    modDBUNorms.AddUNorm("RepNorm")
                    modDBUNorms.updtUNorm("RepNorm", "RepNorm2")
@@ -271,9 +271,8 @@ Public Class ReportTests
                    modProfileManager.PAction = modProfileManager.cpPropUNormNoEdit
                    modProfileManager.PropName = "RepNorm2"
                    modProfileManager.upfmNewPRec()
-                   For i = 1 To 10
-                       Application.DoEvents() : Threading.Thread.Sleep(30)
-                   Next
+                   ' Mono keeps a hidden MDI child active, so showing it again raises no Activated: raise it as Windows does
+                   Ui.Raise(f, "frmNormProp_Activated")
                    Assert.Equal("RepNorm2", f.lblNormName.Text)
                    Assert.Equal("0", f.lblPcntl(81).Text) ' a user norm has no percentile table
                    f.Hide()
