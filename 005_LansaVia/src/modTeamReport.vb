@@ -149,7 +149,7 @@ Module modTeamReport
 
         PrintLine(1, "<table id='reporttable'>")
 
-        PrintLine(1, "<tr><td class=""leftColumn""><h3>Name:</h3></td><td  class=""rightColumn"">" & NPR.PFirstName & NPR.PLastName & "</td>")
+        PrintLine(1, "<tr><td class=""leftColumn""><h3>Name:</h3></td><td  class=""rightColumn"">" & NPR.PFirstName & " " & NPR.PLastName & "</td>")
         PrintLine(1, "<td class=""leftColumn"">")
         PrintLine(1, "<h3><font size =2>Sensation seeker:</h3>")
         PrintLine(1, "</td><td class=""rightColumn"">")

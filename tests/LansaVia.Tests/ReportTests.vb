@@ -5,7 +5,7 @@
 Public Class ReportTests
     Const Norm As String = "Adults (default)"
 
-    ''' <summary>Rita (high Sensation Seeker and GOA), Tom and Lou (all low) in team RepTeam, once.</summary>
+    ''' <summary>Rita (high Sensation Seeker and GOA), Tom and Lou (all low) in team RepTeam.</summary>
     Shared Sub Profiles()
         Ui.Started()
         modDBProfile.WaitToOpenDB(1)
@@ -17,6 +17,22 @@ Public Class ReportTests
         If Not modProfileManager.TableExists("TeamTable") Then modDBTeam.cre8TeamTable()
         modDBTeam.AddTeam("RepTeam")
         modProfileManager.LSSDB.Execute("UPDATE [ProfileTable] SET [RepTeam] = TRUE WHERE [LastName] = 'Rep' ;")
+    End Sub
+
+    ''' <summary>Runs a job on the profiles, then closes its windows and removes the profiles and team again.</summary>
+    Shared Sub Job(body As Action)
+        Ui.Run(Sub()
+                   Try
+                       Profiles()
+                       body()
+                   Finally
+                       CloseAll()
+                       modDBProfile.WaitToOpenDB(1)
+                       If modProfileManager.TableExists("TeamTable") AndAlso Ui.Rows("SELECT [Teams] FROM [TeamTable] WHERE [Teams] = 'RepTeam' ;").Count > 0 Then modDBTeam.delTeam("RepTeam")
+                       modDBProfile.WaitToOpenDB(1)
+                       modProfileManager.LSSDB.Execute("DELETE FROM [ProfileTable] WHERE [LastName] = 'Rep' ;")
+                   End Try
+               End Sub)
     End Sub
 
     Shared Sub Compare(person As String, withName As String, team As Boolean)
@@ -47,8 +63,7 @@ Public Class ReportTests
 
     <Fact>
     Sub BarGraphOfProfileAndTeam()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Compare("Rita", Norm, False)
                    Pro.mnuGraph_Click(Nothing, EventArgs.Empty)
                    Dim g = modGraph.frmG(modGraph.iGFocus)
@@ -58,14 +73,12 @@ Public Class ReportTests
                    Compare("Rita", "RepTeam", True)
                    Pro.mnuGraph_Click(Nothing, EventArgs.Empty)
                    Assert.Contains("Norm : RepTeam", modGraph.frmG(modGraph.iGFocus).Graph1.BottomTitle)
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub PlotOfProfileAndTeamWithLineBoxes()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Compare("Rita", Norm, False)
                    Pro.mnu2DPlot_Click(Nothing, EventArgs.Empty)
                    Dim p = modGraph.frmP(modGraph.iPFocus)
@@ -80,14 +93,12 @@ Public Class ReportTests
                    Assert.True(p.linHi(0).Visible)
                    Ui.Check(p.chkShowLine(1), False)
                    Assert.False(p.linHi(0).Visible)
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub ProfileReportsSummaryShortLong()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Compare("Rita", Norm, False)
                    Pro.mnuProSummary_Click(Nothing, EventArgs.Empty)
                    Dim summary = Report()
@@ -102,28 +113,33 @@ Public Class ReportTests
                    Dim full = Report()
                    Assert.Contains("PART 5", full)
                    Assert.Contains("DEMO mode", full) ' unregistered
-                   CloseAll()
+                   ' the list picture double-click: graph, plot and long report of the profile
+                   IO.File.Delete(Path.Combine(Ui.Folder, "report.html"))
+                   Pro.mnuRefresh_Click(Nothing, EventArgs.Empty)
+                   Dim l = Pro.TList(0)
+                   l.ListIndex = Enumerable.Range(0, l.ListCount).First(Function(i) l.get_List(i) = "Rita Rep")
+                   Ui.Raise(Pro, "Tlist_PictureDblClick", l)
+                   Assert.Equal("Profile : Rita Rep", modGraph.frmG(modGraph.iGFocus).Graph1.GraphTitle)
+                   Assert.Equal("Rita Rep", modGraph.frmP(modGraph.iPFocus).lblPFirstName.Text)
+                   Assert.Contains("PART 5", Report())
                End Sub)
     End Sub
 
     <Fact>
     Sub AllLowProfileListsItsLowScoringQuestions()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Compare("Lou", Norm, False)
                    Pro.mnuLongReport_Click(Nothing, EventArgs.Empty)
                    Dim r = Report()
                    modDBProfile.WaitToOpenDB(1)
                    Assert.Contains("indicate quite a low preference", r)
                    Assert.Contains("1: " & Ui.Rows("SELECT [Question] FROM [QTable] WHERE [QNumber] = 0 ;")(0), r)
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub PersonalReportAfterQuestionnaireUkAndUs()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Dim tn As modGraph.TNmType : tn.Initialize()
                    Dim rec = modDBProfile.gtrecProfile("Rita Rep", Norm, False, False, tn)
                    Dim saved = modUserInformation.gUserRec.Language
@@ -145,14 +161,12 @@ Public Class ReportTests
                    Finally
                        modUserInformation.gUserRec.Language = saved
                    End Try
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub TeamReportsInteractionsStrengthsWeaknessesAll()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Compare("Rita", "RepTeam", True)
                    Using a As New Answers("OK", "OK", "OK", "OK")
                        Pro.mnuInteractions_Click(Nothing, EventArgs.Empty)
@@ -165,6 +179,7 @@ Public Class ReportTests
                        a.Saw("Team reports provide information")
                    End Using
                    Dim all = Report()
+                   Assert.Contains(">Rita Rep</td>", all)
                    Assert.Contains("Team Members", all)
                    Assert.Contains("Section 3", all)
                    Assert.True(Global.LansaVia.My.MyProject.Forms.Form2.Visible)
@@ -175,14 +190,12 @@ Public Class ReportTests
                    End Using
                    modDBProfile.WaitToOpenDB(1)
                    Assert.Contains("1.<t> " & Ui.Rows("SELECT [Question] FROM [QTable] WHERE [QNumber] = 0 ;")(0), Report())
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub SaveGraphPlotAndReport()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Dim mdi = Global.LansaVia.My.MyProject.Forms.mdiDALDAREL
                    Dim dir = Path.Combine(Path.GetTempPath(), "lv-save")
                    If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
@@ -214,14 +227,12 @@ Public Class ReportTests
                    Next
                    Assert.StartsWith("{\rtf", File.ReadAllText(Path.Combine(dir, "r.rtf")))
                    Assert.Equal(3, IO.Directory.GetFiles(dir).Length)
-                   CloseAll()
                End Sub)
     End Sub
 
     <Fact>
     Sub PrintGraphPlotAndReport()
-        Ui.Run(Sub()
-                   Profiles()
+        Job(Sub()
                    Dim mdi = Global.LansaVia.My.MyProject.Forms.mdiDALDAREL
                    Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
                    Dim before = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
@@ -245,7 +256,6 @@ Public Class ReportTests
                        Threading.Thread.Sleep(500)
                    Loop
                    Assert.True(IO.Directory.GetFiles(pdf).Length >= before + 3, "three print jobs land as PDF files")
-                   CloseAll()
                End Sub)
     End Sub
 
