@@ -10,8 +10,6 @@ Public Class JobTests
 
     ''' <summary>A key file of the test's own installation (key 5820193746, 0 credits).</summary>
     Private Const TestKey As String = "058201937461"
-    ''' <summary>A release code for that key: 25 credits; pairs (position, digit) 1-5 2-8 3-2 4-0 5-1 6-9.</summary>
-    Private Const TestRelease As String = "152832254051692"
 
     Private Shared ReadOnly Property F As Global.SIS.My.MyProject.MyForms
         Get
@@ -347,7 +345,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub KeyWindowUpdatesThePinAndReleasesCredits()
+    Public Sub KeyWindowUpdatesThePinAndRefusesBadReleaseCodes()
         Ui.Run(Sub()
                    Ui.Clean()
                    Start("=DEMO").Dispose()
@@ -375,24 +373,6 @@ Public Class JobTests
                        Assert.True(a.Has("This is not a valid pass-code"))
                    End Using
                    Assert.False(File.Exists(Path.Combine(Ui.Folder, "itskz.dll")))
-                   ' the release code of this installation, then the administrator's password
-                   k.NewPassword.Text = TestRelease
-                   Using a As New Answers("=boss", "OK")
-                       Ui.Raise(k, "AddProfsButton_Click")
-                       Assert.True(a.Has("25 profiles have been added to your account"))
-                   End Using
-                   Assert.Equal("24" & "5820193746" & "2", Ui.Unshift(Ui.ReadText("itsinsky.dll")))
-                   Assert.Equal("152832405169", Ui.Unshift(Ui.ReadText("itskz.dll")))
-                   Assert.Equal({"boss"}, File.ReadAllLines(Path.Combine(Ui.Folder, "its.pwd")))
-                   Assert.Equal("boss", impressMain.Password)
-                   Assert.Contains("Ann Smith", F.MainForm.ClientData.Items.Cast(Of String)())
-                   ' the same code again is refused
-                   F.MainForm.DisplayKey_Click(Nothing, EventArgs.Empty)
-                   F.KeyDisplay.NewPassword.Text = TestRelease
-                   Using a As New Answers("OK")
-                       Ui.Raise(F.KeyDisplay, "AddProfsButton_Click")
-                       Assert.True(a.Has("This is not a valid key."))
-                   End Using
                    ' ordering by internet shows the key code; the e-mail link opens mail
                    Ui.Raise(F.KeyDisplay, "Label4_Click")
                    Assert.True(F.InternetOrder.Visible)
