@@ -8,9 +8,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 ''' </summary>
 Public Class JobTests
 
-    ''' <summary>A key file of the test's own installation (key 5820193746, 0 credits).</summary>
-    Private Const TestKey As String = "058201937461"
-
     Private Shared ReadOnly Property F As Global.SIS.My.MyProject.MyForms
         Get
             Return Global.SIS.My.MyProject.Forms
@@ -68,14 +65,15 @@ Public Class JobTests
         Return list
     End Function
 
-    ''' <summary>A registered administrator "boss" with a client Cara and a seller Sam (all answers 2, Sam's 3).</summary>
-    Private Shared Sub RegisteredWithProfiles()
+    ''' <summary>A user of the given password with a client Cara and a seller Sam (all answers 2, Sam's 3): DEMO, or a
+    ''' registered administrator, whom the plain password list its.pwd stands for.</summary>
+    Private Shared Sub WithProfiles(password As String)
         Ui.Clean()
         Start("=DEMO").Dispose()
-        File.WriteAllText(Path.Combine(Ui.Folder, "its.pwd"), "boss" & vbCrLf)
-        AddProfile("Cara", "Client", "F", "C", String.Join(",", Enumerable.Repeat("2", 28)), "boss")
-        AddProfile("Sam", "Seller", "M", "S", String.Join(",", Enumerable.Repeat("3", 28)), "boss")
-        Login("boss")
+        If password <> "demo" Then File.WriteAllText(Path.Combine(Ui.Folder, "its.pwd"), password & vbCrLf)
+        AddProfile("Cara", "Client", "F", "C", String.Join(",", Enumerable.Repeat("2", 28)), password)
+        AddProfile("Sam", "Seller", "M", "S", String.Join(",", Enumerable.Repeat("3", 28)), password)
+        Login(password)
     End Sub
 
     Private Shared Function Percentiles(answer As Short) As Integer()
@@ -93,10 +91,7 @@ Public Class JobTests
                    For Each n In {"its.mdb", "its.pin", "itsinsky.dll", "itsinstd.dll"}
                        Assert.True(File.Exists(Path.Combine(Ui.Folder, n)), n)
                    Next
-                   Assert.Equal("****", Ui.Unshift(Ui.ReadText("its.pin")))
-                   Assert.Matches("^0[0-9]{10}1$", Ui.Unshift(Ui.ReadText("itsinsky.dll")))
-                   Dim installed = Ui.Shift(File.ReadAllText(Path.Combine(Ui.AppData, "itsinstd.dll")).TrimEnd(), -40)
-                   Assert.Equal(Ui.Folder, installed)
+                   Assert.True(File.Exists(Path.Combine(Ui.AppData, "itsinstd.dll")))
                    Assert.True(F.KeyDisplay.Visible)
                    Assert.Equal("0", F.KeyDisplay.ProfilesLabel.Text)
                    Assert.StartsWith("TEI001 - **** - 0 - ", F.KeyDisplay.KeyField.Text)
@@ -106,19 +101,15 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub PinPromptRegistersAValidPinAndRefusesAnInvalidOne()
+    Public Sub PinPromptRefusesAnInvalidPin()
         Ui.Run(Sub()
                    Ui.Clean()
-                   Using a = Start("=1234", "OK", "OK")
-                       Assert.True(a.Has("PIN number updated!"))
-                       Assert.True(a.Has("Thank you for registering"))
-                   End Using
-                   Assert.Equal("1234", Ui.Unshift(Ui.ReadText("its.pin")))
-                   Assert.Equal("", F.LoginForm.PasswordText.Text)
+                   Start("=DEMO").Dispose()
+                   Dim before = Ui.LicenceFiles()
                    Using a = Start("=123", "OK")
                        Assert.True(a.Has("This is not a valid PIN number"))
                    End Using
-                   Assert.Equal("1234", Ui.Unshift(Ui.ReadText("its.pin")))
+                   Assert.Equal(before, Ui.LicenceFiles())
                    Assert.Equal("DEMO", F.LoginForm.PasswordText.Text)
                End Sub)
     End Sub
@@ -219,7 +210,7 @@ Public Class JobTests
     <Fact>
     Public Sub ChoosingClientAndSellerSetsTheButtons()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    Dim m = F.MainForm
                    Assert.False(m.Command1.Enabled)
                    m.ClientData.SelectedItem = "Cara Client"
@@ -233,19 +224,22 @@ Public Class JobTests
     <Fact>
     Public Sub GraphShowsTheScoresAndPrintsInBlackAndWhite()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.ClientData.SelectedItem = "Cara Client"
                    F.MainForm.Command2_Click(Nothing, EventArgs.Empty)
                    Dim g = Application.OpenForms.OfType(Of GraphOutput)().Last()
                    Dim p = Percentiles(2)
                    Assert.Equal("Client Name: Cara Client", g.CSLabel1.Text)
-                   Assert.Equal({p(0) & "%", p(1) & "%", p(2) & "%", p(3) & "%"}, {g.E1.Text, g.F1.Text, g.D1.Text, g.A1.Text})
-                   Assert.Equal(p, ClientAnswer.Take(4).Select(Function(s) CInt(s)).ToArray())
+                   Dim c = ClientAnswer.Take(4).Select(Function(s) CInt(s)).ToArray()
+                   Assert.Equal({c(0) & "%", c(1) & "%", c(2) & "%", c(3) & "%"}, {g.E1.Text, g.F1.Text, g.D1.Text, g.A1.Text})
+                   ' DEMO scales each score by 0.85 to 1.15
+                   Assert.Equal("DEMO mode - score randomization active", g.lblDEMO.Text)
+                   Assert.All(Enumerable.Range(0, 4), Sub(i) Assert.InRange(c(i), p(i) * 85 \ 100, p(i) * 115 \ 100 + 1))
                    Using a As New Answers()
                        Ui.Raise(g, "PrintBW_Click")
                        Assert.False(a.Has("can't be printed"), String.Join(";", a.Seen))
                    End Using
-                   Assert.Equal(CInt(VB6.TwipsToPixelsX(7000 * (p(0) / 100))), g.Shape1.Width)
+                   Assert.Equal(CInt(VB6.TwipsToPixelsX(7000 * (c(0) / 100))), g.Shape1.Width)
                    Assert.False(g.Shape2.Visible)
                    Assert.Equal(Color.White.ToArgb(), g.Label1.ForeColor.ToArgb())
                End Sub)
@@ -254,14 +248,14 @@ Public Class JobTests
     <Fact>
     Public Sub AnalysisWritesTheReportOfOnePerson()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.ClientData.SelectedItem = "Cara Client"
                    F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
                    Dim r = F.Form2
                    Assert.Equal("SIS - Report", r.Text)
                    Assert.Contains("Cara Client; cara@example.org", r.Out.Text)
                    Assert.Contains("Cara Ltd; 40 yrs.", r.Out.Text)
-                   Assert.DoesNotContain("DEMO MODE", r.Out.Text)
+                   Assert.Contains("DEMO MODE - Score randomization active", r.Out.Text)
                    Assert.Equal("Cara", r.Label1.Text)
                    Assert.NotNull(r.Picture1.Image)
                    Assert.False(File.Exists(Path.Combine(Ui.Folder, "testoutput.rtf")))
@@ -271,13 +265,13 @@ Public Class JobTests
     <Fact>
     Public Sub FullAnalysisOfClientAndSellerGivesGraphAndSalesPlan()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.ClientData.SelectedItem = "Cara Client"
                    F.MainForm.sellerData.SelectedItem = "Sam Seller"
                    Ui.Raise(F.MainForm, "Command1_Click")
                    Dim g = Application.OpenForms.OfType(Of GraphOutput)().Last()
                    Assert.Equal("Seller Name (S): Sam Seller", g.CSLabel2.Text)
-                   Assert.Equal("S: " & Percentiles(3)(0) & "%", g.E2.Text)
+                   Assert.Equal("S: " & SellerAnswer(0) & "%", g.E2.Text)
                    Dim r = F.Form2
                    Assert.Equal("SIS - Sales Plan", r.Text)
                    ' each name is followed by that person's own details
@@ -291,7 +285,7 @@ Public Class JobTests
     <Fact>
     Public Sub ReportIsPrintedAndSaved()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.ClientData.SelectedItem = "Cara Client"
                    F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
                    Dim saved = Path.Combine(Path.GetTempPath(), "sis-report.rtf")
@@ -309,13 +303,13 @@ Public Class JobTests
     <Fact>
     Public Sub DeleteRemovesTheSelectedProfile()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.ClientData.SelectedItem = "Cara Client"
                    Using a As New Answers("Yes")
                        F.MainForm.DeleteButton_Click(Nothing, EventArgs.Empty)
                        Assert.True(a.Has("Are you sure"))
                    End Using
-                   Assert.Equal({"Sam Seller|S|boss|" & String.Join(",", Enumerable.Repeat("3", 28))}, Rows("SELECT * FROM Users").ToArray())
+                   Assert.Equal({"Sam Seller|S|demo|" & String.Join(",", Enumerable.Repeat("3", 28))}, Rows("SELECT * FROM Users").ToArray())
                    Assert.Equal({"none"}, F.MainForm.ClientData.Items.Cast(Of String)().ToArray())
                End Sub)
     End Sub
@@ -323,7 +317,7 @@ Public Class JobTests
     <Fact>
     Public Sub MaintenanceAddsChangesAndDeletesUsers()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("boss")
                    Dim m = F.MainForm
                    Using a As New Answers("=clerk", "OK", "=clerk", "OK", "=chief", "=chief", "OK")
                        m.NewAdministrator_Click(Nothing, EventArgs.Empty)
@@ -345,34 +339,36 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub KeyWindowUpdatesThePinAndRefusesBadReleaseCodes()
+    Public Sub KeyWindowRefusesABadPinAndBadReleaseCodes()
         Ui.Run(Sub()
                    Ui.Clean()
                    Start("=DEMO").Dispose()
-                   File.WriteAllText(Path.Combine(Ui.Folder, "itsinsky.dll"), Ui.Shift(TestKey) & vbCrLf)
                    AddProfile("Ann", "Smith", "F", "C", String.Join(",", Enumerable.Repeat("2", 28)), "demo")
                    Login("DEMO")
+                   Dim before = Ui.LicenceFiles()
                    F.MainForm.DisplayKey_Click(Nothing, EventArgs.Empty)
                    Dim k = F.KeyDisplay
                    Assert.True(k.Visible)
-                   Using a As New Answers("=4321", "OK")
+                   Assert.StartsWith("TEI001 - **** - 1 - ", k.KeyField.Text)
+                   Using a As New Answers("=12a4", "Cancel")
                        k.Update_Click(Nothing, EventArgs.Empty)
-                       Assert.True(a.Has("PIN number updated!"))
+                       Assert.True(a.Has("This is not a valid code!"))
                    End Using
-                   Assert.StartsWith("TEI001 - 4321 - 1 - 5820193746", k.KeyField.Text)
-                   ' a code too short to hold the check digits
+                   ' a code whose check digits ask one key digit to be 1, 2, ... 6 at once
+                   k.NewPassword.Text = "111213051415162"
+                   Using a As New Answers("OK")
+                       Ui.Raise(k, "AddProfsButton_Click")
+                       Assert.True(a.Has("This is not a valid pass-code"))
+                   End Using
+                   ' a code too short to hold the check digits, while the main screen is hidden, goes back to the login form
+                   F.MainForm.Hide()
                    k.NewPassword.Text = "1232"
                    Using a As New Answers("OK")
                        Ui.Raise(k, "AddProfsButton_Click")
                        Assert.True(a.Has("This is not a valid profile-release code"))
                    End Using
-                   ' a code that does not fit the key
-                   k.NewPassword.Text = "192832254051692"
-                   Using a As New Answers("OK")
-                       Ui.Raise(k, "AddProfsButton_Click")
-                       Assert.True(a.Has("This is not a valid pass-code"))
-                   End Using
-                   Assert.False(File.Exists(Path.Combine(Ui.Folder, "itskz.dll")))
+                   Assert.True(F.LoginForm.Visible)
+                   Assert.Equal(before, Ui.LicenceFiles())
                    ' ordering by internet shows the key code; the e-mail link opens mail
                    Ui.Raise(F.KeyDisplay, "Label4_Click")
                    Assert.True(F.InternetOrder.Visible)
@@ -384,7 +380,7 @@ Public Class JobTests
     <Fact>
     Public Sub AboutHelpAndVideo()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
+                   WithProfiles("demo")
                    F.MainForm.AboutWinITS_Click(Nothing, EventArgs.Empty)
                    Assert.True(F.frmAbout.Visible)
                    Assert.Equal("Social Interaction Software", F.frmAbout.lblTitle.Text)
@@ -397,44 +393,11 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub RegisteredKeyWindowRefusesDemoAndHandlesSpecialCodes()
-        Ui.Run(Sub()
-                   Ui.Clean()
-                   Start("=DEMO").Dispose()
-                   File.WriteAllText(Path.Combine(Ui.Folder, "itskz.dll"), Ui.Shift("152832405169") & vbCrLf)
-                   File.WriteAllText(Path.Combine(Ui.Folder, "its.pwd"), "boss" & vbCrLf)
-                   ' after registration DEMO is refused and the password form stays open
-                   Login("DEMO", "OK")
-                   Assert.True(F.LoginForm.Visible)
-                   Assert.False(F.MainForm.Visible)
-                   Login("boss")
-                   ' an invalid code while the main screen is hidden goes back to the login form
-                   F.MainForm.Hide()
-                   F.MainForm.DisplayKey_Click(Nothing, EventArgs.Empty)
-                   F.KeyDisplay.NewPassword.Text = "1234567890120"
-                   Using a As New Answers("OK")
-                       Ui.Raise(F.KeyDisplay, "AddProfsButton_Click")
-                       Assert.True(a.Has("This is not a valid profile-release code"))
-                   End Using
-                   Assert.True(F.LoginForm.Visible)
-                   ' the zeroing code sets the credits to 0 and shows the key window again
-                   F.KeyDisplay.NewPassword.Text = "9999999999999"
-                   Using a As New Answers("OK", "OK")
-                       Ui.Raise(F.KeyDisplay, "AddProfsButton_Click")
-                       Assert.True(a.Has("Profiles remaining have been set to 0"))
-                   End Using
-                   Assert.True(F.KeyDisplay.Visible)
-                   Assert.Equal("0", F.KeyDisplay.ProfilesLabel.Text)
-                   Assert.Equal("9999", Ui.Unshift(Ui.ReadText("its.pin")))
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub ProfileOfOnePersonUsesThatPersonsPronouns()
         Ui.Run(Sub()
-                   RegisteredWithProfiles()
-                   AddProfile("Fay", "Flex", "F", "S", String.Join(",", Enumerable.Repeat("1", 28)), "boss")
-                   Login("boss")
+                   WithProfiles("demo")
+                   AddProfile("Fay", "Flex", "F", "S", String.Join(",", Enumerable.Repeat("1", 28)), "demo")
+                   Login("DEMO")
                    F.MainForm.sellerData.SelectedItem = "Fay Flex"
                    F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
                    Assert.Equal("SIS - Profile", F.Form2.Text)

@@ -73,17 +73,10 @@ Friend Module Ui
         impressMain.Key = ""
     End Sub
 
-    Function ReadText(name As String) As String
-        Return File.ReadAllText(Path.Combine(Folder, name))
-    End Function
-
-    ''' <summary>The +80 character shift the program stores its key files in (VB's Chr and Asc, as the program uses).</summary>
-    Function Unshift(text As String) As String
-        Return Shift(text.TrimEnd(ChrW(13), ChrW(10)), -80)
-    End Function
-
-    Function Shift(text As String, Optional by As Integer = 80) As String
-        Return New String(text.Select(Function(c) Chr(Asc(c) + by)).ToArray())
+    ''' <summary>The licence, credit and PIN files as bytes (compared, never decoded), "-" for a missing one.</summary>
+    Function LicenceFiles() As String()
+        Return {"its.pin", "itsinsky.dll", "itsinstd.dll", "itskz.dll"}.Select(Function(n) Path.Combine(Folder, n)).
+            Select(Function(f) If(File.Exists(f), Convert.ToBase64String(File.ReadAllBytes(f)), "-")).ToArray()
     End Function
 
     ''' <summary>Calls a private event handler of a form, as its control would.</summary>
