@@ -378,8 +378,7 @@ Module WordyOutputs
     ''' emotionally distant. The advice is limited to avoiding competition and conflict.
     ''' </summary>
     Sub LHLH()
-        Dim recipient As Object
-        Send(YourName & " has a similar communication style to " & Name & ".  They  both  perceive the other as decisive, controlling, assertive, calm and emotionally distant. For " & YourName & " to relate better to " & Name & ", " & HSL & " needs  to avoid competition whilst emphasising the personal advantages to " & Name & " of making the appropriate decision. With much in common, " & YourName & " can create a good initial and lasting impression that will give " & recipient & " an advantage over others so long as " & HSL & " avoids conflict.")
+        Send(YourName & " has a similar communication style to " & Name & ".  They  both  perceive the other as decisive, controlling, assertive, calm and emotionally distant. For " & YourName & " to relate better to " & Name & ", " & HSL & " needs  to avoid competition whilst emphasising the personal advantages to " & Name & " of making the appropriate decision. With much in common, " & YourName & " can create a good initial and lasting impression that will give " & HHL & " an advantage over others so long as " & HSL & " avoids conflict.")
         Send("<p>")
         Send("<p>")
     End Sub

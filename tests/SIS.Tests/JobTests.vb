@@ -404,4 +404,17 @@ Public Class JobTests
                    Assert.Contains("can also create some difficulty if she needs to provide guidance", F.Form2.Out.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SalesPlanOfTwoDirectorsHasNoBlankWord()
+        Ui.Run(Sub()
+                   WithProfiles("demo")
+                   AddProfile("Dora", "Director", "F", "C", String.Join(",", Enumerable.Repeat("3", 28)), "demo")
+                   Login("DEMO")
+                   F.MainForm.ClientData.SelectedItem = "Dora Director"
+                   F.MainForm.sellerData.SelectedItem = "Sam Seller"
+                   F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
+                   Assert.Contains("lasting impression that will give him an advantage over others", F.Form2.Out.Text)
+               End Sub)
+    End Sub
 End Class
