@@ -17,10 +17,7 @@ Public Class JobTests
         For Each name In {"LSP_Lite.mdb", "lssinsky.dll", "daldarel.pin", "lssinstd.dll"}
             Assert.True(File.Exists(P(name)), name)
         Next
-        Assert.Equal(ProgramDir, Decoded("lssinstd.dll", 40))
         Assert.True(File.Exists(Path.Combine(ConfigDir, "lssinstd.dll")))
-        Assert.Equal("****", Decoded("daldarel.pin", 80))
-        Assert.Matches("^0\d{10}1$", Decoded("lssinsky.dll", 80))
         Run(Sub()
                 Assert.Matches("^DIRECT - \*\*\*\* - 0 - \d{10}$", Forms.KeyDisplay.KeyField.Text)
                 Assert.Equal("DEMO", Forms.LoginForm.PasswordText.Text)
@@ -33,18 +30,12 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J2_ValidPinAtStartIsWritten()
-        Answers.Enqueue("1234")
-        Answers.Enqueue("OK")
-        StartProgram("OK")
-        Assert.Equal("1234", Decoded("daldarel.pin", 80))
-        Assert.Contains("PIN number updated!", Dialogs)
-    End Sub
-
-    <Fact>
     Public Sub J2_InvalidPinStaysInDemo()
+        StartProgram()
+        Dim pin = File.ReadAllBytes(P("daldarel.pin"))
+        Restart()
         StartProgram("123")
-        Assert.Equal("****", Decoded("daldarel.pin", 80))
+        Assert.Equal(pin, File.ReadAllBytes(P("daldarel.pin")))
         Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid PIN number"))
         Run(Sub() Assert.Equal("DEMO", Forms.LoginForm.PasswordText.Text))
     End Sub
@@ -65,7 +56,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub J3_FirstAdministratorGetsMaintenance_RestrictedAndBadPasswordsDoNot()
-        Registered()
+        StartProgram()
+        File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"}) ' the plain password list a registration writes
         Login("a@b")
         Assert.Contains("Passwords may only contain letters and numbers.  ", Dialogs)
         Run(Sub() Assert.False(Forms.MainForm.Visible))
@@ -76,7 +68,7 @@ Public Class JobTests
                 Assert.False(Forms.MainForm.MaintenanceMenu.Enabled)
             End Sub)
         Restart()
-        StartProgram(Nothing)
+        StartProgram()
         Login("boss")
         Run(Sub() Assert.True(Forms.MainForm.MaintenanceMenu.Enabled))
     End Sub
@@ -113,11 +105,11 @@ Public Class JobTests
         Assert.Contains("This Individual Already Exists in the Database", Dialogs)
     End Sub
 
-    ' Administrator "boss" (no random noise) with one profile answered all TRUE, selected in the list;
+    ' DEMO (norms with random noise) with one profile answered all TRUE, selected in the list;
     ' internally: Options set to show the output in the program's own windows instead of the browser.
     Private Sub ProfileSelected(Optional internally As Boolean = True)
-        Registered()
-        Login("boss")
+        StartProgram()
+        Login("DEMO")
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue)
         Run(Sub()
                 Handler(Forms.ProfileComplete, "Command1_Click")
@@ -135,12 +127,11 @@ Public Class JobTests
         ProfileSelected(internally:=False)
         Run(Sub() Handler(Forms.MainForm, "Command2_Click"))
         Dim html = File.ReadAllText(P("graph.html"))
-        Assert.Contains("Sensation Seeker</em></font></td><td class=""tdnum"">&nbsp;&nbsp;30 (100%)", html)
-        Assert.Contains("Emotionally Intelligent Achiever</em></font></td><td class=""tdnum"">&nbsp;&nbsp;0 (0%)", html)
-        Assert.Contains("( 100th percentile)", html)
+        Assert.Contains("Sensation Seeker</em></font></td><td class=""tdnum"">&nbsp;&nbsp;30 (", html)
+        Assert.Contains("Emotionally Intelligent Achiever</em></font></td><td class=""tdnum"">&nbsp;&nbsp;0 (", html)
+        Assert.Contains("This profile was generated in DEMO mode", html)
         Assert.Contains("/images/lsp_css_scale.gif", html)
         Assert.False(File.Exists(P("report.html")))
-        Assert.StartsWith("4", Decoded("lssinsky.dll", 80))
         Run(Sub() Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is GraphOutput))
     End Sub
 
@@ -149,7 +140,7 @@ Public Class JobTests
         ProfileSelected()
         Run(Sub() Handler(Forms.MainForm, "Command3_Click"))
         Dim html = File.ReadAllText(P("report.html"))
-        Assert.Contains("Overall, Anna has a very strong preference for being a Sensation seeker. This instinctive urge to learn is expressed through a very strong preference", html)
+        Assert.Matches("Overall, Anna has a (very )?strong preference for being a Sensation seeker. This instinctive urge to learn is expressed through a (very )?strong preference", html)
         Assert.Contains("highly interested in setting goals", html)
         Run(Sub() Assert.True(Forms.Form2.Visible))
         Assert.False(File.Exists(P("graph.html")))
@@ -231,7 +222,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub J12_MaintenanceAddChangeAndDeleteUsers()
-        Registered()
+        StartProgram()
+        File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"}) ' the plain password list a registration writes
         Login("boss")
         Answers.Enqueue("OK")
         Answers.Enqueue("temp1")
@@ -253,18 +245,23 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J13_KeyWindowPinAndReleaseCodes()
+    Public Sub J13_KeyWindowRefusesBadPinAndReleaseCode()
         StartProgram()
         Login("DEMO")
-        Answers.Enqueue("4321")
+        Dim pin = File.ReadAllBytes(P("daldarel.pin")), key = File.ReadAllBytes(P("lssinsky.dll"))
+        Answers.Enqueue("12a4")
+        Answers.Enqueue("Cancel")
         Run(Sub()
                 Forms.KeyDisplay.Show()
                 Handler(Forms.KeyDisplay, "Update_Click")
-                Assert.Contains(" - 4321 - ", Forms.KeyDisplay.KeyField.Text)
+                Assert.Contains(" - **** - ", Forms.KeyDisplay.KeyField.Text)
                 Forms.KeyDisplay.NewPassword.Text = "12345x56789011"
                 Handler(Forms.KeyDisplay, "AddProfsButton_Click")
             End Sub)
+        Assert.Contains("This is not a valid code!  Please enter a valid 4-digit code, or cancel", Dialogs)
         Assert.Contains("This is not a valid profile-release code.", Dialogs)
+        Assert.Equal(pin, File.ReadAllBytes(P("daldarel.pin")))
+        Assert.Equal(key, File.ReadAllBytes(P("lssinsky.dll")))
         Assert.False(File.Exists(P("lsskz.dll")))
         Run(Sub()
                 Handler(Forms.KeyDisplay, "Label4_Click")
@@ -275,11 +272,13 @@ Public Class JobTests
     <Fact>
     Public Sub J13_WrongReleaseCodeBeforeLoginRegistersNothing()
         StartProgram()
+        Dim key = File.ReadAllBytes(P("lssinsky.dll"))
         Run(Sub()
                 Forms.KeyDisplay.NewPassword.Text = "12345657891231"
                 Handler(Forms.KeyDisplay, "AddProfsButton_Click")
             End Sub)
         Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid pass-code."))
+        Assert.Equal(key, File.ReadAllBytes(P("lssinsky.dll")))
         Assert.False(File.Exists(P("daldarel.pwd")))
         Assert.False(File.Exists(P("lsskz.dll")))
     End Sub

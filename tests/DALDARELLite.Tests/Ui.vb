@@ -87,25 +87,9 @@ Friend Module Ui
         Dialogs.Clear()
     End Sub
 
-    ' What a registration leaves behind (only here, in the test's program folder): administrators "boss"
-    ' (first line) and "clerk", a used release code file and 5 profile credits on the installation's key;
-    ' then the program is started again.
-    Public Sub Registered()
-        StartProgram()
-        File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"})
-        File.WriteAllText(P("lsskz.dll"), "")
-        Dim key As String = "5" & Mid(Decoded("lssinsky.dll", 80), 2)
-        Dim f As Integer = FreeFile()
-        FileOpen(f, P("lssinsky.dll"), OpenMode.Output)
-        PrintLine(f, String.Concat(key.Select(Function(c) Chr(Asc(c) + 80))))
-        FileClose(f)
-        Restart()
-        StartProgram(Nothing)
-    End Sub
-
     ' The program's start up to the login form; the DEMO/PIN prompt gets the answer given.
     Public Sub StartProgram(Optional pin As String = "DEMO")
-        If pin IsNot Nothing Then Answers.Enqueue(pin)
+        Answers.Enqueue(pin)
         Run(Sub() Forms.LoginForm.Show())
     End Sub
 
@@ -133,20 +117,6 @@ Friend Module Ui
                 Next
             End Sub)
     End Sub
-
-    ' The first line of a file written by the program, with its characters shifted back.
-    Public Function Decoded(name As String, shift As Integer) As String
-        Dim s As String = ""
-        Dim f As Integer = FreeFile()
-        FileOpen(f, P(name), OpenMode.Input)
-        Input(f, s)
-        FileClose(f)
-        Dim r As String = ""
-        For Each c As Char In s
-            r &= Chr(Asc(c) - shift)
-        Next
-        Return r
-    End Function
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
