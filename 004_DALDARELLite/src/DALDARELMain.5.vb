@@ -218,13 +218,18 @@ Partial Module DALDARELMain
         rs = db.OpenRecordset(Querie)
         If rs.RecordCount > 0 Then
             rs.MoveFirst()
-            ' Each record overwrites expl_mat, so the last matching row wins. With no rows,
-            ' expl_mat keeps its earlier value.
+            ' Each record overwrites expl_mat, so the last matching row wins.
             Do
 
                 expl_mat = rs.Fields("expl_mat").Value
                 rs.MoveNext()
             Loop Until rs.EOF
+        Else
+            ' A password's first start makes its row, with the norm group in use; Options updates it.
+            rs.AddNew()
+            rs.Fields("Password").Value = Password
+            rs.Fields("expl_mat").Value = expl_mat
+            rs.Update()
         End If
 
         rs.Close()

@@ -220,6 +220,34 @@ Public Class JobTests
         Assert.NotEqual(university, indonesian)
     End Sub
 
+    ' The norm group chosen in Options is kept for the next start, shown there and used in its graph:
+    ' a Deep Learning score of 20 is at the 32nd percentile of US Doctors, the 76th of Workers (noise +-15).
+    <Fact>
+    Public Sub J11_NormGroupIsKeptForTheNextStart()
+        StartProgram()
+        Login("DEMO")
+        Run(Sub()
+                Handler(Forms.MainForm, "OptionsMenu_Click")
+                Forms.frmOptions.ComboJob.Text = "US Doctors"
+                Handler(Forms.frmOptions, "Command1_Click")
+            End Sub)
+        Restart()
+        StartProgram()
+        Login("DEMO")
+        Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue.Substring(0, 50) & Replace(Space(5), " ", "TTTFT"))
+        Run(Sub()
+                Handler(Forms.ProfileComplete, "Command1_Click")
+                Handler(Forms.MainForm, "OptionsMenu_Click")
+                Assert.Equal("US Doctors", Forms.frmOptions.ComboJob.Text)
+                Forms.MainForm.ClientData.SelectedIndex = 1
+                Handler(Forms.MainForm, "Command2_Click")
+            End Sub)
+        Dim html = File.ReadAllText(P("graph.html"))
+        Assert.Contains("Norm:</h3></td><td class=""rightColumn"">US Doctors", html)
+        Dim m = Text.RegularExpressions.Regex.Match(html, "Deep Learning Achiever</em></font></td><td class=""tdnum"">&nbsp;&nbsp;20 \((\d+)%")
+        Assert.InRange(CInt(m.Groups(1).Value), 17, 47)
+    End Sub
+
     <Fact>
     Public Sub J12_MaintenanceAddChangeAndDeleteUsers()
         StartProgram()
