@@ -5,6 +5,8 @@ Partial Class frmOptions
 		MyBase.New()
 		'This call is required by the Windows Form Designer.
 		InitializeComponent()
+		' As in VB6, reading a control of the form (the graph's and reports' norm) loads it first.
+		frmOptions_Load(Me, New System.EventArgs())
 	End Sub
 	'Form overrides dispose to clean up the component list.
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)

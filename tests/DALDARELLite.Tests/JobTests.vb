@@ -237,10 +237,10 @@ Public Class JobTests
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue.Substring(0, 50) & Replace(Space(5), " ", "TTTFT"))
         Run(Sub()
                 Handler(Forms.ProfileComplete, "Command1_Click")
-                Handler(Forms.MainForm, "OptionsMenu_Click")
-                Assert.Equal("US Doctors", Forms.frmOptions.ComboJob.Text)
                 Forms.MainForm.ClientData.SelectedIndex = 1
                 Handler(Forms.MainForm, "Command2_Click")
+                Handler(Forms.MainForm, "OptionsMenu_Click")
+                Assert.Equal("US Doctors", Forms.frmOptions.ComboJob.Text)
             End Sub)
         Dim html = File.ReadAllText(P("graph.html"))
         Assert.Contains("Norm:</h3></td><td class=""rightColumn"">US Doctors", html)
