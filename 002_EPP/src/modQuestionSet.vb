@@ -112,8 +112,7 @@ Partial Module modQuestionSet
 		Profiles.Fields("Last_QuestionSet").Value = last_questionset
 		Profiles.Fields("last_qtype").Value = last_qtype
 		Profiles.Fields("QuestionSetUsed").Value = AdministratorsPage.drpQuestionSetStnd.Text
-        ' A fresh row has no Display_Options unless the table supplies a default, so only an empty
-        ' field is set to True.
+        ' A Yes/No field is never Null: a fresh row reads False, so it is not set to True here.
         If IsDBNull(Profiles.Fields("Display_Options").Value) Then
             bDisplayOptions = True
             Profiles.Fields("Display_Options").Value = bDisplayOptions

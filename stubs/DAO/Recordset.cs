@@ -104,7 +104,7 @@ namespace DAO
         public void AddNew()
         {
             if (_table == null) throw ReadOnly();
-            _buffer = Enumerable.Repeat((object)DBNull.Value, _fields.Count + 1).ToArray();
+            _buffer = _fields.Select(f => f.JetType == DataTypeEnum.dbBoolean ? (object)0L : DBNull.Value).Append(DBNull.Value).ToArray();   // a Yes/No field is never Null
             _changed = new bool[_fields.Count];
             _editMode = 2;
         }
