@@ -191,6 +191,7 @@ Friend Class AdministratorsPage
 			ShortLong(2).Enabled = False
 			drpQuestionSet.Items.Clear()
 			drpQuestionSet.Text = ""
+			drpQuestionSetStnd.Text = rs.Fields("last_questionset").Value
 		Else
 			hold = False
 			Do While x <> ""
