@@ -153,7 +153,7 @@ Friend Class KeyDisplay
             On Error Resume Next 'ignore possible 'type mismatch' if erroneous data has been inserted
 
             newkey = Microsoft.VisualBasic.Left(NewPassword.Text, 6)
-            offset = Microsoft.VisualBasic.Right(NewPassword.Text, 1)
+            offset = Val(Microsoft.VisualBasic.Right(NewPassword.Text, 1))
             newkey = newkey & Mid(NewPassword.Text, 7 + offset, 6)
 
             If CheckKeycode = "9999" Or NewPassword.Text = "9999999999999" Then
@@ -244,10 +244,10 @@ Friend Class KeyDisplay
             Key = Mid(Key, offset + 1, 10)
 
             NewPass = NewPassword.Text 'extract the number of new profiles from credit-code
-            offset = Microsoft.VisualBasic.Right(NewPass, 1)
+            offset = Val(Microsoft.VisualBasic.Right(NewPass, 1))
             NewProf = Mid(NewPass, 7, offset)
             NewPass = Microsoft.VisualBasic.Left(NewPass, 6) & Mid(NewPass, 7 + offset, 6)
-            If offset = 0 Or NewPass Like "*[!0-9]*" Then
+            If offset = 0 Or Len(NewPass) < 12 Or NewPass Like "*[!0-9]*" Then
                 result = MsgBox("This is not a valid profile-release code.", 48, "Invalid Code")
                 FileClose(ff)
                 If MainForm.Visible = False Then
@@ -265,7 +265,7 @@ Friend Class KeyDisplay
             Do
                 tempp = Mid(NewPass, x, 1)
                 temp1 = Mid(NewPass, x + 1, 1)
-                If Mid(Key, Val(tempp), 1) <> temp1 Then
+                If Val(tempp) = 0 OrElse Mid(Key, Val(tempp), 1) <> temp1 Then
                     Flag = True
                 End If
 
@@ -440,7 +440,7 @@ Friend Class KeyDisplay
             Do
                 tempp = Mid(NewPass, x, 1)
                 temp1 = Mid(NewPass, x + 1, 1)
-                If Mid(Key, Val(tempp), 1) <> temp1 Then
+                If Val(tempp) = 0 OrElse Mid(Key, Val(tempp), 1) <> temp1 Then
                     Flag = True
                 End If
 
