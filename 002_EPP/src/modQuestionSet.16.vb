@@ -7,8 +7,9 @@ Imports System.Drawing.Printing
 Partial Module modQuestionSet
 	
 	''' <summary>
-	''' Loads the 21 norm tables (E1-E7, N1-N7, P1-P7) into paired value/norm arrays. Each table
-	''' file is named scale name + version suffix + subscale code, in a folder chosen by Qtype2.
+	''' Loads the 21 norm tables (E1-E7, N1-N7, P1-P7) into paired value/norm arrays and opens the
+	''' profiles for NewReplyTo into a local recordset. Each table file is named scale name + version
+	''' suffix + subscale code, in a folder chosen by Qtype2.
 	''' </summary>
 	Public Sub NormalizeSubsections()
 		Dim CurrentScale As String
@@ -30,6 +31,16 @@ Partial Module modQuestionSet
 		  If Qtype2 = "06" Then strNormDir = "\norms06\"
 		  If Qtype2 = "6" Then strNormDir = "\norms06\"
 		  If Qtype2 = "12" Then strNormDir = "\norms12\"
+		' Opens epp.mdb in shared mode with write access (Exclusive and ReadOnly both False).
+		Dim db As DAO.Database = DAODBEngine_definst.Workspaces(0).OpenDatabase(ProgramPath + "\epp.mdb", False, False)
+		Dim rs As DAO.Recordset
+		' Single quotes are doubled so NewReplyTo cannot end the SQL string early. The query
+		' matches the exact value or any ReplyTo that starts with it, since "*" is the Access LIKE
+		' wildcard.
+		Querie = "SELECT * FROM Profiles WHERE ReplyTo ='" + Replace(NewReplyTo, "'", "''") + "' or ReplyTo LIKE '" + Replace(NewReplyTo, "'", "''") + "*'"
+		' The recordset is stored in the local rs, so Profiles keeps the chosen profile that the
+		' analysis reads.
+		rs = db.OpenRecordset(Querie)
         ' Only versions 6 and 12 have their own folders. Version 20 and a cleared version both
         ' read from \norms\.
         If Qtype2 = "6" Then
