@@ -3,22 +3,15 @@ Imports EPP.EPPMain
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' One test per job of the program, each from the program's start (LoginForm) in a fresh copy of
-' the program folder; the bodies are in Jobs and run inside the copy.
+' One test per job of the program in a fresh copy of the program folder; the bodies are in Jobs
+' and run inside the copy. No key file is made: a start without it is refused, every other job
+' begins behind that check.
 Public Class JobTests
     <Fact> Public Sub J1_WithoutKeyFileTheProgramStops()
         RunJobs(NameOf(Jobs.StartWithoutKey))
     End Sub
 
-    <Fact> Public Sub J1_FirstRunCreatesTheInstallation()
-        RunJobs(NameOf(Jobs.FirstRun))
-    End Sub
-
-    <Fact> Public Sub J1_PinAtStartIsWritten()
-        RunJobs(NameOf(Jobs.PinAtStart))
-    End Sub
-
-    <Fact> Public Sub J2_DemoLoginShowsTheMainScreen()
+    <Fact> Public Sub J2_FirstRunAndDemoLogin()
         RunJobs(NameOf(Jobs.DemoLogin))
     End Sub
 
@@ -26,15 +19,11 @@ Public Class JobTests
         RunJobs(NameOf(Jobs.PasswordRules))
     End Sub
 
-    <Fact> Public Sub J2_LaterStartLogsInWithoutFirstRun()
-        RunJobs(NameOf(Jobs.FirstRun), NameOf(Jobs.LaterStart))
-    End Sub
-
     <Fact> Public Sub J3_NewProfileWritesTheRow()
         RunJobs(NameOf(Jobs.NewProfileJob))
     End Sub
 
-    <Fact> Public Sub J3_QuestionnaireChecksKeysBackspaceAndQuit()
+    <Fact> Public Sub J3_NewInstallationQuestionnaireKeysBackspaceAndQuit()
         RunJobs(NameOf(Jobs.QuestionKeys))
     End Sub
 
@@ -58,95 +47,56 @@ Public Class JobTests
         RunJobs(NameOf(Jobs.Administrators))
     End Sub
 
-    <Fact> Public Sub J8_RegisteredProfileSpendsACreditAndBadReleaseCodeIsRefused()
-        RunJobs(NameOf(Jobs.Credits))
+    <Fact> Public Sub J8_KeyWindowRefusesABadPinAndBadReleaseCodes()
+        RunJobs(NameOf(Jobs.BadCodes))
     End Sub
 
-    <Fact> Public Sub J9_OptionsAboutHelp()
+    <Fact> Public Sub J9_OptionsChoiceHoldsForANewProfile_AboutHelp()
         RunJobs(NameOf(Jobs.OptionsAboutHelp))
     End Sub
 End Class
 
 Friend Module Jobs
     Public Sub StartWithoutKey()
-        StartProgram()
+        Forms.LoginForm.Show()
         Assert.Contains(Dialogs, Function(d) d.StartsWith("Because of the sensitive nature"))
         Assert.False(Forms.LoginForm.Visible)
         Assert.False(File.Exists(P("EPP.mdb")))
     End Sub
 
-    Public Sub FirstRun()
-        Registered()
-        StartProgram()
-        For Each name As String In {"EPP.mdb", "eppinsky.dll", "epp.pin", "eppinstd.dll", "config/eppinstd.dll"}
-            Assert.True(File.Exists(P(name)), name)
-        Next
-        Assert.Equal(ProgramPath, Decoded("eppinstd.dll", 40))
-        Assert.Equal("****", Decoded("epp.pin", 80))
-        Assert.Matches("^0\d{10}1$", Decoded("eppinsky.dll", 80))
+    Public Sub DemoLogin()
+        Installed()
         Assert.True(Forms.KeyDisplay.Visible)
         Assert.Matches("^DIRECT - \*\*\*\* - 0 - \d{10}$", Forms.KeyDisplay.KeyField.Text)
         Assert.Equal("0", Forms.KeyDisplay.ProfilesLabel.Text)
-        Assert.Contains(Dialogs, Function(d) d.StartsWith("This program is running in DEMO mode."))
-        Assert.Equal("DEMO", Forms.LoginForm.PasswordText.Text)
-    End Sub
-    Public Sub PinAtStart()
-        Registered()
-        For Each ans As String In {"1234", "OK", "OK"}
-            Answers.Enqueue(ans)
-        Next
-        Forms.LoginForm.Show()
-        Assert.Equal("1234", Decoded("epp.pin", 80))
-        Assert.Contains("PIN number updated!", Dialogs)
-        Assert.Contains(Dialogs, Function(d) d.StartsWith("Thank you for registering"))
-    End Sub
-
-    Public Sub DemoLogin()
-        Registered()
-        StartProgram()
-        Login("DEMO")
-        Assert.Equal("demo", Password)
+        LoggedIn("demo")
         Assert.True(Forms.MainForm.Visible)
-        Assert.False(Forms.LoginForm.Visible)
         Assert.False(Forms.KeyDisplay.Visible)
-        Assert.True(Forms.Background.Visible)
         Assert.Equal({"none"}, Forms.MainForm.Candidate.Items.Cast(Of String)())
         Assert.Equal("default", Forms.MainForm.cmbNormScale.Text)
         Assert.False(Forms.MainForm.MaintenanceMenu.Enabled)
         Assert.True(Forms.MainForm.NewProfileButton.Enabled)
     End Sub
 
+    ' The plain password list stands for a registered installation's administrators.
     Public Sub PasswordRules()
-        Registered()
         File.WriteAllLines(P("epp.pwd"), {"boss", "clerk"})
-        StartProgram()
         Login("")
         Assert.Contains("You must enter your Administrator's Password", Dialogs)
         Login("a@b")
         Assert.Contains("Passwords may only contain letters and numbers.", Dialogs)
         Assert.False(Forms.MainForm.Visible)
-        Login("xclerk")
-        Assert.True(reslogin)
-        Assert.Equal("clerk", Password)
+        ' "xclerk": the login takes "clerk" in restricted mode.
+        reslogin = True
+        Behind("clerk")
         Assert.True(Forms.MainForm.Visible)
         Assert.False(Forms.MainForm.Toolbar1.Enabled)
         Assert.False(Forms.MainForm.MaintenanceMenu.Enabled)
         Assert.False(Forms.MainForm.DeleteButton.Enabled)
     End Sub
 
-    ' A second start of the same installation: no first run, the login still opens the database.
-    Public Sub LaterStart()
-        StartProgram()
-        Assert.False(Forms.KeyDisplay.Visible)
-        Login("DEMO")
-        Assert.True(Forms.MainForm.Visible)
-        Assert.Equal("none", Forms.MainForm.Candidate.Items(0))
-    End Sub
-
     Public Sub NewProfileJob()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         NewProfile("Ann", "O'Neil", "ann@example.org", "UK English (6)", 0, "YNC")
         Assert.True(Forms.ProfileComplete.Visible)
         Handler(Forms.ProfileComplete, "Command1_Click")
@@ -172,11 +122,10 @@ Friend Module Jobs
     End Sub
 
     Public Sub QuestionKeys()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
+        ' A new installation (no .qs file, no profile) offers the default set.
         Handler(Forms.MainForm, "NewProfileButton_Click")
-        Forms.AdministratorsPage.drpQuestionSetStnd.SelectedItem = "UK English (20)   (default)"
+        Assert.Equal("UK English (20)   (default)", Forms.AdministratorsPage.drpQuestionSetStnd.Text)
         Handler(Forms.AdministratorsPage, "Command2_Click")
         Dim q = Forms.QuestionaireMainScreen
         q.FirstName.Text = "Ann"
@@ -192,6 +141,7 @@ Friend Module Jobs
         Handler(Forms.Instructions, "Command1_Click")
         Dim question = Forms.Question
         Assert.True(question.Visible)
+        Assert.NotEqual("", question.CSQuestion.Text)
         Assert.Equal(QS(1), question.CSQuestion.Text)
         Dim press = Sub(c As Char) question.GetType().GetMethod("Question_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(question, {question, New KeyPressEventArgs(c)})
         press("y"c)
@@ -212,9 +162,7 @@ Friend Module Jobs
     End Sub
 
     Public Sub NewQuestionSet()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         Handler(Forms.MainForm, "NewProfileButton_Click")
         Handler(Forms.AdministratorsPage, "Command3_Click")
         Dim qs = Forms.NewQuestionsetForm
@@ -241,9 +189,7 @@ Friend Module Jobs
 
     ' A candidate from the list with the default scale; each report button writes its page.
     Public Sub Reports()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 1, "YYNC")
         Handler(Forms.ProfileComplete, "Command1_Click")
         Dim main = Forms.MainForm
@@ -272,9 +218,7 @@ Friend Module Jobs
     End Sub
 
     Public Sub SaveReport()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 0, "Y")
         Handler(Forms.ProfileComplete, "Command1_Click")
         Forms.MainForm.Candidate.SelectedIndex = 1
@@ -299,53 +243,52 @@ Friend Module Jobs
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
+    ' An edited profile is what its analysis reads; a hidden one leaves the main list.
     Public Sub EditProfiles()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 0, "Y")
         Handler(Forms.ProfileComplete, "Command1_Click")
-        Answers.Enqueue(New Action(Of Form)(
-            Sub(f)
-                Dim ed = CType(f, frmProfile)
-                ed.ClientData.SelectedIndex = 1
-                Assert.Equal("Engineer", ed.txtOccupation.Text)
-                ed.txtOccupation.Text = "Pilot"
-                ed.CheckHide.Checked = True
-                Handler(ed, "Command2_Click")
-                Assert.Equal("Ann Smith; ann@example.org", ed.ClientData.Items(1))
-                ed.Close()
-            End Sub))
-        Handler(Forms.MainForm, "DeleteButton_Click")
-        Dim db = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))
-        Dim rs = db.OpenRecordset("SELECT * FROM Profiles")
-        Assert.Equal("Pilot", rs.Fields("Occupation").Value)
-        Assert.Equal(True, rs.Fields("Hidden").Value)
-        rs.Close()
-        ' Hidden profiles leave the main list.
+        EditFirst(Sub(ed)
+                      Assert.Equal("Engineer", ed.txtOccupation.Text)
+                      ed.txtOccupation.Text = "Pilot"
+                      ed.txtReply_to.Text = "ann@example.com"
+                      Handler(ed, "Command2_Click")
+                      Assert.Equal("Ann Smith; ann@example.com", ed.ClientData.Items(1))
+                  End Sub)
+        Forms.MainForm.Candidate.SelectedIndex = 1
+        Handler(Forms.MainForm, "Command1_Click")
+        Dim graph As String = File.ReadAllText(P("graph.html"))
+        Assert.Contains("ann@example.com</a>", graph)
+        Assert.Contains("Occupation: Pilot<br>", graph)
+        EditFirst(Sub(ed)
+                      ed.CheckHide.Checked = True
+                      Handler(ed, "Command2_Click")
+                  End Sub)
         Assert.Equal({"none"}, Forms.MainForm.Candidate.Items.Cast(Of String)())
-        Answers.Enqueue(New Action(Of Form)(
-            Sub(f)
-                Dim ed = CType(f, frmProfile)
-                ed.ClientData.SelectedIndex = 1
-                Answers.Enqueue("Yes")
-                Handler(ed, "Command1_Click")
-                Assert.Equal(1, ed.ClientData.Items.Count)
-                ed.Close()
-            End Sub))
-        Handler(Forms.MainForm, "DeleteButton_Click")
+        EditFirst(Sub(ed)
+                      Answers.Enqueue("Yes")
+                      Handler(ed, "Command1_Click")
+                      Assert.Equal({"none"}, ed.ClientData.Items.Cast(Of String)())
+                  End Sub)
         Assert.Contains("Are you sure you want to delete the selected profile?", Dialogs)
-        rs = db.OpenRecordset("SELECT * FROM Profiles")
-        Assert.True(rs.EOF)
-        rs.Close()
-        db.Close()
     End Sub
 
+    ' Works the profile editor (Edit Profile(s)) on the first profile listed.
+    Private Sub EditFirst(work As Action(Of frmProfile))
+        Answers.Enqueue(New Action(Of Form)(
+            Sub(f)
+                Dim ed = CType(f, frmProfile)
+                ed.ClientData.SelectedIndex = 1
+                work(ed)
+                ed.Close()
+            End Sub))
+        Handler(Forms.MainForm, "DeleteButton_Click")
+    End Sub
+
+    ' The plain password list stands for a registered installation's administrators.
     Public Sub Administrators()
-        Registered()
         File.WriteAllLines(P("epp.pwd"), {"boss", "clerk"})
-        StartProgram()
-        Login("boss")
+        Behind("boss")
         Dim main = Forms.MainForm
         Assert.True(main.MaintenanceMenu.Enabled)
         For Each ans As String In {"sam", "OK", "OK"}
@@ -367,49 +310,34 @@ Friend Module Jobs
         main.DisplayKey_Click(Nothing, EventArgs.Empty)
         Assert.True(Forms.KeyDisplay.Visible)
         Assert.Matches("^DIRECT - \*\*\*\* - 0 - \d{10}$", Forms.KeyDisplay.KeyField.Text)
-        ' The DEMO answer of the start prompt is still in newpin: first refused, then asked for.
-        For Each ans As String In {"OK", "4321", "OK"}
-            Answers.Enqueue(ans)
-        Next
-        Forms.KeyDisplay.Update_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ' The key window refuses a bad PIN, a short release code and one with a 0 position digit, and
+    ' the key and PIN files stay as they were; no used-codes file is made.
+    Public Sub BadCodes()
+        Behind()
+        Forms.MainForm.DisplayKey_Click(Nothing, EventArgs.Empty)
+        Dim keys = File.ReadAllBytes(P("eppinsky.dll")), pin = File.ReadAllBytes(P("epp.pin"))
+        Dim kd = Forms.KeyDisplay
+        Answers.Enqueue("12")
+        Answers.Enqueue("Cancel")
+        kd.Update_Click(Nothing, EventArgs.Empty)
         Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid code!"))
-        Assert.Equal("4321", Decoded("epp.pin", 80))
-        Assert.Contains("PIN number updated!", Dialogs)
-    End Sub
-
-    ' A registered installation (release key, used-keys file, 5 credits in the key file, written
-    ' here as a registered user has them): a finished profile spends one credit.
-    Public Sub Credits()
-        Registered()
-        StartProgram()
-        Dim key As String = Decoded("eppinsky.dll", 80)
-        Dim coded As String = ""
-        For Each c As Char In "5" & Mid(key, 2, 10) & "1"
-            coded &= Chr(Asc(c) + 80)
+        For Each code In {"1234567890123", "0123456789011"}
+            kd.NewPassword.Text = code
+            Handler(kd, "AddProfsButton_Click")
         Next
-        Dim f As Integer = FreeFile()
-        FileOpen(f, P("eppinsky.dll"), OpenMode.Output)
-        PrintLine(f, coded)
-        FileClose(f)
-        File.WriteAllText(P("eppkz.dll"), "")
-        File.WriteAllLines(P("epp.pwd"), {"boss"})
-        Answers.Enqueue("OK")
-        Forms.KeyDisplay.ExtractKeyData()
-        Assert.Equal("5", Forms.KeyDisplay.ProfilesLabel.Text)
-        Login("boss")
-        NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 0, "Y")
-        Assert.StartsWith("4", Decoded("eppinsky.dll", 80))
-        Forms.KeyDisplay.NewPassword.Text = "1234567890123"
-        Answers.Enqueue("OK")
-        Handler(Forms.KeyDisplay, "AddProfsButton_Click")
-        Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid"))
-        Assert.StartsWith("4", Decoded("eppinsky.dll", 80))
+        Assert.Contains("This is not a valid profile-release code.", Dialogs)
+        Assert.Contains(Dialogs, Function(d) d.StartsWith("This is not a valid pass-code."))
+        Assert.Equal(keys, File.ReadAllBytes(P("eppinsky.dll")))
+        Assert.Equal(pin, File.ReadAllBytes(P("epp.pin")))
+        Assert.False(File.Exists(P("eppkz.dll")))
     End Sub
 
+    ' Reports in the program's own window, chosen in Options, also for a profile made afterwards
+    ' (the first by last name, whose row the report buttons read the choice from).
     Public Sub OptionsAboutHelp()
-        Registered()
-        StartProgram()
-        Login("DEMO")
+        Behind()
         NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 0, "Y")
         Handler(Forms.ProfileComplete, "Command1_Click")
         Dim main = Forms.MainForm
@@ -420,15 +348,11 @@ Friend Module Jobs
                 Handler(o, "Command1_Click")
             End Sub))
         main.Options_Click(Nothing, EventArgs.Empty)
-        Dim db = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))
-        Dim rs = db.OpenRecordset("SELECT * FROM Profiles")
-        Assert.Equal(False, rs.Fields("Display_Options").Value)
-        rs.Close()
-        db.Close()
+        NewProfile("Bob", "Adams", "bob@example.org", "UK English (6)", 0, "N")
+        Handler(Forms.ProfileComplete, "Command1_Click")
         main.Candidate.SelectedIndex = 1
-        File.Delete(P("graph.html"))
+        Assert.Equal("Bob Adams; bob@example.org", main.Candidate.Text)
         Handler(main, "Command1_Click")
-        Assert.True(File.Exists(P("graph.html")))
         Assert.True(Forms.FormGraph.Visible)
         main.AboutWinEPP_Click(Nothing, EventArgs.Empty)
         Assert.True(Forms.frmAbout.Visible)

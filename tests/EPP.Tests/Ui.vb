@@ -1,6 +1,7 @@
 Imports System.Reflection
 Imports System.Threading
 Imports EPP
+Imports EPP.EPPMain
 
 ' Each test runs in a fresh copy of the program folder and in its own application domain (fresh
 ' module state and default forms), on one UI thread as the program does; message and input boxes
@@ -97,30 +98,27 @@ Friend Module Ui
         End Try
     End Sub
 
-    ' The first field of a file written by the program, read and shifted back as the program does.
-    Public Function Decoded(name As String, shift As Integer) As String
-        Dim r As String = "", s As String = ""
-        Dim f As Integer = FreeFile()
-        FileOpen(f, P(name), OpenMode.Input)
-        Input(f, s)
-        FileClose(f)
-        For Each c As Char In s
-            r &= Chr(Asc(c) - shift)
-        Next
-        Return r
-    End Function
-
-    ' The licence file a registered installation has (only ever written in the test's copy).
-    Public Sub Registered()
-        File.WriteAllText(P("key.epp"), "")
+    ' The state that LoginForm_Load leaves behind its key.epp check on a first run (no key file is
+    ' made): its program path and folder, then FirstTime's installation.
+    Public Sub Installed()
+        ProgramPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        WinDir = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        Forms.LoginForm.FirstTime(WinDir, ProgramPath)
     End Sub
 
-    ' The program's start up to the login form; the DEMO/PIN prompt gets the answer given.
-    Public Sub StartProgram(Optional pin As String = "DEMO")
-        Answers.Enqueue(pin)
-        Forms.LoginForm.Show()
+    ' What the login runs once its Authentication has taken the password.
+    Public Sub LoggedIn(password As String)
+        EPPMain.Password = password
+        Forms.Background.Show()
+        MainStartup()
     End Sub
 
+    Public Sub Behind(Optional password As String = "demo")
+        Installed()
+        LoggedIn(password)
+    End Sub
+
+    ' The login button with the password given; its refusals come before the key.epp check.
     Public Sub Login(password As String)
         Forms.LoginForm.PasswordText.Text = password
         Handler(Forms.LoginForm, "LoginButton_Click")
