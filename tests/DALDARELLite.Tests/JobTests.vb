@@ -113,11 +113,10 @@ Public Class JobTests
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue)
         Run(Sub()
                 Handler(Forms.ProfileComplete, "Command1_Click")
-                If internally Then
-                    Handler(Forms.MainForm, "OptionsMenu_Click")
-                    Forms.frmOptions.Option1.Checked = True
-                    Handler(Forms.frmOptions, "Command1_Click")
-                End If
+                Handler(Forms.MainForm, "OptionsMenu_Click")
+                Forms.frmOptions.Option1.Checked = internally
+                Forms.frmOptions.Option2.Checked = Not internally
+                Handler(Forms.frmOptions, "Command1_Click")
                 Forms.MainForm.ClientData.SelectedIndex = 1
             End Sub)
     End Sub
