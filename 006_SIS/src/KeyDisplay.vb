@@ -330,7 +330,7 @@ OpenErr:
             Do
                 tempp = Mid(NewPass, impressMain.x, 1)
                 temp1 = Mid(NewPass, impressMain.x + 1, 1)
-                If Mid(Key, Val(tempp), 1) <> temp1 Then
+                If Val(tempp) = 0 OrElse Mid(Key, Val(tempp), 1) <> temp1 Then
                     Flag = True
                 End If
 
@@ -505,7 +505,7 @@ OpenErr:
             Do
                 tempp = Mid(NewPass, impressMain.x, 1)
                 temp1 = Mid(NewPass, impressMain.x + 1, 1)
-                If Mid(Key, Val(tempp), 1) <> temp1 Then
+                If Val(tempp) = 0 OrElse Mid(Key, Val(tempp), 1) <> temp1 Then
                     Flag = True
                 End If
 

@@ -354,12 +354,14 @@ Public Class JobTests
                        k.Update_Click(Nothing, EventArgs.Empty)
                        Assert.True(a.Has("This is not a valid code!"))
                    End Using
-                   ' a code whose check digits ask one key digit to be 1, 2, ... 6 at once
-                   k.NewPassword.Text = "111213051415162"
-                   Using a As New Answers("OK")
-                       Ui.Raise(k, "AddProfsButton_Click")
-                       Assert.True(a.Has("This is not a valid pass-code"))
-                   End Using
+                   ' a code whose check digits ask one key digit to be 1, 2, ... 6 at once, and one with a 0 position digit
+                   For Each code In {"111213051415162", "0123456789011"}
+                       k.NewPassword.Text = code
+                       Using a As New Answers("OK")
+                           Ui.Raise(k, "AddProfsButton_Click")
+                           Assert.True(a.Has("This is not a valid pass-code"))
+                       End Using
+                   Next
                    ' a code too short to hold the check digits, while the main screen is hidden, goes back to the login form
                    F.MainForm.Hide()
                    k.NewPassword.Text = "1232"
