@@ -40,6 +40,8 @@ namespace Microsoft.VisualBasic.PowerPacks
         }
 
         protected internal abstract void Paint(Graphics g);
+        internal abstract void Scale(SizeF f);
+        internal static int Scaled(int v, float f) { return (int)Math.Round(v * f); }
 
         protected override void Dispose(bool disposing)
         {
@@ -59,6 +61,10 @@ namespace Microsoft.VisualBasic.PowerPacks
         protected internal override void Paint(Graphics g)
         {
             using (var pen = MakePen()) if (pen != null) g.DrawLine(pen, x1, y1, x2, y2);
+        }
+        internal override void Scale(SizeF f)
+        {
+            x1 = Scaled(x1, f.Width); y1 = Scaled(y1, f.Height); x2 = Scaled(x2, f.Width); y2 = Scaled(y2, f.Height);
         }
     }
 
@@ -90,6 +96,10 @@ namespace Microsoft.VisualBasic.PowerPacks
                     var o = new Rectangle(r.X + w / 2, r.Y + w / 2, Math.Max(0, r.Width - w), Math.Max(0, r.Height - w));
                     g.DrawRectangle(pen, o);
                 }
+        }
+        internal override void Scale(SizeF f)
+        {
+            bounds = new Rectangle(Scaled(bounds.X, f.Width), Scaled(bounds.Y, f.Height), Scaled(bounds.Width, f.Width), Scaled(bounds.Height, f.Height));
         }
     }
 
@@ -136,6 +146,14 @@ namespace Microsoft.VisualBasic.PowerPacks
         public ShapeCollection Shapes { get { return shapes; } }
 
         protected override void SetVisibleCore(bool value) { base.SetVisibleCore(false); }
+
+        // The form's auto-scaling places and sizes the shapes with the form's controls.
+        protected override void ScaleControl(SizeF factor, BoundsSpecified specified)
+        {
+            foreach (var s in shapes.ToArray()) s.Scale(factor);
+            base.ScaleControl(factor, specified);
+            Repaint();
+        }
 
         internal void Repaint() { if (host != null) host.Invalidate(); }
 
