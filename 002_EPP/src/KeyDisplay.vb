@@ -2,6 +2,8 @@ Friend Class KeyDisplay
     Inherits System.Windows.Forms.Form
     Sub KeyDisplay_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
+        ' Mono draws only whole lines of a label's text: the count's box holds one line of its font.
+        ProfilesLabel.Height = ProfilesLabel.Font.Height
         Me.Refresh()
         Call ExtractKeyData()
     End Sub

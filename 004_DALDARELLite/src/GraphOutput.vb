@@ -30,6 +30,8 @@ Friend Class GraphOutput
 
     Private Sub GraphOutput_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Label9.Text = frmOptions.ComboJob.Text
+        ' Mono draws only whole lines of a label's text: the norm's label holds one line of its font.
+        Label9.Height = Label9.Font.Height
     End Sub
 
     Private Sub GraphOutput_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

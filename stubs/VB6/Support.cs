@@ -23,6 +23,10 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
             try { using (var g = Graphics.FromHwnd(IntPtr.Zero)) { dpiX = g.DpiX; dpiY = g.DpiY; } }
             catch (Exception) { }
             if (dpiX <= 0) dpiX = 96; if (dpiY <= 0) dpiY = 96;
+            // The designers lay the forms out for Arial 8pt measuring 6x14; where this machine's fonts
+            // measure it otherwise the forms scale by the difference, and so do the twips that the code places on them.
+            using (var c = new ContainerControl { Font = new Font("Arial", 8f), AutoScaleMode = AutoScaleMode.Font })
+            { var m = c.CurrentAutoScaleDimensions; dpiX *= m.Width / 6; dpiY *= m.Height / 14; }
         }
 
         public static double TwipsToPixelsX(double x) { Dpi(); return x * dpiX / TwipsPerInch; }
