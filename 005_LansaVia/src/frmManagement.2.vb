@@ -314,14 +314,10 @@ Partial Friend Class frmManagement
                 MenuControl = True
                 selUserMenu(MenuControl)
             End If
-            ' A new strip is built on each right-click. Adding the menu items moves them from any
-            ' earlier strip, since a ToolStripItem has one owner.
-            Dim cmnuUsers As New ContextMenuStrip()
-            With cmnuUsers
-                .Items.AddRange(New ToolStripItem() {mnuAddNewUser, mnuUserProperties, mnuUserEdit, mnuUserSep01, mnuUserDelete})
-            End With
-            lstUser.ContextMenuStrip = cmnuUsers
-            cmnuUsers.Show(lstUser, New Point(x, y))
+            ' The hidden AutoEdit menu's own drop-down pops up as the list's menu, freed first from
+            ' its hidden item, which has no place on screen to open from.
+            mnuAutoEdit.DropDown.OwnerItem = Nothing
+            mnuAutoEdit.DropDown.Show(lstUser, New Point(x, y))
         End If
     End Sub
 

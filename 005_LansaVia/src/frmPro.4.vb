@@ -316,12 +316,10 @@ Partial Friend Class frmPro
                 iTemp = 2 'One or more items are selected.
             End If
             Call modProfileManager.slctMenu(Index, iTemp)
-            Dim _contextMenu As New System.Windows.Forms.ContextMenuStrip
-            ' The same shared menu items are added to a new strip on every right click. Adding an
-            ' item to a strip takes it away from the strip that held it before.
-            _contextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {_mnuAddNew_0, _mnuAddNew_1, _mnuAddNew_2, mnuNewQ, _mnuCompare_0, _mnuCompare_1, _mnuCompare_2, _mnuCompare_3, _mnuRename_0, _mnuRename_1, _mnuRename_2, _mnuRemove_0, _mnuRemove_1, _mnuRemove_2, _mnuDelete_0, _mnuDelete_1, _mnuDelete_2, _mnuHide_0, _mnuHide_1, _mnuHide_2, _mnuHide_3, _mnuProperties_0, _mnuProperties_2, _mnuProperties_3, mnuSep08, _mnuShowHidden_0, _mnuShowHidden_1, _mnuShowHidden_2, _mnuShowHidden_3, mnuFix})
-            TList(Index).ContextMenuStrip = _contextMenu
-            _contextMenu.Show(TList(Index), New Point(eventArgs.x, eventArgs.y))
+            ' The hidden Auto Edit menu's own drop-down pops up as the list's menu, freed first from
+            ' its hidden item, which has no place on screen to open from.
+            mnuAutoEdit.DropDown.OwnerItem = Nothing
+            mnuAutoEdit.DropDown.Show(TList(Index), New Point(eventArgs.x, eventArgs.y))
         Else
             If (eventArgs.shift And 3) > 0 Then Exit Sub
             ' A drag is armed only when the press lands on a row that is already selected.

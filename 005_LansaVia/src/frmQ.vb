@@ -661,7 +661,7 @@ Friend Class frmQ
 		
 		With Me
 			' The form is sized to the whole primary screen.
-			.SetBounds(0, 0, VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width), VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height))
+			.SetBounds(0, 0, Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
 		End With
 		'UPGRADE_WARNING: Couldn't resolve default property of object picQ.Top. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		picQ.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Me.ClientRectangle.Height) - VB6.PixelsToTwipsY(picQ.Height)) \ 2)

@@ -55,7 +55,7 @@ Module modMDIMenu
         If LoginPasswordErr = 0 Then
             Dim sQue As String = "PARAMETERS [pUserName] Text ( 255 ); UPDATE [UserTable] SET [Active] = False WHERE [UserName] = [pUserName];"
             Dim qdUpd As dao.QueryDef = LSSDB.CreateQueryDef("", sQue)
-            qdUpd.Parameters("pUserName").Value = gUserRec.UName
+            qdUpd.Parameters("pUserName").Value = Trim(gUserRec.UName)
             qdUpd.Execute()
         End If
         CloseDatabase()

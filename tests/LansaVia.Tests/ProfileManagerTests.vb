@@ -41,10 +41,14 @@ Public Class ProfileManagerTests
                    Assert.Equal("Pat Kim", modProfileManager.CompProfileName)
                    Assert.Equal("Adults (default)", modProfileManager.CompWithName)
 
-                   ' rename in place
+                   ' rename in place, from the list's right-click menu
                    Dim k = Row(p.TList(0), "Pat Kim")
                    p.TList(0).ListIndex = k
-                   p.TList(0).set_ItemEditText(k, 2)
+                   Using New Answers("OK") ' the last profile can't be deleted
+                       Ui.Mouse(p.TList(0), "OnMouseDown", MouseButtons.Right, 40, 5)
+                   End Using
+                   Assert.True(p._mnuRename_0.Visible)
+                   p._mnuRename_0.PerformClick()
                    Answers.Find(Of TextBox)(p.TList(0)).First().Text = "Pat Kimber"
                    p.TList(0).set_ItemEditText(k, 1)
                    Assert.Equal({"Kimber"}, Ui.Rows("SELECT [LastName] FROM [ProfileTable] WHERE [FirstName] = 'Pat' ;"))

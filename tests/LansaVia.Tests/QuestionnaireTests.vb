@@ -25,6 +25,7 @@ Public Class QuestionnaireTests
     Shared ReadOnly AnswerAll As Action(Of Form) =
         Sub(f)
             Dim q = CType(f, frmQ)
+            Assert.True(Screen.PrimaryScreen.Bounds.Contains(q.cmdQResponse(2).RectangleToScreen(q.cmdQResponse(2).ClientRectangle)), "Can't Decide is off the screen")
             Ui.Click(q.cmdQResponse(2))
             For i = 1 To 74
                 Ui.Click(q.cmdQResponse(0))

@@ -150,7 +150,9 @@ Public Class SupervisorTests
                            a.Saw("User GUEST Cannot Be Deleted")
                        End Using
                        SelectUser(f, "ANN")
-                       f.mnuUserDelete_Click(Nothing, EventArgs.Empty)
+                       Ui.Mouse(f.lstUser, "OnMouseDown", MouseButtons.Right, 40, 5)
+                       Assert.True(f.mnuUserDelete.Visible)
+                       f.mnuUserDelete.PerformClick()
                        Assert.Empty(Ui.Rows("SELECT [UserName] FROM [UserTable] WHERE [UserName] = 'ANN' ;"))
                        Assert.False(File.Exists(Path.Combine(Ui.Db, "ANN.Set")))
                        f.Close()

@@ -101,6 +101,11 @@ Friend Module Ui
         Application.DoEvents() : Application.RaiseIdle(EventArgs.Empty)
     End Sub
 
+    ''' <summary>A mouse press (what = "OnMouseDown") or double-click ("OnMouseDoubleClick") on a control, as the user's.</summary>
+    Sub Mouse(c As Control, what As String, button As MouseButtons, x As Integer, y As Integer, Optional clicks As Integer = 1)
+        GetType(Control).GetMethod(what, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(button, clicks, x, y, 0)})
+    End Sub
+
     ''' <summary>Ticks or clears a check box as a click would (setting Checked under Mono raises no CheckStateChanged).</summary>
     Sub Check(box As CheckBox, value As Boolean)
         If box.Checked <> value Then Click(box)
