@@ -37,7 +37,8 @@ Partial Module modPReport
         PragmatistNorm = rec.NmScore(3) : GOAlNorm = rec.NmScore(4)
 
         FileOpen(1, ProgramPath & "\report.html", OpenMode.Output)
-        PrintLine(1, "<html><head><title>Candidate Report of Learning Styles Profiler</title>")
+        ' FileOpen writes in the system's default encoding, which the page declares.
+        PrintLine(1, "<html><head><meta http-equiv='Content-Type' content='text/html; charset=" & System.Text.Encoding.Default.WebName & "'><title>Candidate Report of Learning Styles Profiler</title>")
         PrintLine(1, "<style type='text/css' media='print'>@import url('" + temp1 + "/css/print.css');</style>")
         PrintLine(1, "<style type='text/css' media='screen'>@import url('" + temp1 + "/css/default.css');</style>")
         PrintLine(1, "</head><body>")

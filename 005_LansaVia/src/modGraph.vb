@@ -184,6 +184,9 @@ Module modGraph
                 CurrentX = .lblTrait(J).Left
                 Gr.DrawString(.lblTrait(J).Text, FF, Brushes.Black, CurrentX, CurrentY)
 
+                ' The spoke from the centre to this axis's score, in its colour and width.
+                Gr.DrawLine(New Pen(.linLen(J).BorderColor, .linLen(J).BorderWidth), .linLen(J).X1 + Left_Renamed, .linLen(J).Y1 + Top_Renamed, .linLen(J).X2 + Left_Renamed, .linLen(J).Y2 + Top_Renamed)
+
                 If .chkShowLine(cpProLine).CheckState = CheckState.Checked Then
                     ' cPen is shared by every line, so its DashStyle must be set before each
                     ' DrawLine or the previous style carries over. Solid, dash, dash-dot and dot
@@ -252,7 +255,8 @@ Module modGraph
 
 
             'Print lines 4 -
-
+            ' The grid is cut to picBk's area, as on the screen.
+            Gr.SetClip(New Rectangle(Left_Renamed, Top_Renamed, .picBk.Width, .picBk.Height))
             For J = 0 To 21
 
                 X1 = .line4(J).X1 + Left_Renamed
@@ -278,6 +282,7 @@ Module modGraph
                 Gr.DrawLine(cPen, CurrentX, CurrentY, CurrentWidth, CurrentHeight)
 
             Next J
+            Gr.ResetClip()
 
             If .chkShowLine(cpProLine).CheckState = CheckState.Checked Then
                 X1 = .picKey.Left + .linProfile.X1
@@ -432,6 +437,8 @@ Module modGraph
         If frmP(iPFocus) Is Nothing Then frmP(iPFocus) = New frm2DPlot
         ' bmp2DPlot and Gr are module-wide and always belong to the newest plot. clrLines and
         ' drwLines both act on frmP(iPFocus) through them.
+        ' picH takes the plot's size, so the picture holds the names and the key.
+        frmP(iPFocus).picH.Size = frmP(iPFocus).pic2DPlot.Size
         bmp2DPlot = New Bitmap(frmP(iPFocus).picH.Width, frmP(iPFocus).picH.Height)
         Gr = Graphics.FromImage(bmp2DPlot)
 
@@ -470,18 +477,19 @@ Module modGraph
         setProfilePoints(NPR)
         ' Order matters here. The points above must be set before drawing. clrLines paints the
         ' background before drwLines draws on it. The name labels below are filled in before
-        ' drwLines prints them.
+        ' drwLines prints them, and the window is shown first, as drwLines prints only the labels
+        ' that are visible.
         clrLines()
         frmP(iPFocus).Tag = VB6.Format(iPFocus, "")
         frmP(iPFocus).lblPFirstName.Text = CPN
         frmP(iPFocus).lblTeamName.Text = CWN
-        drwLines()
 
         frmP(iPFocus).Text = "2D-Plot :" & PFNm(iPFocus)
 
         frmP(iPFocus).picBk.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         frmP(iPFocus).picBk.BackgroundImage = frmP(iPFocus).picBk.BackgroundImage
         frmP(iPFocus).Show()
+        drwLines()
 
         ' Plotting is true only while the plot is being built. It is cleared before DoEvents, so
         ' events handled there see the plot as finished.

@@ -598,11 +598,11 @@ Partial Module modPReport
     End Sub
 
     ''' <summary>
-    ''' Report types "S" and "C" get no conclusions at all. The comparison is case-sensitive, as in
-    ''' CheckAllLow.
+    ''' Report type "C" gets no conclusions at all; "S" keeps them, as its callers expect. The
+    ''' comparison is case-sensitive, as in CheckAllLow.
     ''' </summary>
     Public Sub SendConclusion()
-        If reporttype = "S" Or reporttype = "C" Then
+        If reporttype = "C" Then
 
 
         Else

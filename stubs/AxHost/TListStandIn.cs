@@ -337,6 +337,11 @@ namespace Stubs.ActiveX
 
         private void OnMouseDown(object sender, MouseEventArgs e)
         {
+            // As in VB6, the second press of a double-click raises DblClick only, not MouseDown.
+            if (e.Clicks > 1)
+            {
+                return;
+            }
             Host.Focus();
             EndEdit(true);
             // The program decides on the press from the selection as it was before it.
@@ -379,9 +384,11 @@ namespace Stubs.ActiveX
                 return;
             }
             Raise("ItemDblClick", row, Button(e.Button));
+            // A double-click on the picture raises PictureDblClick in place of DblClick.
             if (OnPicture(row, e.X))
             {
                 Raise("PictureDblClick");
+                return;
             }
             Raise("DblClick");
         }

@@ -105,9 +105,11 @@ Public Class ReportTests
                    Assert.Contains("Name:</h3></td><td class=""rightColumn"">Rita Rep", summary)
                    Assert.Contains("Summary", summary)
                    Assert.DoesNotContain("Conclusions", summary)
+                   Assert.Contains("charset=" & Text.Encoding.Default.WebName, summary) ' the encoding written
                    Assert.True(Global.LansaVia.My.MyProject.Forms.Form2.Visible)
                    Pro.mnuShortReport_Click(Nothing, EventArgs.Empty)
                    Assert.Contains("Summary", Report())
+                   Assert.Contains("Conclusions", Report())
                    Assert.DoesNotContain("PART 1", Report())
                    Pro.mnuLongReport_Click(Nothing, EventArgs.Empty)
                    Dim full = Report()
@@ -117,8 +119,10 @@ Public Class ReportTests
                    IO.File.Delete(Path.Combine(Ui.Folder, "report.html"))
                    Pro.mnuRefresh_Click(Nothing, EventArgs.Empty)
                    Dim l = Pro.TList(0)
-                   l.ListIndex = Enumerable.Range(0, l.ListCount).First(Function(i) l.get_List(i) = "Rita Rep")
-                   Ui.Raise(Pro, "Tlist_PictureDblClick", l)
+                   Dim y = (Math.Max(l.Font.Height, 16) + 2) * Enumerable.Range(0, l.ListCount).First(Function(i) l.get_List(i) = "Rita Rep") + 4
+                   Ui.Mouse(l, "OnMouseDown", MouseButtons.Left, 20, y)
+                   Ui.Mouse(l, "OnMouseDown", MouseButtons.Left, 20, y, 2)
+                   Ui.Mouse(l, "OnMouseDoubleClick", MouseButtons.Left, 20, y, 2)
                    Assert.Equal("Profile : Rita Rep", modGraph.frmG(modGraph.iGFocus).Graph1.GraphTitle)
                    Assert.Equal("Rita Rep", modGraph.frmP(modGraph.iPFocus).lblPFirstName.Text)
                    Assert.Contains("PART 5", Report())
@@ -215,6 +219,15 @@ Public Class ReportTests
                    Pro.mnu2DPlot_Click(Nothing, EventArgs.Empty)
                    Using New Answers(Answers.PickFile(Path.Combine(dir, "p.bmp")))
                        mdi.mnuSaveAnalysis_Click(Nothing, EventArgs.Empty)
+                   End Using
+                   ' the saved plot holds the person's name, the norm and the spokes, as the window shows them
+                   Dim pl = modGraph.frmP(modGraph.iPFocus)
+                   Using b As New Drawing.Bitmap(Path.Combine(dir, "p.bmp"))
+                       For Each c As Control In {pl.lblPFirstName, pl.lblTNormName}
+                           Assert.True(Enumerable.Range(0, c.Width * c.Height).Any(Function(i) b.GetPixel(c.Left + i Mod c.Width, c.Top + i \ c.Width).R < 128), c.Name)
+                       Next
+                       Dim s = pl.linLen(1)
+                       Assert.Equal(Drawing.Color.Yellow.ToArgb(), b.GetPixel(pl.picBk.Left + (s.X1 + s.X2) \ 2, pl.picBk.Top + (s.Y1 + s.Y2) \ 2).ToArgb())
                    End Using
                    Dim tn As modGraph.TNmType : tn.Initialize()
                    modNewReport.NewReport()
