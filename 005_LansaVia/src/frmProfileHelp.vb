@@ -16,10 +16,9 @@ Friend Class frmProfileHelp
 		Me.txtHelp.ReadOnly = True
 		Me.txtHelp.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
 		Me.txtHelp.Name = "txtHelp"
-		Me.txtHelp.Text = "The Profile Manager lists Profiles, Teams, User Norms and Fixed Norms." & vbCrLf & vbCrLf & _
-			"Right-click a list for its menu: New Questionnaire, Add New team or user norm, Compare, Rename, Remove, Delete, Hide, Show Hidden and Properties." & vbCrLf & vbCrLf & _
-			"Choose a person and a comparison group (a team or a norm) with Compare, a double-click, or by dragging them onto the status bar; the Analysis menu then offers the graph, the 2D plot and the reports." & vbCrLf & vbCrLf & _
-			"Drag profiles onto a team to add them, teams onto a user norm, and a norm onto a profile or team to compare with it." & vbCrLf & vbCrLf & _
+		Me.txtHelp.Text = "The Profile Manager lists the Profiles and the Fixed Norms." & vbCrLf & vbCrLf & _
+			"Right-click a list for its menu: New Questionnaire, Compare, Rename, Delete, Hide, Show Hidden and Properties." & vbCrLf & vbCrLf & _
+			"Choose a person and a norm with Compare, a double-click, or by dragging them onto the status bar; the Analysis menu then offers the graph, the 2D plot and the reports." & vbCrLf & vbCrLf & _
 			"Import Profile from .txt reads a text file of 90 lines per profile: line 6 last name, 7 first name, 9 category, 10 sex (F or M), 11 age, 12 to 86 the answers 2 (true), 1 (can't decide) or 0 (false)."
 		Me.cmdClose.Location = New System.Drawing.Point(312, 248)
 		Me.cmdClose.Size = New System.Drawing.Size(81, 25)

@@ -22,10 +22,13 @@ Friend Class mdiDALDAREL
     ''' disabled; Windows enables them again. Runs when the program is idle.
     ''' </summary>
     Private Sub EnableAfterDialog(ByVal sender As Object, ByVal e As EventArgs)
-        If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.Visible) Then Exit Sub
-        For Each f As Form In Application.OpenForms
-            If Not f.Enabled Then f.Enabled = True
-        Next
+        Dim F As Form
+        For Each F In Application.OpenForms
+            If F.Modal And F.Visible Then Exit Sub
+        Next F
+        For Each F In Application.OpenForms
+            If Not F.Enabled Then F.Enabled = True
+        Next F
     End Sub
 
     Private Sub mdiDALDAREL_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -302,12 +302,6 @@ Partial Module modPReport
                     UKUS = "emphasizing"
                 Case "counselling"
                     UKUS = "counseling"
-                Case "analysing"
-                    UKUS = "analyzing"
-                Case "generalise"
-                    UKUS = "generalize"
-                Case "neighbours"
-                    UKUS = "neighbors"
             End Select
         End If
 

@@ -313,17 +313,4 @@ Public Class ReportTests
         Assert.Equal(3, p.iTOdr(0))
         Assert.Equal("0123", modPReport.GetPrefPTrait(New Short() {10, 20, 30, 40, 50, 0}).TStr)
     End Sub
-
-    <Fact>
-    Sub UsSpellingOfEveryWordTheReportsPass()
-        Dim saved = modUserInformation.gUserRec.Language
-        modUserInformation.gUserRec.Language = modNewReport.cpUSLanguage
-        Try
-            Assert.Equal("analyzing", modPReport.UKUS("analysing"))
-            Assert.Equal("generalize", modPReport.UKUS("generalise"))
-            Assert.Equal("neighbors", modPReport.UKUS("neighbours"))
-        Finally
-            modUserInformation.gUserRec.Language = saved
-        End Try
-    End Sub
 End Class
