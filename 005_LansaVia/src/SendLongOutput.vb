@@ -96,7 +96,7 @@ Partial Module modPReport
 
         If bBrowser Then
             Try
-                Call System.Diagnostics.Process.Start(ProgramPath + "\report.html")
+                If ShellExecute(0, "open", ProgramPath + "\report.html", vbNullString, vbNullString, 1) <= 32 Then Throw New ComponentModel.Win32Exception(2)
             Catch ex As Exception
                 MessageBox.Show(ex.Message & vbCrLf & ex.ToString)
             End Try

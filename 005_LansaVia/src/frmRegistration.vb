@@ -123,7 +123,7 @@ Friend Class frmRegistration
 	
 	Private Sub pnlUrl_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles pnlUrl.ClickEvent
 		Try
-			Process.Start("http://www.brirolor.com/default.asp")
+			If ShellExecute(0, "open", "http://www.brirolor.com/default.asp", vbNullString, vbNullString, 1) <= 32 Then Throw New ComponentModel.Win32Exception(2)
 		Catch exc As Exception
 			' If no browser can be started, the full exception is shown and the dialog stays as it
 			' is.

@@ -439,6 +439,8 @@ Module modGraph
         ' drwLines both act on frmP(iPFocus) through them.
         ' picH takes the plot's size, so the picture holds the names and the key.
         frmP(iPFocus).picH.Size = frmP(iPFocus).pic2DPlot.Size
+        ' The earlier plot's Gr is let go with its bitmap, not left to a finalizer that may run after the bitmap's.
+        If Gr IsNot Nothing Then Gr.Dispose()
         bmp2DPlot = New Bitmap(frmP(iPFocus).picH.Width, frmP(iPFocus).picH.Height)
         Gr = Graphics.FromImage(bmp2DPlot)
 

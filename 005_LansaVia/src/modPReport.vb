@@ -302,6 +302,8 @@ Partial Module modPReport
                     UKUS = "emphasizing"
                 Case "counselling"
                     UKUS = "counseling"
+                Case Else
+                    UKUS = W
             End Select
         End If
 

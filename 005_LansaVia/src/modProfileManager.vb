@@ -198,7 +198,7 @@ Module modProfileManager
 
 	Public Sub setHelp()
 		Try
-			System.Diagnostics.Process.Start("http://www.support.example/softwaresupport.asp")
+			If ShellExecute(0, "open", "http://www.support.example/softwaresupport.asp", vbNullString, vbNullString, 1) <= 32 Then Throw New ComponentModel.Win32Exception(2)
 		Catch ex As Exception
 			MessageBox.Show(ex.Message & vbCrLf & ex.ToString())
 		End Try

@@ -470,11 +470,11 @@ Module modTeamReport
                 Intro = "Team (All):"
         End Select
 
-        ' Process.Start opens report.html with the shell's default handler. Any failure is shown
+        ' ShellExecute opens report.html with the shell's default handler. Any failure is shown
         ' to the user and not rethrown.
         If bBrowser Then
             Try
-                Call System.Diagnostics.Process.Start(ProgramPath + "\report.html")
+                If ShellExecute(0, "open", ProgramPath + "\report.html", vbNullString, vbNullString, 1) <= 32 Then Throw New ComponentModel.Win32Exception(2)
             Catch ex As Exception
                 MessageBox.Show(ex.Message & vbCrLf & ex.ToString)
             End Try

@@ -161,6 +161,7 @@ Public Class ReportTests
                        modPReport.PReport(modPReport.cpSummaryShortLong, "Rita", Norm, rec)
                        Dim us = modNewReport.frmR(modNewReport.iRFocus).rtbReport.Text
                        Assert.Contains("emphasized", us)
+                       Assert.Equal("analysing", modPReport.UKUS("analysing")) ' a word UKUS has no US form for stays
                        Assert.Contains(Format(Today, "dd MMMM yyyy"), us) ' the VB6 date format
                    Finally
                        modUserInformation.gUserRec.Language = saved

@@ -60,11 +60,23 @@ Public Class WindowTests
                    Assert.False(h.Visible)
                    Ui.Click(s.cmdUserSettings(1))
 
-                   ' Help opens the support page with the shell; this machine has no browser, so the error is shown
+                   ' Help hands the support page to the machine's opener (here one that notes what it is given)
+                   Dim bin = Path.Combine(Ui.Db, "opener"), opened = Path.Combine(Ui.Db, "opened")
+                   Directory.CreateDirectory(bin)
+                   File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+                   Shell("chmod +x """ & Path.Combine(bin, "xdg-open") & """", AppWinStyle.Hide, True)
+                   Dim path0 = Environment.GetEnvironmentVariable("PATH")
+                   Environment.SetEnvironmentVariable("PATH", bin & ":" & path0)
                    Using a As New Answers("OK")
                        mdi.mnuContents_Click(Nothing, EventArgs.Empty)
-                       Assert.Single(a.Seen)
+                       For i = 1 To 50
+                           If File.Exists(opened) Then Exit For
+                           Threading.Thread.Sleep(100)
+                       Next
+                       Assert.Empty(a.Seen)
                    End Using
+                   Environment.SetEnvironmentVariable("PATH", path0)
+                   Assert.Equal("http://www.support.example/softwaresupport.asp", File.ReadAllText(opened).Trim())
                    Using a As New Answers("Register Later")
                        mdi.mnuAboutDALDAREL_Click(Nothing, EventArgs.Empty)
                        a.Saw("To contact us")
