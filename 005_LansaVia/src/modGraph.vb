@@ -185,7 +185,9 @@ Module modGraph
                 Gr.DrawString(.lblTrait(J).Text, FF, Brushes.Black, CurrentX, CurrentY)
 
                 ' The spoke from the centre to this axis's score, in its colour and width.
-                Gr.DrawLine(New Pen(.linLen(J).BorderColor, .linLen(J).BorderWidth), .linLen(J).X1 + Left_Renamed, .linLen(J).Y1 + Top_Renamed, .linLen(J).X2 + Left_Renamed, .linLen(J).Y2 + Top_Renamed)
+                Using SpokePen As New Pen(.linLen(J).BorderColor, .linLen(J).BorderWidth)
+                    Gr.DrawLine(SpokePen, .linLen(J).X1 + Left_Renamed, .linLen(J).Y1 + Top_Renamed, .linLen(J).X2 + Left_Renamed, .linLen(J).Y2 + Top_Renamed)
+                End Using
 
                 If .chkShowLine(cpProLine).CheckState = CheckState.Checked Then
                     ' cPen is shared by every line, so its DashStyle must be set before each
