@@ -78,11 +78,11 @@ Friend Class frm2DPlot
 	
 	Private Sub frm2DPlot_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Me.Width = pic2DPlot.Width
-		' RegAlloc of -1 shows both warning labels and moves the plot down two label heights, e.g.
-		' the designer height of 18 gives 36.
+		' RegAlloc of -1 shows both warning labels and moves the plot below the second, e.g. to the
+		' designer's 23 + 18 = 41.
 		If gSuperRec.RegAlloc = -1 Then
-			pic2DPlot.Top = lblUnRegistered(0).Height * 2
-			picH.Top = lblUnRegistered(0).Height * 2
+			pic2DPlot.Top = lblUnRegistered(0).Bottom
+			picH.Top = lblUnRegistered(0).Bottom
 			lblUnRegistered(0).Visible = True
 			lblUnRegistered(1).Visible = True
 			'end of picturebox offset
@@ -125,8 +125,8 @@ Friend Class frm2DPlot
 		
 		' Repeats the Load layout so the warning offset is kept after resizing.
 		If gSuperRec.RegAlloc = -1 Then
-			pic2DPlot.Top = lblUnRegistered(0).Height * 2
-			picH.Top = lblUnRegistered(0).Height * 2
+			pic2DPlot.Top = lblUnRegistered(0).Bottom
+			picH.Top = lblUnRegistered(0).Bottom
 			lblUnRegistered(0).Visible = True
 			lblUnRegistered(1).Visible = True
 			pic2DPlot.Height = Me.ClientRectangle.Height + lblUnRegistered(0).Height * 2

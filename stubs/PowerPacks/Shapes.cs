@@ -142,15 +142,19 @@ namespace Microsoft.VisualBasic.PowerPacks
     {
         readonly ShapeCollection shapes;
         Control host;
-        public ShapeContainer() { shapes = new ShapeCollection(this); Visible = false; }
+        SizeF scale = new SizeF(1, 1);
+        public ShapeContainer() { shapes = new ShapeCollection(this); Visible = false; Compatibility.VB6.Support.FormScale = scale; }
         public ShapeCollection Shapes { get { return shapes; } }
 
         protected override void SetVisibleCore(bool value) { base.SetVisibleCore(false); }
 
-        // The form's auto-scaling places and sizes the shapes with the form's controls.
+        // The form's auto-scaling places and sizes the shapes with the form's controls; the twips that the code
+        // places on this form next take its scale.
         protected override void ScaleControl(SizeF factor, BoundsSpecified specified)
         {
             foreach (var s in shapes.ToArray()) s.Scale(factor);
+            scale = new SizeF(scale.Width * factor.Width, scale.Height * factor.Height);
+            Compatibility.VB6.Support.FormScale = scale;
             base.ScaleControl(factor, specified);
             Repaint();
         }

@@ -16,6 +16,7 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
     {
         const double TwipsPerInch = 1440.0;
         static double dpiX, dpiY;
+        static SizeF formScale;
 
         static void Dpi()
         {
@@ -23,16 +24,21 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
             try { using (var g = Graphics.FromHwnd(IntPtr.Zero)) { dpiX = g.DpiX; dpiY = g.DpiY; } }
             catch (Exception) { }
             if (dpiX <= 0) dpiX = 96; if (dpiY <= 0) dpiY = 96;
-            // The designers lay the forms out for Arial 8pt measuring 6x14; where this machine's fonts
-            // measure it otherwise the forms scale by the difference, and so do the twips that the code places on them.
-            using (var c = new ContainerControl { Font = new Font("Arial", 8f), AutoScaleMode = AutoScaleMode.Font })
-            { var m = c.CurrentAutoScaleDimensions; dpiX *= m.Width / 6; dpiY *= m.Height / 14; }
+            if (formScale.IsEmpty)
+                using (var c = new ContainerControl { Font = new Font("Arial", 8f), AutoScaleMode = AutoScaleMode.Font })
+                { var m = c.CurrentAutoScaleDimensions; formScale = new SizeF(m.Width / 6, m.Height / 14); }
         }
 
-        public static double TwipsToPixelsX(double x) { Dpi(); return x * dpiX / TwipsPerInch; }
-        public static double TwipsToPixelsY(double y) { Dpi(); return y * dpiY / TwipsPerInch; }
-        public static double PixelsToTwipsX(double x) { Dpi(); return x * TwipsPerInch / dpiX; }
-        public static double PixelsToTwipsY(double y) { Dpi(); return y * TwipsPerInch / dpiY; }
+        // Mono scales each form by the measure of its font against the designer's AutoScaleDimensions, and the twips
+        // that the code places on a form scale alike. The code places them on the form that it has just made; the forms
+        // where it places them beside designer positions (graphs and plots) hold shapes, whose container sets here
+        // the scale of its form. Before any, a form laid out for Arial 8pt (6x14).
+        internal static SizeF FormScale { set { formScale = value; } }
+
+        public static double TwipsToPixelsX(double x) { Dpi(); return x * dpiX * formScale.Width / TwipsPerInch; }
+        public static double TwipsToPixelsY(double y) { Dpi(); return y * dpiY * formScale.Height / TwipsPerInch; }
+        public static double PixelsToTwipsX(double x) { Dpi(); return x * TwipsPerInch / (dpiX * formScale.Width); }
+        public static double PixelsToTwipsY(double y) { Dpi(); return y * TwipsPerInch / (dpiY * formScale.Height); }
 
         public static string GetItemString(ComboBox list, int index)
         {

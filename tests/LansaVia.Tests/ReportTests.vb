@@ -85,6 +85,18 @@ Public Class ReportTests
                    Assert.Equal(Norm, p.lblTNormName.Text)
                    Assert.True(p.chkShowLine(0).Checked)
                    Assert.False(p.chkShowLine(1).Checked)
+                   ' each spoke runs from the grid's centre to its percentile on its axis: 1500 twips at 100 %,
+                   ' on the form's scale, where the grid spans 3600 twips
+                   Dim cx = p.line4(20).X1, cy = p.line4(21).Y1
+                   Dim kx = (p.line4(19).X1 - p.line4(10).X1) / 3600 * 15, ky = (p.line4(5).Y1 - p.line4(4).Y1) / 3600 * 15
+                   Dim axes = {0, 1, 1.201056516, 0.309016994, 0.837785252, -0.809016994, -0.837785252, -0.809016994, -1.201056516, 0.309016994}
+                   For j = 0 To 4
+                       Dim s = p.linLen(j), pc = CDbl(Global.LansaVia.My.MyProject.Forms.frmProfileDetails.lblNormScore(j).Text)
+                       Dim centre = If(j = 0, New Drawing.Point(s.X1, s.Y2), New Drawing.Point(s.X1, s.Y1)), tip = If(j = 0, New Drawing.Point(s.X1, s.Y1), New Drawing.Point(s.X2, s.Y2))
+                       Assert.InRange(centre.X - cx, -1, 1) : Assert.InRange(centre.Y - cy, -1, 1)
+                       Assert.InRange(tip.X - cx - pc * axes(2 * j) * kx, -2, 2) : Assert.InRange(tip.Y - cy - pc * axes(2 * j + 1) * ky, -2, 2)
+                   Next
+                   Assert.True(p.pic2DPlot.Top >= p.lblUnRegistered(0).Bottom, "the unregistered warning's second line stays whole")
                    Compare("Rita", "RepTeam", True)
                    Pro.mnu2DPlot_Click(Nothing, EventArgs.Empty)
                    p = modGraph.frmP(modGraph.iPFocus)
