@@ -139,6 +139,7 @@ Friend Class Answers
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 50}
     Private busy As Boolean
+    Private candidate As Form
 
     Sub New(ParamArray answers() As Object)
         replies = New Queue(Of Object)(answers)
@@ -150,6 +151,9 @@ Friend Class Answers
         If busy Then Exit Sub
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If box Is Nothing Then Exit Sub
+        ' A box is answered on its second tick: the first may come from a DoEvents in its own showing code.
+        If box IsNot candidate Then candidate = box : Exit Sub
+        candidate = Nothing
         ' The reply runs after this tick returns: it may open the next box.
         busy = True
         Dim message = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
