@@ -549,7 +549,7 @@ namespace TListProLibCtl {
     }
     
     /// <summary>
-    /// These pointer values are passed to the control as plain integers. Custom is 16.
+    /// These pointer values are passed to the control as plain integers. Custom is 99.
     /// </summary>
     public enum EMousePointer {
         
@@ -585,7 +585,7 @@ namespace TListProLibCtl {
         
         SizeAll = 15,
         
-        Custom = 16,
+        Custom = 99,
     }
     
     public enum EViewStyle {
