@@ -1,5 +1,5 @@
 ''' <summary>
-''' Graphs, 2D plots, profile and team reports, save, print and norm properties (issue 10), run from
+''' Graphs, 2D plots, profile and team reports, save, print and norm properties, run from
 ''' the program's start through the Profile Manager's handlers on profiles written to its database.
 ''' </summary>
 Public Class ReportTests
