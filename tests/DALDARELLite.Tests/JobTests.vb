@@ -12,7 +12,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J1_StartCreatesDatabaseKeyPinAndInstallFiles()
+    Public Sub StartCreatesDatabaseKeyPinAndInstallFiles()
         StartProgram()
         For Each name In {"LSP_Lite.mdb", "lssinsky.dll", "daldarel.pin", "lssinstd.dll"}
             Assert.True(File.Exists(P(name)), name)
@@ -30,7 +30,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J2_InvalidPinStaysInDemo()
+    Public Sub InvalidPinStaysInDemo()
         StartProgram()
         Dim pin = File.ReadAllBytes(P("daldarel.pin"))
         Restart()
@@ -41,7 +41,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J3_DemoLoginShowsMainForm()
+    Public Sub DemoLoginShowsMainForm()
         StartProgram()
         Login("DEMO")
         Run(Sub()
@@ -55,7 +55,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J3_FirstAdministratorGetsMaintenance_RestrictedAndBadPasswordsDoNot()
+    Public Sub FirstAdministratorGetsMaintenance_RestrictedAndBadPasswordsDoNot()
         StartProgram()
         File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"}) ' the plain password list a registration writes
         Login("a@b")
@@ -74,7 +74,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J4_QuestionnaireWritesProfile()
+    Public Sub QuestionnaireWritesProfile()
         StartProgram()
         Login("DEMO")
         Questionnaire("Anna", "O'Neil", "anna@example.org", AllTrue.Substring(0, 74) & "F")
@@ -93,7 +93,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J4_MissingNameAndDuplicateAreRefused()
+    Public Sub MissingNameAndDuplicateAreRefused()
         StartProgram()
         Login("DEMO")
         Questionnaire("Anna", "", "anna@example.org", "")
@@ -122,7 +122,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J5_J6_GraphScoresTheProfileForTheBrowser()
+    Public Sub GraphScoresTheProfileForTheBrowser()
         ProfileSelected(internally:=False)
         Run(Sub() Handler(Forms.MainForm, "Command2_Click"))
         Dim html = File.ReadAllText(P("graph.html"))
@@ -135,7 +135,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J7_ReportIsWrittenAndShown()
+    Public Sub ReportIsWrittenAndShown()
         ProfileSelected()
         Run(Sub() Handler(Forms.MainForm, "Command3_Click"))
         Dim html = File.ReadAllText(P("report.html"))
@@ -146,7 +146,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J8_GraphAndReport()
+    Public Sub GraphAndReport()
         ProfileSelected()
         Run(Sub() Handler(Forms.MainForm, "Command1_Click"))
         Assert.True(File.Exists(P("graph.html")))
@@ -155,7 +155,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J9_GraphPrintsInColourAndBlackAndWhite()
+    Public Sub GraphPrintsInColourAndBlackAndWhite()
         ProfileSelected()
         Dim pdfDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir).Length, 0)
@@ -175,7 +175,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J10_EditHideAndDeleteProfile()
+    Public Sub EditHideAndDeleteProfile()
         ProfileSelected()
         Run(Sub()
                 Dim f = Forms.frmProfile
@@ -200,7 +200,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J11_OptionsChooseNormGroup()
+    Public Sub OptionsChooseNormGroup()
         StartProgram()
         Login("DEMO")
         Dim university As Short, indonesian As Short
@@ -222,7 +222,7 @@ Public Class JobTests
     ' The norm group chosen in Options is kept for the next start, shown there and used in its graph:
     ' a Deep Learning score of 20 is at the 32nd percentile of US Doctors, the 76th of Workers (noise +-15).
     <Fact>
-    Public Sub J11_NormGroupIsKeptForTheNextStart()
+    Public Sub NormGroupIsKeptForTheNextStart()
         StartProgram()
         Login("DEMO")
         Run(Sub()
@@ -248,7 +248,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J12_MaintenanceAddChangeAndDeleteUsers()
+    Public Sub MaintenanceAddChangeAndDeleteUsers()
         StartProgram()
         File.WriteAllLines(P("daldarel.pwd"), {"boss", "clerk"}) ' the plain password list a registration writes
         Login("boss")
@@ -272,7 +272,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J13_KeyWindowRefusesBadPinAndReleaseCode()
+    Public Sub KeyWindowRefusesBadPinAndReleaseCode()
         StartProgram()
         Login("DEMO")
         Dim pin = File.ReadAllBytes(P("daldarel.pin")), key = File.ReadAllBytes(P("lssinsky.dll"))
@@ -297,7 +297,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J13_WrongReleaseCodeBeforeLoginRegistersNothing()
+    Public Sub WrongReleaseCodeBeforeLoginRegistersNothing()
         StartProgram()
         Dim key = File.ReadAllBytes(P("lssinsky.dll"))
         Run(Sub()
@@ -311,7 +311,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J14_AboutAndVideoMessage()
+    Public Sub AboutAndVideoMessage()
         StartProgram()
         Login("DEMO")
         Run(Sub()

@@ -7,51 +7,51 @@ Imports EPP.EPPMain
 ' and run inside the copy. No key file is made: a start without it is refused, every other job
 ' begins behind that check.
 Public Class JobTests
-    <Fact> Public Sub J1_WithoutKeyFileTheProgramStops()
+    <Fact> Public Sub WithoutKeyFileTheProgramStops()
         RunJobs(NameOf(Jobs.StartWithoutKey))
     End Sub
 
-    <Fact> Public Sub J2_FirstRunAndDemoLogin()
+    <Fact> Public Sub FirstRunAndDemoLogin()
         RunJobs(NameOf(Jobs.DemoLogin))
     End Sub
 
-    <Fact> Public Sub J2_PasswordRulesAndRestrictedLogin()
+    <Fact> Public Sub PasswordRulesAndRestrictedLogin()
         RunJobs(NameOf(Jobs.PasswordRules))
     End Sub
 
-    <Fact> Public Sub J3_NewProfileWritesTheRow()
+    <Fact> Public Sub NewProfileWritesTheRow()
         RunJobs(NameOf(Jobs.NewProfileJob))
     End Sub
 
-    <Fact> Public Sub J3_NewInstallationQuestionnaireKeysBackspaceAndQuit()
+    <Fact> Public Sub NewInstallationQuestionnaireKeysBackspaceAndQuit()
         RunJobs(NameOf(Jobs.QuestionKeys))
     End Sub
 
-    <Fact> Public Sub J4_NewQuestionSetWritesTheFile()
+    <Fact> Public Sub NewQuestionSetWritesTheFile()
         RunJobs(NameOf(Jobs.NewQuestionSet))
     End Sub
 
-    <Fact> Public Sub J5_ReportsOfACandidate()
+    <Fact> Public Sub ReportsOfACandidate()
         RunJobs(NameOf(Jobs.Reports))
     End Sub
 
-    <Fact> Public Sub J6_SaveAReport()
+    <Fact> Public Sub SaveAReport()
         RunJobs(NameOf(Jobs.SaveReport))
     End Sub
 
-    <Fact> Public Sub J7_EditHideAndDeleteProfiles()
+    <Fact> Public Sub EditHideAndDeleteProfiles()
         RunJobs(NameOf(Jobs.EditProfiles))
     End Sub
 
-    <Fact> Public Sub J8_MaintenanceOfAdministrators()
+    <Fact> Public Sub MaintenanceOfAdministrators()
         RunJobs(NameOf(Jobs.Administrators))
     End Sub
 
-    <Fact> Public Sub J8_KeyWindowRefusesABadPinAndBadReleaseCodes()
+    <Fact> Public Sub KeyWindowRefusesABadPinAndBadReleaseCodes()
         RunJobs(NameOf(Jobs.BadCodes))
     End Sub
 
-    <Fact> Public Sub J9_OptionsChoiceHoldsForANewProfile_AboutHelp()
+    <Fact> Public Sub OptionsChoiceHoldsForANewProfile_AboutHelp()
         RunJobs(NameOf(Jobs.OptionsAboutHelp))
     End Sub
 End Class
