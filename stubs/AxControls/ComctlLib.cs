@@ -71,7 +71,7 @@ namespace ComctlLib
         {
             if (count > 0)
             {
-                T last = this[count];
+                _ = this[count];
             }
         }
     }

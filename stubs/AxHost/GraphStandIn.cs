@@ -50,7 +50,7 @@ namespace Stubs.ActiveX
 
         public void set_ThisPoint(short point)
         {
-            thisPoint = Math.Max(1, Math.Min(data.Length, (int)point));
+            thisPoint = Math.Max(1, Math.Min(data.Length, point));
         }
 
         public float get_GraphData()
@@ -72,7 +72,7 @@ namespace Stubs.ActiveX
 
         public void set_Data(short point, float value)
         {
-            data[Math.Max(1, Math.Min(data.Length, (int)point)) - 1] = value;
+            data[Math.Max(1, Math.Min(data.Length, point)) - 1] = value;
             Host.Invalidate();
         }
 

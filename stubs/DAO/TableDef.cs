@@ -86,8 +86,7 @@ namespace DAO
         public Field CreateField(string Name, DataTypeEnum Type, int Size = 0)
         {
             if (Type == DataTypeEnum.dbText && Size == 0) Size = 255;
-            var f = new Field(Name, Type, Size);
-            return f;
+            return new Field(Name, Type, Size);
         }
     }
 
