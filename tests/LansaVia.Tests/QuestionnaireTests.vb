@@ -61,7 +61,7 @@ Public Class QuestionnaireTests
                    Assert.Equal(before + 1, Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count)
 
                    ' a second new profile starts with OK disabled again
-                   Using a As New Answers("OK")
+                   Using New Answers("OK")
                        mdi.mnuNewQue_Click(Nothing, EventArgs.Empty)
                    End Using
                    Dim d2 = Global.LansaVia.My.MyProject.Forms.frmProfileDetails

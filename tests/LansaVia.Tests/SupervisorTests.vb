@@ -25,7 +25,7 @@ Public Class SupervisorTests
         Ui.Run(Sub()
                    Ui.Started()
                    Dim f = Management()
-                   f.tbsSuperSettings.Tabs(CShort(1)).Selected = True
+                   f.tbsSuperSettings.Tabs(1).Selected = True
                    Ui.Raise(f, "Command1_Click")
                    Assert.True(Global.LansaVia.My.MyProject.Forms.frmManagementHelp.Visible)
                    Global.LansaVia.My.MyProject.Forms.frmManagementHelp.Hide()
@@ -42,7 +42,7 @@ Public Class SupervisorTests
                        a.Saw("Incorrect Update Code")
                    End Using
                    f = Management() ' entering a code closes the supervisor screen
-                   Using a As New Answers(Code("AB"))
+                   Using New Answers(Code("AB"))
                        Ui.Click(f.cmdUpdateResponse(1))
                    End Using
                    Assert.Equal(-1, modSettings.gSuperRec.RegAlloc)
@@ -107,7 +107,7 @@ Public Class SupervisorTests
                            a.Saw("Must NOT be Shared")
                        End Using
                        Dim f = Global.LansaVia.My.MyProject.Forms.frmManagement
-                       f.tbsSuperSettings.Tabs(CShort(3)).Selected = True
+                       f.tbsSuperSettings.Tabs(3).Selected = True
                        ' multi-user access shows the user list
                        Assert.True(f.chkMultiUser.Enabled, "multi-user box disabled, visible=" & f.Visible)
                        Using a As New Answers("OK", "OK")
@@ -130,12 +130,12 @@ Public Class SupervisorTests
                        End Using
 
                        ' view, edit
-                       f.tbsSuperSettings.Tabs(CShort(3)).Selected = True
+                       f.tbsSuperSettings.Tabs(3).Selected = True
                        SelectUser(f, "ANN")
-                       Using a As New Answers("Close")
+                       Using New Answers("Close")
                            f.mnuUserProperties_Click(Nothing, EventArgs.Empty)
                        End Using
-                       Using a As New Answers(Sub(u As Form)
+                       Using New Answers(Sub(u As Form)
                                                   Ui.Check(CType(u, frmUserInformation).chkPrivileges(0), False)
                                                   Ui.Click(CType(u, frmUserInformation).cmdResponse(0))
                                               End Sub)

@@ -25,7 +25,7 @@ Public Class JobTests
     End Function
 
     Private Shared Sub Login(password As String, ParamArray replies() As String)
-        Using a As New Answers(replies)
+        Using New Answers(replies)
             F.LoginForm.PasswordText.Text = password
             Ui.Raise(F.LoginForm, "LoginButton_Click")
         End Using
