@@ -34,6 +34,15 @@ Friend Class AdministratorsPage
 		qd.Parameters("pValue").Value = lastQset & ""
 		qd.Parameters("pPassword").Value = Password & ""
 		qd.Execute()
+		If ShortLong(0).Checked = True Then
+			last_qtype = "short"
+		End If
+		If ShortLong(1).Checked = True Then
+			last_qtype = "long"
+		End If
+		If ShortLong(2).Checked = True Then
+			last_qtype = drpQuestionSet.Text
+		End If
 		Querie = "PARAMETERS pValue Text, pPassword Text; Update Profiles set last_qtype = pValue WHERE [Password] = pPassword"
 		qd = db.CreateQueryDef("", Querie)
 		qd.Parameters("pValue").Value = last_qtype & ""
@@ -51,16 +60,6 @@ Friend Class AdministratorsPage
 		If InStr(1, drpQuestionSetStnd.Text, "12") > 0 Then Questiontype = "12"
 		
 		last_questionset = lastQset
-		
-		If ShortLong(0).Checked = True Then
-			last_qtype = "short"
-		End If
-		If ShortLong(1).Checked = True Then
-			last_qtype = "long"
-		End If
-		If ShortLong(2).Checked = True Then
-			last_qtype = drpQuestionSet.Text
-		End If
 		
 		Me.Hide()
 		MainForm.Hide()
@@ -235,6 +234,9 @@ Friend Class AdministratorsPage
         ShortLong((DefaultValue)).Checked = True
 
 finished: 
+        rs.Close()
+        db.Close()
+        ws.Close()
         ' In reslogin mode every question set choice is locked, whichever branch ran above.
         If reslogin = True Then
             drpQuestionSet.Enabled = False
