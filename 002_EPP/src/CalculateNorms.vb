@@ -246,7 +246,6 @@ err_label:
     End Function
 
     Public Function Calc_E2(ByRef e2 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -274,14 +273,13 @@ err_label:
                 Finale2 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e2 = maxz Then
             Finale2 = 100
         End If
         Calc_E2 = Finale2
     End Function
 
     Public Function Calc_E3(ByRef e3 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -309,7 +307,7 @@ err_label:
                 Finale3 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e3 = maxz Then
             Finale3 = 100
         End If
         Calc_E3 = Finale3
@@ -317,7 +315,6 @@ err_label:
 
 
     Public Function Calc_E4(ByRef e4 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -345,14 +342,13 @@ err_label:
                 Finale4 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e4 = maxz Then
             Finale4 = 100
         End If
         Calc_E4 = Finale4
     End Function
 
     Public Function Calc_E5(ByRef e5 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -380,14 +376,13 @@ err_label:
                 Finale5 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e5 = maxz Then
             Finale5 = 100
         End If
         Calc_E5 = Finale5
     End Function
 
     Public Function Calc_E6(ByRef e6 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -415,14 +410,13 @@ err_label:
                 Finale6 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e6 = maxz Then
             Finale6 = 100
         End If
         Calc_E6 = Finale6
     End Function
 
     Public Function Calc_E7(ByRef e7 As Short) As Object
-        Dim Finale As Object = 0
         If InStr(1, QuestionSetGiven, "20") > 0 Then
             maxz = 40
         End If
@@ -450,7 +444,7 @@ err_label:
                 Finale7 = 100
             End If
         Loop Until Flag = True
-        If Finale = maxz Then
+        If e7 = maxz Then
             Finale7 = 100
         End If
         Calc_E7 = Finale7
