@@ -73,6 +73,9 @@ Public Sub DefineFields()
             If Dir$(EPPMain.ProgramPath & "\" & qt & ".qs") = "" Then
                 EPPMain.result = MsgBox("This profile was generated with a custom questionset which has subsequently been deleted; questionset file has been deleted; this candidates profile can not be reproduced.")
                 EPPMain.errorflag = True
+                EPPMain.Profiles.Close()
+                EPPMain.db.Close()
+                EPPMain.ws.Close()
                 Return
 
             End If
@@ -131,6 +134,8 @@ End Sub
         gg = GraphOutput.Graphs.CreateGraphics
         HB = New SolidBrush(ColorTranslator.FromWin32(RGB(R, G, B)))
         gg.FillRectangle(HB, x1pos, y1pos, x3pos - x1pos, y3pos - y1pos)
+        HB.Dispose()
+        gg.Dispose()
         
     End Sub
 End Module
