@@ -105,9 +105,8 @@ Friend Class GraphOutput
         For ii As Integer = 1 To 10000
         Next ii
 
-        ' This turns off any active error handler, so a print failure raises to the caller and the
-        ' buttons below stay hidden.
-        On Error GoTo 0
+        ' A print failure jumps to PrintDone, so the buttons below are shown again.
+        On Error GoTo PrintDone
 
         PrintForm1.DocumentName = "EPP" 'can be any string
         ' Captures the client area only, leaving out the title bar and border.
@@ -120,6 +119,9 @@ Friend Class GraphOutput
         System.Windows.Forms.Application.DoEvents()
 
         System.Windows.Forms.Application.DoEvents()
+
+PrintDone:
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
         Graphs.Visible = True
 
