@@ -19,8 +19,8 @@ Friend Class MainForm
         If Not blnIsFormLoaded Then
             Exit Sub
         End If
-        If (Candidate.Text = "") Then Candidate.Text = "none" : Me.blnIsFormLoaded = False
-        If Candidate.Text = "none" Then
+        If (Candidate.Text = "") Then Me.blnIsFormLoaded = False : Candidate.Text = "none" : Me.blnIsFormLoaded = True
+        If Candidate.Text = "none" Or InStr(1, Candidate.Text, ";") = 0 Then
             Command1.Enabled = False
             Command2.Enabled = False
             Command3.Enabled = False
@@ -35,11 +35,11 @@ Friend Class MainForm
                 End If
                 Querie = "SELECT * FROM Profiles WHERE FullName = '" & Replace(Microsoft.VisualBasic.Left(Client, InStr(1, Client, ";") - 1), "'", "''") & "' AND ReplyTo = '" & Replace(Trim(Mid(Client, InStr(1, Client, ";") + 1)), "'", "''") & "'"
                 rs = db.OpenRecordset(Querie)
-                rs.MoveFirst()
+                If Not rs.EOF Then rs.MoveFirst()
 
                 Qtype2 = "20"
-                If InStr(1, rs.Fields("QuestionSetUsed").Value, "6") > 0 Then Qtype2 = "6"
-                If InStr(1, rs.Fields("QuestionSetUsed").Value, "12") > 0 Then Qtype2 = "12"
+                If Not rs.EOF AndAlso InStr(1, rs.Fields("QuestionSetUsed").Value, "6") > 0 Then Qtype2 = "6"
+                If Not rs.EOF AndAlso InStr(1, rs.Fields("QuestionSetUsed").Value, "12") > 0 Then Qtype2 = "12"
 
                 rs.Close()
 
@@ -67,7 +67,7 @@ Friend Class MainForm
                     End If
                 Loop
                 On Error GoTo CheckForDefault
-                cmbNormScale.Text = "default"
+                If bIsDefaultSet = True Or cmbNormScale.Items.Count = 0 Then cmbNormScale.Text = "default" Else cmbNormScale.Text = VB6.GetItemString(cmbNormScale, 0)
                 GoTo DoneWithDefault
 CheckForDefault:
                 If bIsDefaultSet = True Then
@@ -137,7 +137,7 @@ DoneWithDefault:
                     End If
                 Loop
                 On Error GoTo CheckForDefault
-                cmbNormScale.Text = "default"
+                If cmbNormScale.Items.Contains("default") Or cmbNormScale.Items.Count = 0 Then cmbNormScale.Text = "default" Else cmbNormScale.Text = VB6.GetItemString(cmbNormScale, 0)
                 GoTo DoneWithDefault
 CheckForDefault:
                 cmbNormScale.Text = VB6.GetItemString(cmbNormScale, 0)
