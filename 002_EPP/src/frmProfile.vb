@@ -96,7 +96,7 @@ L0:
                 Loop
                 ' Only the text before the first ";" is the full name. Every entry except "none"
                 ' contains one, and "none" was rejected above.
-                strProfilesSQL = "SELECT * FROM Profiles WHERE FullName = '" & Mid(Client, 1, InStr(1, Client, ";") - 1) & "'"
+                strProfilesSQL = "SELECT * FROM Profiles WHERE Password = '" & Replace(Password, "'", "''") & "' and FullName = '" & Mid(Client, 1, InStr(1, Client, ";") - 1) & "'"
 
                 rsProfiles = objWorkspace.OpenRecordset(strProfilesSQL)
                 rsProfiles.MoveFirst()
@@ -255,8 +255,10 @@ L0:
         Do While Not rsProfiles.EOF
             If rsProfiles.RecordCount = 0 Then Exit Do
             newitem = rsProfiles.Fields("FullName").Value & "; " & rsProfiles.Fields("ReplyTo").Value
-            a = InStr(1, newitem, "=")
-            If a > 0 Then Mid(newitem, a, 1) = "'"
+            Do While InStr(1, newitem, "=") <> 0
+                a = InStr(1, newitem, "=")
+                If a > 0 Then Mid(newitem, a, 1) = "'"
+            Loop
             ClientData.Items.Add(newitem)
             rsProfiles.MoveNext()
         Loop
