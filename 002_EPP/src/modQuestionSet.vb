@@ -72,9 +72,9 @@ Partial Module modQuestionSet
 
 		Dim bDisplayOptions As Boolean
 		Dim NextK As Short
-		' Matches rows whose ReplyTo equals the new address or starts with it, so earlier suffixed
+		' Matches rows whose ReplyTo equals the new address or is that address followed by "#", so earlier suffixed
 		' copies such as "x#1" are counted as well.
-		Querie = "PARAMETERS pReplyTo Text ( 255 ); SELECT * FROM Profiles WHERE ReplyTo = [pReplyTo] or ReplyTo LIKE [pReplyTo] & '*'"
+		Querie = "PARAMETERS pReplyTo Text ( 255 ); SELECT * FROM Profiles WHERE ReplyTo = [pReplyTo] or ReplyTo LIKE [pReplyTo] & '[#]*'"
 		qd = db.CreateQueryDef("", Querie)
 		qd.Parameters("pReplyTo").Value = NewReplyTo & ""
         rs = qd.OpenRecordset()
@@ -297,6 +297,7 @@ Partial Module modQuestionSet
                     Input(ff, Questiontype)
                     Input(ff, Questionnaire)
                     Input(ff, NoOfQuestions)
+                    FileClose(ff)
                     If InStr(1, AdministratorsPage.drpQuestionSetStnd.Text, "6") <> 0 Then
                         ' Counts scale codes as three characters each, including the separator.
                         ' For "E1 E2 N1", the length 8 gives (8+1)/3 = 3 codes, times 6 = 18
