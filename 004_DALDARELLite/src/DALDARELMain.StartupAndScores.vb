@@ -144,12 +144,15 @@ Partial Module DALDARELMain
                     errorflag = True
                     PrefScore(0) = PrefScore(x)
                     Preference(0) = Preference(x)
+                    Preferword(0) = Preferword(x)
                     range(0) = range(x)
                     PrefScore(x) = PrefScore(x + 1)
                     Preference(x) = Preference(x + 1)
+                    Preferword(x) = Preferword(x + 1)
                     range(x) = range(x + 1)
                     PrefScore(x + 1) = PrefScore(0)
                     Preference(x + 1) = Preference(0)
+                    Preferword(x + 1) = Preferword(0)
                     range(x + 1) = range(0)
                 End If
             Next x
@@ -182,7 +185,7 @@ Partial Module DALDARELMain
                         Print(ff, "\plain\f2\fs20\ ")
                     Else
                         If inp = "<u>" Then
-                            Print(ff, "\plain\f2\fs20\u ")
+                            Print(ff, "\plain\f2\fs20\ul ")
 
                         Else
                             If inp = "</u>" Then
