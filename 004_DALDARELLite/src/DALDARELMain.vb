@@ -279,6 +279,9 @@ Module DALDARELMain
         ClientAnswer = ParseToArray(ClientAnswers, ",")
         Exit Sub
 99:
+        Profiles.Close()
+        db.Close()
+        ws.Close()
         On Error GoTo 0 ' reset error trapping
         ' Lets Analysis_Main skip all output for this subject.
         errorflag = True
@@ -442,6 +445,8 @@ Module DALDARELMain
         ' FillRectangle takes x, y, width and height, so x2 and y2 serve here as the bar's width
         ' and height.
         GraphIEhDC.FillRectangle(BarBrush, x1, y1, x2, y2)
+        BarBrush.Dispose()
+        GraphIEhDC.Dispose()
 
     End Sub
 
