@@ -312,7 +312,7 @@ LoginForm_Load_Error:
 			DALDARELMain.result = MsgBox("Passwords may only contain letters and numbers.  ")
 			Exit Sub
 		End If
-		DALDARELMain.ProgramPath = CurDir()
+		DALDARELMain.ProgramPath = My.Application.Info.DirectoryPath
 		KeyDisplay.Authentication()
 		
 		If DALDARELMain.nonauthentic Then Exit Sub
