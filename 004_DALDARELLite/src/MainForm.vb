@@ -36,13 +36,13 @@ Friend Class MainForm
         End If
         ff = FreeFile()
         FileOpen(ff, ProgramPath & "\daldarel.pwd", OpenMode.Input)
-        Input(ff, besure)
+        besure = LineInput(ff)
         Dim f2 As Object
         f2 = FreeFile()
         FileOpen(f2, ProgramPath & "\daldarel.pwdtmp", OpenMode.Append)
         PrintLine(f2, Confirm)
         Do While Not EOF(ff)
-            Input(ff, besure2)
+            besure2 = LineInput(ff)
             PrintLine(f2, besure2)
         Loop
         FileClose(f2)
@@ -322,7 +322,7 @@ Friend Class MainForm
         If Dir(ProgramPath & "\daldarel.pwd") <> "" Then
             FileOpen(ff, ProgramPath & "\daldarel.pwd", OpenMode.Input)
             Do
-                Input(ff, besure)
+                besure = LineInput(ff)
                 If NewPwd = besure Then
                     result = MsgBox("This username already exists; No user added.  ", , "User Exists")
                     FileClose(ff)
