@@ -80,7 +80,7 @@ Module Module2
         Send("<li><font size = 2> self-confidence is seen positively</li>")
         Send("<li><font size = 2> difficult goals need to be set and developed</li>")
         Send("<li><font size = 2> specific goals are set</li>")
-        Send("<li><font size = 2> " + HSL + " strategic plans are considered important.</li>")
+        Send("<li><font size = 2> " + HsHrL + " strategic plans are considered important.</li>")
         Send("<li><font size = 2> " + HSL + " is encouraged to take charge and provide direction.</li>")
         Send("<li><font size = 2> " + HSL + " has the opportunity to self-develop.</li>")
         Send("</ul>")
