@@ -26,21 +26,28 @@ Friend Class frmOptions
 			expl_mat = "Indonesianbcw"
 		End If 
         db = DAODBEngine_definst.Workspaces.Item(0).OpenDatabase(ProgramPath & "\LSP_Lite.mdb")
-        ' Option2.Checked is joined in as the text True or False, which Access SQL reads as a
-        ' Boolean literal; True means reports open in the browser.
-        Querie = "PARAMETERS pPassword Text(255); Update Users set Display_Options =" & Option2.Checked & " where Password = pPassword"
-        qd = db.CreateQueryDef("", Querie)
-        qd.Parameters.Item("pPassword").Value = Password
-        qd.Execute()
-        qd.Close()
-        db.Close()
+        Try
+            ' Option2.Checked is joined in as the text True or False, which Access SQL reads as a
+            ' Boolean literal; True means reports open in the browser.
+            Querie = "PARAMETERS pPassword Text(255); Update Users set Display_Options =" & Option2.Checked & " where Password = pPassword"
+            qd = db.CreateQueryDef("", Querie)
+            qd.Parameters.Item("pPassword").Value = Password
+            qd.Execute()
+        Finally
+            If Not qd Is Nothing Then qd.Close()
+            qd = Nothing
+            db.Close()
+        End Try
         db = DAODBEngine_definst.Workspaces.Item(0).OpenDatabase(ProgramPath & "\LSP_Lite.mdb")
-        Querie = "PARAMETERS pPassword Text(255); Update Passwords set expl_mat ='" & expl_mat & "' where Password = pPassword"
-        qd = db.CreateQueryDef("", Querie)
-        qd.Parameters.Item("pPassword").Value = Password
-        qd.Execute()
-        qd.Close()
-		db.Close()
+        Try
+            Querie = "PARAMETERS pPassword Text(255); Update Passwords set expl_mat ='" & expl_mat & "' where Password = pPassword"
+            qd = db.CreateQueryDef("", Querie)
+            qd.Parameters.Item("pPassword").Value = Password
+            qd.Execute()
+        Finally
+            If Not qd Is Nothing Then qd.Close()
+            db.Close()
+        End Try
 		
 	End Sub
 	
