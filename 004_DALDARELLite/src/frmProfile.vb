@@ -19,6 +19,10 @@ Friend Class frmProfile
 		txtEMNO.Text = ""
 		txtPhone.Text = ""
 		txtReply_to.Text = ""
+		txtJobType.Text = ""
+		CheckHide.CheckState = System.Windows.Forms.CheckState.Unchecked
+		Sex.Item(0).Checked = False
+		Sex.Item(1).Checked = False
 		
 		If ClientData.Text <> "none" Then
 			db = DAODBEngine_definst.Workspaces(0).OpenDatabase((ProgramPath & "\LSP_Lite.mdb"))
@@ -53,18 +57,18 @@ Friend Class frmProfile
 						CheckHide.CheckState = System.Windows.Forms.CheckState.Unchecked
 					End If
 					
-					FirstName.Text = rs.Fields("FirstName").Value
-					Surname.Text = rs.Fields("LastName").Value
-					txtAge.Text = rs.Fields("Age").Value
-					If rs.Fields("Sex").Value = "M" Then
+					FirstName.Text = rs.Fields("FirstName").Value & ""
+					Surname.Text = rs.Fields("LastName").Value & ""
+					txtAge.Text = rs.Fields("Age").Value & ""
+					If rs.Fields("Sex").Value & "" = "M" Then
 						Sex.Item(0).Checked = True
 					Else
 						Sex.Item(1).Checked = True
 					End If
-					txtEMNO.Text = rs.Fields("EMNO").Value
-					txtPhone.Text = rs.Fields("Phone").Value
-					txtReply_to.Text = rs.Fields("replyto").Value
-					txtJobType.Text = rs.Fields("comp").Value
+					txtEMNO.Text = rs.Fields("EMNO").Value & ""
+					txtPhone.Text = rs.Fields("Phone").Value & ""
+					txtReply_to.Text = rs.Fields("replyto").Value & ""
+					txtJobType.Text = rs.Fields("comp").Value & ""
 Errorr: 
 					Exit Do 
 				End If
@@ -101,10 +105,10 @@ Errorr:
 			
 			If ClientData.Text <> "none" Then
 				Client = ClientData.Text
-				' An apostrophe is turned back into "=" so the text matches the stored FullName,
+				' Each apostrophe is turned back into "=" so the text matches the stored FullName,
 				' reversing the display mapping.
 				a = InStr(1, Client, "'")
-				If CDbl(a) > 0 Then Mid(Client, CInt(a), 1) = "="
+				If CDbl(a) > 0 Then Client = Replace(Client, "'", "=")
 				Querie = "SELECT * FROM Users WHERE FullName = '" & Replace(Mid(Client, 1, InStr(1, Client, ";") - 1), "'", "''") & "'"
 				Profiles = db.OpenRecordset(Querie)
 				Profiles.MoveFirst()
