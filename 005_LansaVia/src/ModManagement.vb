@@ -63,6 +63,8 @@ Module ModManagement
             Loop
         End If
 
+        SelDupQue.Close()
+
         getSumAllocated = sumAlloc
 
     End Function
