@@ -66,7 +66,8 @@ Module Module3
 	
 	Public Sub footer3()
 		Dim st As String
-		st = "It would be a good idea for " & Fname & " to pose these questions to the organizer of the learning activity so that " & HHL & " can choose the one most suited to " & HsHrL & " learning style and which will therefore be the most cost-effective form of learning."
+		st = "It would be a good idea for " & Fname & " to pose these questions to the organizer of the learning activity so that " & HSL & " can choose the one most suited to " & HsHrL & " learning style and which will therefore be the most cost-effective form of learning."
+		Send(st)
 	End Sub
 	
 	''' <summary>
