@@ -241,10 +241,10 @@ Module TL40P
                                    ByVal nFromIndex As Short, _
                                    ByVal nToIndex As Short) As Short
 
-        ' Bit 2 (TL_FI_RELAXED) is always added to the caller's flags, e.g. nFlags 1 becomes 3.
-        ' CShort is needed because Or with the Integer literal 2 yields an Integer. The value is
+        ' Bit 8 (TL_FI_BYVALUE) is always added to the caller's flags, e.g. nFlags 1 becomes 9.
+        ' CShort is needed because Or with the Integer constant TL_FI_BYVALUE yields an Integer. The value is
         ' turned into text before the search.
-        TListFindValue = tltTree.FindItem(CStr(FindWhat), CShort(2 Or nFlags), nFromIndex, nToIndex)
+        TListFindValue = tltTree.FindItem(CStr(FindWhat), CShort(TL_FI_BYVALUE Or nFlags), nFromIndex, nToIndex)
     End Function
 
     Public Function TListIndexByBM(ByRef tltTree As AxTListProLibCtl.AxTList, ByVal hTreeBookmark As Integer) As Short
