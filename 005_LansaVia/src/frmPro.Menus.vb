@@ -192,6 +192,7 @@ Partial Friend Class frmPro
                 l3 = "INSERT INTO" & " [" & gUserRec.UName & "]" & "(FirstName,LastName) VALUES ('" & Replace(temp1, "'", "''") & "','" & Replace(Temp2, "'", "''") & "');"
                 HideDB.Execute(l3)
             End If
+            tRS.Close()
         Next
         Select Case Index
             Case 0
@@ -251,6 +252,7 @@ Partial Friend Class frmPro
                 l3 = "INSERT INTO" & " [" & gUserRec.UName & "]" & "(FirstName,LastName) VALUES ('" & Replace(temp1, "'", "''") & "','" & Replace(Temp2, "'", "''") & "');"
                 HideDB.Execute(l3)
             End If
+            tRS.Close()
         Next
 
         ' At least one entry is now hidden, so it can be shown again.
@@ -329,6 +331,7 @@ Partial Friend Class frmPro
             QS(Index) = RecSet.Fields("Question").Value
             RecSet.MoveNext()
         Next
+        RecSet.Close()
     End Sub
 
 End Class
