@@ -89,13 +89,13 @@ Friend Class frmProfileDetails
 
 	
 	Private Sub txtAge_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtAge.TextChanged
-		AgeOK = True
+		AgeOK = (txtAge.Text <> "")
 		Call SetOkStatus()
 	End Sub
 	
 	Private Sub txtFirstName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtFirstName.TextChanged
-		' These flags are only ever set, so clearing the field afterwards leaves OK enabled.
-		firstNameOK = True
+		' Each flag follows whether its field holds text, so clearing the field disables OK again.
+		firstNameOK = (txtFirstName.Text <> "")
 		Call SetOkStatus()
 	End Sub
 	
@@ -114,7 +114,7 @@ Friend Class frmProfileDetails
 	End Sub
 	
 	Private Sub txtLastName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtLastName.TextChanged
-		LastNameOK = True
+		LastNameOK = (txtLastName.Text <> "")
 		Call SetOkStatus()
 	End Sub
 	
