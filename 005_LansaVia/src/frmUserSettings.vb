@@ -14,6 +14,11 @@ Friend Class frmUserSettings
 	Dim SelTeam As Short
 	Dim SelFNorm As Short
 	
+	Dim OrigQReviewTp As Object
+	Dim OrigQShuffle As Object
+	Dim OrigShowInstructions As Object
+	Dim OrigLanguage As Object
+	
 	Const clQuestionnaire As Short = 1
 	Const clLanguage As Short = 2
 	
@@ -61,12 +66,31 @@ Friend Class frmUserSettings
 
 		Select Case Index
 			Case clCancel
+				gUserRec.QReviewTp = OrigQReviewTp
+				gUserRec.QShuffle = OrigQShuffle
+				gUserRec.ShowInstructions = OrigShowInstructions
+				gUserRec.Language = OrigLanguage
+				' The boxes show the kept settings again, for the next showing.
+				optReview(gUserRec.QReviewTp).Checked = True
+				chkShuffle.Checked = (gUserRec.QShuffle <> 0)
+				chkShowInstructions.Checked = (gUserRec.ShowInstructions <> 0)
+				optLanguage(gUserRec.Language).Checked = True
 				
 			Case clOk
 				SaveUserRec()
 		End Select
 		Me.Hide()
 		
+	End Sub
+	
+	
+	Private Sub frmUserSettings_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		If Me.Visible Then
+			OrigQReviewTp = gUserRec.QReviewTp
+			OrigQShuffle = gUserRec.QShuffle
+			OrigShowInstructions = gUserRec.ShowInstructions
+			OrigLanguage = gUserRec.Language
+		End If
 	End Sub
 	
 	
