@@ -194,7 +194,7 @@ Public Sub addProfile(ByRef R As NewProfileRecord)
     If Not WaitToOpenDB(1) Then Exit Sub
     With R
         testName = gtrecFullName(.PFirstName & .PLastName)
-        ' Only a duplicate name leads to the INSERT, and only after the user clicks OK.
+        ' A duplicate name is inserted under a new name only after the user clicks OK.
         If NameReserved(testName, 0) Then
             ' Tries NewProfile(01) to NewProfile(99) and stops at the first free one; if all are
             ' taken the (99) name is still offered.
@@ -214,9 +214,15 @@ Public Sub addProfile(ByRef R As NewProfileRecord)
                     ' quotes; the order must match the column list on the next line.
                     tempString = """" & SqlText(.PFirstName, """") & """,""" & SqlText(.PLastName, """") & """," & VB6.Format(.PAge) & "," & VB6.Format(.PMale) & ",""" & SqlText(.PCategory, """") & """," & VB6.Format(.PScore(0)) & "," & VB6.Format(.PScore(1)) & "," & VB6.Format(.PScore(2)) & "," & VB6.Format(.PScore(3)) & "," & VB6.Format(.PScore(4)) & "," & VB6.Format(.NmScore(0)) & "," & VB6.Format(.NmScore(1)) & "," & VB6.Format(.NmScore(2)) & "," & VB6.Format(.NmScore(3)) & "," & VB6.Format(.NmScore(4)) & ",""" & SqlText(.PQR, """") & """,""" & SqlText(.INorm, """") & """"
                     TempStrSQL = "INSERT INTO [ProfileTable] (FirstName,LastName,Age,Male,Category,Activist,Reflector,Theorist,Pragmatist,GOA,ActivistNorm,ReflectorNorm,TheoristNorm,PragmatistNorm,GOANorm,QResponse,IconNormName)VALUES (" & tempString & ");"
+                    If Not WaitToOpenDB(1) Then Exit Sub
                     LSSDB.Execute(TempStrSQL)
                 Case MsgBoxResult.Cancel
             End Select
+        Else
+            tempString = """" & SqlText(.PFirstName, """") & """,""" & SqlText(.PLastName, """") & """," & VB6.Format(.PAge) & "," & VB6.Format(.PMale) & ",""" & SqlText(.PCategory, """") & """," & VB6.Format(.PScore(0)) & "," & VB6.Format(.PScore(1)) & "," & VB6.Format(.PScore(2)) & "," & VB6.Format(.PScore(3)) & "," & VB6.Format(.PScore(4)) & "," & VB6.Format(.NmScore(0)) & "," & VB6.Format(.NmScore(1)) & "," & VB6.Format(.NmScore(2)) & "," & VB6.Format(.NmScore(3)) & "," & VB6.Format(.NmScore(4)) & ",""" & SqlText(.PQR, """") & """,""" & SqlText(.INorm, """") & """"
+            TempStrSQL = "INSERT INTO [ProfileTable] (FirstName,LastName,Age,Male,Category,Activist,Reflector,Theorist,Pragmatist,GOA,ActivistNorm,ReflectorNorm,TheoristNorm,PragmatistNorm,GOANorm,QResponse,IconNormName)VALUES (" & tempString & ");"
+            If Not WaitToOpenDB(1) Then Exit Sub
+            LSSDB.Execute(TempStrSQL)
         End If
         LSSDB.Close()
     End With
@@ -239,7 +245,7 @@ Public Function gtTnProfiles() As Short
 End Function
 
 Private Function CompactCurrentDatabase() As Boolean
-    ' Every step runs even if an earlier one fails, and the function always reports True.
+    ' Errors are passed over, and the function always reports True.
     On Error Resume Next
     Dim tmpFile As String
 
@@ -249,10 +255,16 @@ Private Function CompactCurrentDatabase() As Boolean
     If UCase(Dir(tmpFile)) = UCase("tempDBfile.mdb") Then
         Kill(tmpFile)
     End If
-    DAODBEngine_definst.CompactDatabase(1, tmpFile)
-    Kill(1)
-    FileCopy(tmpFile, 1)
-    Kill(tmpFile)
+    ' The database is compacted closed, replaced only when the copy was made, and opened again for the caller.
+    LSSDB.Close()
+    Err.Clear()
+    DAODBEngine_definst.CompactDatabase((gpthDB & gftlDB), tmpFile)
+    If Err.Number = 0 Then
+        Kill((gpthDB & gftlDB))
+        FileCopy(tmpFile, (gpthDB & gftlDB))
+        Kill(tmpFile)
+    End If
+    WaitToOpenDB(1)
     CompactCurrentDatabase = True
 End Function
 
