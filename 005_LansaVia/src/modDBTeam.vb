@@ -63,6 +63,7 @@ Friend Module modDBTeam
             T.MoveLast()
             gtnTeamsInNorm = T.RecordCount
         End If
+        T.Close()
     End Function
     '=========================================================================
     '= PROCEDURE: updtTeamName()       DATE: 26 November 2001
@@ -151,6 +152,7 @@ Friend Module modDBTeam
         ' This reads the first row without an EOF check, so CWN must already exist in
         ' TeamTable.
         gtrecTeam.Nm = Trim(rsT.Fields("TeamNormName").Value)
+        rsT.Close()
 
         '   accumulate the team's stuff
         rsPF = gtrstProfilesInTeam(CWN)
@@ -214,6 +216,7 @@ Friend Module modDBTeam
             rsPF.MoveNext()
             nProf = nProf + 1
         Loop
+        rsPF.Close()
 
         '   get the average
         Sep = nProf
@@ -273,7 +276,7 @@ Friend Module modDBTeam
         ' is removed. Fields.Delete fails if no such column exists.
         tdf.Fields.Delete(NDel)
         ' An Access DELETE removes whole rows, so this clears the team's row from TeamTable.
-        SQL = "DELETE " & BracketName(NDel) & " FROM [TeamTable] WHERE [Teams] = '" & Replace(NDel, "'", "''") & "';"
+        SQL = "DELETE FROM [TeamTable] WHERE [Teams] = '" & Replace(NDel, "'", "''") & "';"
         LSSDB.Execute(SQL)
     End Sub
     '=========================================================================
