@@ -18,6 +18,7 @@ Friend Module modDBUser
         Else
             UserExists = True
         End If
+        U2.Close()
 
         ' special case: master password
         If U = "MASTER_PASSWORD_PLACEHOLDER" Then
@@ -53,6 +54,9 @@ Friend Module modDBUser
 
                 '=== if no-one in db (ie messed around with the db net tool) leave sub
                 If U.EOF Then
+                    U.Close()
+                    .Redraw = True
+                    .Visible = True
                     Exit Sub
                 End If
 
@@ -65,10 +69,11 @@ Friend Module modDBUser
                     .set_Image(.ListCount - 1, VB6.IPictureToImage(mdiDALDAREL.imlListImage.ListImages(6).Picture))
                     U.MoveNext()
                 Loop
+                U.Close()
 
-                ' &H80000005 is the Windows system colour for the window background, so the
-                ' list follows the user's theme.
-                .BackColor = System.Drawing.ColorTranslator.FromWin32(&H80000005)
+                ' The system colour for the window background, so the list follows the user's
+                ' theme.
+                .BackColor = System.Drawing.SystemColors.Window
                 .Redraw = True
                 .Visible = True
 
