@@ -138,6 +138,7 @@ Module modGraph
 
         B = New SolidBrush(System.Drawing.ColorTranslator.FromWin32(opcNo))
         Gr.FillRectangle(B, CurrentX, CurrentY, CurrentWidth, CurrentHeight)
+        B.Dispose()
 
     End Sub
     ''' <summary>
@@ -164,6 +165,7 @@ Module modGraph
             g = 0
             For J = 0 To 4
 
+                If FF IsNot Nothing Then FF.Dispose()
                 If .lblPcnt(J).Font.Italic = True And .lblPcnt(J).Font.Bold = True Then
                     ' FF follows each percentage label's font. After the loop it still holds the
                     ' font of lblPcnt(4), which the key and name texts below reuse.
@@ -434,7 +436,7 @@ Module modGraph
         ' VB6.Format with an empty format gives the bare number, so slot 3 gives "2D-Plot3.Bmp".
         PFNm(iPFocus) = "2D-Plot" & VB6.Format(iPFocus, "") & ".Bmp"
         ' The slot always gets a new frm2DPlot, whether or not that index held a form before.
-        ReDim Preserve frmP(iPFocus)
+        If frmP Is Nothing OrElse UBound(frmP) < iPFocus Then ReDim Preserve frmP(iPFocus)
         frmP(iPFocus) = Nothing
         If frmP(iPFocus) Is Nothing Then frmP(iPFocus) = New frm2DPlot
         ' bmp2DPlot and Gr are module-wide and always belong to the newest plot. clrLines and
@@ -534,7 +536,8 @@ Module modGraph
         iGUsed(iGFocus) = -1
         iGUnSaved(iGFocus) = -1
 
-        ReDim frmG(iGFocus)
+        If frmG Is Nothing OrElse UBound(frmG) < iGFocus Then ReDim Preserve frmG(iGFocus)
+        frmG(iGFocus) = Nothing
         ' Each of the five scores is assigned to GraphData in turn, index 0 first.
         For I = 0 To 4
             If frmG(iGFocus) Is Nothing Then frmG(iGFocus) = New frmGraph
