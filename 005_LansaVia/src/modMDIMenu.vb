@@ -48,20 +48,28 @@ Module modMDIMenu
     End Sub
 
     Public Sub EndDALDAREL()
-        ' Any error skips straight to End, so the program always terminates here.
-        On Error GoTo EndErr
+        ' A failed inactive-user update is reported and the database is still closed and the user
+        ' record saved; any later error skips straight to End, so the program always terminates here.
+        On Error GoTo UpdErr
         ' Users are marked inactive only after a login without a password error; the name is
-        ' passed as a parameter, not spliced into the SQL.
+        ' passed as a parameter, not spliced into the SQL. A report may have closed LSSDB, so it is
+        ' opened again first.
         If LoginPasswordErr = 0 Then
+            WaitToOpenDB(cpLSSDB)
             Dim sQue As String = "PARAMETERS [pUserName] Text ( 255 ); UPDATE [UserTable] SET [Active] = False WHERE [UserName] = [pUserName];"
             Dim qdUpd As dao.QueryDef = LSSDB.CreateQueryDef("", sQue)
             qdUpd.Parameters("pUserName").Value = Trim(gUserRec.UName)
             qdUpd.Execute()
         End If
+SaveUser:
+        On Error GoTo EndErr
         CloseDatabase()
         SaveNewUserRec(gUserRec)
 EndErr:
         End
+UpdErr:
+        MsgBox("Unable to update user status: " & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Warning")
+        Resume SaveUser
     End Sub
 
 
