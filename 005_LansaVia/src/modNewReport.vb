@@ -77,7 +77,7 @@ Module modNewReport
         iRUsed(iRFocus) = -1
         iRUnSaved(iRFocus) = -1
 
-        ReDim frmR(iRFocus)
+        If frmR Is Nothing OrElse frmR.Length <= BiR Then ReDim Preserve frmR(BiR)
 
     End Sub
 
