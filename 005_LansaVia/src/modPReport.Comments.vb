@@ -23,7 +23,7 @@ Partial Module modPReport
         comment(2) = "Reason: "
         Reason(2) = "Development: "
         comment(2) = comment(2) & ("A ‘False’ answer indicates that you like to avoid tricky situations that can lead to self-development.")
-        Reason(2) = (" Try to view challenges as opportunities to learn rather than focussing on the potential to flounder.  Focus on the outcome.  Consider the benefits of overcoming new challenges that will extend current skills.")
+        Reason(2) = Reason(2) & (" Try to view challenges as opportunities to learn rather than focussing on the potential to flounder.  Focus on the outcome.  Consider the benefits of overcoming new challenges that will extend current skills.")
 
         comment(3) = "Reason: "
         Reason(3) = "Development: "
@@ -35,7 +35,7 @@ Partial Module modPReport
         comment(4) = "Reason: "
         Reason(4) = "Development: "
         comment(4) = comment(4) & ("A ‘False’ answer indicates a focus on practical success orientation, but insufficient love of learning concerning the deeper issues.")
-        Reason(4) = (" Most projects generally benefit from deep learning of issues. Try to conceptualize and understand the question at different levels, as opposed to focussing on the solution.")
+        Reason(4) = Reason(4) & (" Most projects generally benefit from deep learning of issues. Try to conceptualize and understand the question at different levels, as opposed to focussing on the solution.")
 
         comment(5) = "Reason: "
         Reason(5) = "Development: "
@@ -391,7 +391,7 @@ Partial Module modPReport
         comment(74) = "Reason: "
         Reason(74) = "Development: "
         comment(74) = comment(74) & ("A ‘False’ answer indicates a practical success orientation, but one which is limited by a reluctance to engage in deep thinking and reflection.")
-        Reason(74) = (" Don’t be afraid to acquire knowledge for which there seems to be no immediate application.  Try to understand the value of varied knowledge which may or may not have an application at some later time.")
+        Reason(74) = Reason(74) & (" Don’t be afraid to acquire knowledge for which there seems to be no immediate application.  Try to understand the value of varied knowledge which may or may not have an application at some later time.")
 
         comment(75) = "Reason: "
         Reason(75) = "Development: "
