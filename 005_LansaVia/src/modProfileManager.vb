@@ -243,7 +243,7 @@ Module modProfileManager
 		If gUserRec.TListVisible(cpUNorm) Then
 			updtList(cpUNorm)
 			frmPro.tbrPro.Buttons(3).Value = ComctlLib.ValueConstants.tbrPressed
-			frmPro.mnuShowUNorms.Checked = False
+			frmPro.mnuShowUNorms.Checked = True
 		End If
 		If gUserRec.TListVisible(cpFNorm) Then
 			updtList(cpFNorm)
@@ -300,6 +300,7 @@ Module modProfileManager
 			nC = nC + 1
 			nRec.MoveNext()
 		Loop 
+		nRec.Close()
 		If nC > 1 Then
 			frmProfileDetails.cmbCategory.SelectedIndex = 0
 		Else 
@@ -541,8 +542,10 @@ Module modProfileManager
 			' least 5 entries.
 			Brush = New System.Drawing.SolidBrush(ColorTranslator.FromWin32(colBar(cnt)))
 			g2.FillRectangle(Brush, l1, t1, w1, h1)
+			Brush.Dispose()
 		Next 
 			
+		g2.Dispose()
 		picGraph.Image = bmp2
 	End Sub
 	
@@ -829,8 +832,8 @@ Module modProfileManager
 						miStatus(cpmRemoveTeam) = cpEmpty
 						miStatus(cpmRemoveUNorm) = cpEmpty
 						miStatus(cpmPropertiesProfile) = cpEmpty
-						miStatus(cpmPropertiesUNorm) = cpEmpty
-						miStatus(cpmPropertiesFNorm) = cpNulSelect
+						miStatus(cpmPropertiesUNorm) = cpNulSelect
+						miStatus(cpmPropertiesFNorm) = cpEmpty
 						miStatus(cpmSep) = cpVisi
 						
 					Case Else
@@ -1192,6 +1195,7 @@ NoExist:
 									.TList(cpTeam).set_Indent(.TList(cpTeam).ListCount - 1, CShort(1))
 									nRec.MoveNext()
 								Loop 
+								nRec.Close()
 							End If
 						End If
 					Next 
@@ -1240,6 +1244,7 @@ NoExist:
 									.TList(cpUNorm).set_Image(.TList(cpUNorm).ListCount - 1, VB6.IPictureDispToImage(mdiDALDAREL.imlListImage.ListImages(2).Picture))
 									nRec.MoveNext()
 								Next 
+								If nIC <> 0 Then nRec.Close()
 								.TList(cpUNorm).set_ItemSorted(nItem, CShort(1))
 							End If
 						End If
@@ -1285,6 +1290,7 @@ NoExist:
 						End If
 						nRec.MoveNext()
 					Loop 
+					nRec.Close()
 				Case cpFNorm
 					nC = LSSDB.TableDefs.Count
 					For p = 0 To nC - 1 Step 1
@@ -1316,6 +1322,7 @@ NoExist:
 						End If
 					Next 
 			End Select
+			If Not nHRec Is Nothing Then nHRec.Close()
 			.TList(T).set_ItemSorted(-1, CShort(1))
 			.TList(T).Redraw = True
 			Exit Sub
@@ -1606,11 +1613,12 @@ NoList:
 		Dim nPC As PCArray
 		For iR = cpA To cpTnTraits - 1 Step 1
 			For iC = 0 To cpTnPcnt - 1 Step 1
-				iI = iC * 4 + iR
+				iI = iC * cpTnTraits + iR
 				nPC = GetPCArray()
 				nPC.P(iI) = NormPcntl(iC, iR, PropName)
 			Next 
 		Next 
+		GetFPCArray = nPC
 	End Function
 	
 	Public Function ValidateName(ByVal N As String) As String
