@@ -51,9 +51,9 @@ Module modRegister
     ' \\--Quadrant Calculations--//
     Public Function getQuadrant(ByVal X As Single, ByVal Y As Single, ByRef W As Int32, ByRef H As Int32)
         If X < (W / 2) And Y < (H / 2) Then getQuadrant = 0
-        If X > (W / 2) And Y < (H / 2) Then getQuadrant = 1
-        If X < (W / 2) And Y > (H / 2) Then getQuadrant = 2
-        If X > (W / 2) And Y > (H / 2) Then getQuadrant = 3
+        If X >= (W / 2) And Y < (H / 2) Then getQuadrant = 1
+        If X < (W / 2) And Y >= (H / 2) Then getQuadrant = 2
+        If X >= (W / 2) And Y >= (H / 2) Then getQuadrant = 3
     End Function
     Public Sub ShowAbout(ByRef S As Short)
         'Before showing the form: customize it
