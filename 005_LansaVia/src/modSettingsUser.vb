@@ -60,7 +60,6 @@ Module modSettingsUser
     ''' gtTnUsed(0), and the name fixed to GUEST.
     ''' </summary>
     Public Function MakeRegUserRec() As UserRecord 'modSettingsuser
-        Dim ListIndex As Object
         'create a list of default settings
         With MakeRegUserRec
             ' ReDim to 4 gives indices 0 to 4, so every pr index used must be 4 or less.
@@ -77,7 +76,7 @@ Module modSettingsUser
             .QShuffle = shOn
             .ShowHidden = 0
             .TListVisible(prProfile) = -1
-            .TListVisible(ListIndex) = -1
+            .TListVisible(prTeam) = 0
             .TListVisible(prUnorm) = 0
             .TListVisible(prFNorm) = -1
             .TListWidth = 2575
