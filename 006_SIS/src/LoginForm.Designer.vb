@@ -72,6 +72,7 @@ Partial Class LoginForm
         Me.PasswordText.Location = New System.Drawing.Point(74, 88)
         Me.PasswordText.MaxLength = 0
         Me.PasswordText.Name = "PasswordText"
+        Me.PasswordText.UseSystemPasswordChar = True
         Me.PasswordText.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.PasswordText.Size = New System.Drawing.Size(217, 25)
         Me.PasswordText.TabIndex = 1
