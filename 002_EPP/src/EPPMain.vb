@@ -278,7 +278,7 @@ Module EPPMain
         'Fill scalebox with available scales
         On Error GoTo error_handler
 
-        MainForm.cmbNormScale.Text = "default"
+        If MainForm.cmbNormScale.Items.Contains("default") Or MainForm.cmbNormScale.Items.Count = 0 Then MainForm.cmbNormScale.Text = "default" Else MainForm.cmbNormScale.Text = GetItemString(MainForm.cmbNormScale, 0)
 
         Exit Sub
 
