@@ -251,6 +251,8 @@ Module ImpressAnalysis
 		' FillRectangle takes a width and a height, not a second corner. X2 works as a width only
 		' because x1 is always 0 here, and Y2 is a fixed height of 450 twips.
 		myGraph.FillRectangle(Brush, x1, Y1, X2, Y2)
+		Brush.Dispose()
+		myGraph.Dispose()
 		
 	End Sub
 	
