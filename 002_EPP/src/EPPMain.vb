@@ -187,7 +187,7 @@ Module EPPMain
                         Print(ff, "\plain\f2\fs20\ ")
                     Else
                         If inp = "<u>" Then
-                            Print(ff, "\plain\f2\fs20\u ")
+                            Print(ff, "\plain\f2\fs20\ul ")
                         Else
                             If inp = "</u>" Then
                                 Print(ff, "\plain\f2\fs20\ ")

@@ -194,7 +194,7 @@ Module impressMain
         ElseIf inp = "</b>" Then
             Print(ff, "\plain\f2\fs20\ ")
         ElseIf inp = "<u>" Then
-            Print(ff, "\plain\f2\fs20\u ")
+            Print(ff, "\plain\f2\fs20\ul ")
         ElseIf inp = "</u>" Then
             Print(ff, "\plain\f2\fs20\ ")
         ElseIf inp = "<br>" Or LCase(inp) = "<p>" Then
