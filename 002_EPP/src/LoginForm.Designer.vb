@@ -63,6 +63,7 @@
 		Me.PasswordText.Location = New System.Drawing.Point(74, 139)
 		Me.PasswordText.MaxLength = 10
 		Me.PasswordText.Name = "PasswordText"
+		Me.PasswordText.UseSystemPasswordChar = True
 		Me.PasswordText.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.PasswordText.Size = New System.Drawing.Size(217, 20)
 		Me.PasswordText.TabIndex = 1

@@ -105,6 +105,7 @@
 		Me.PasswordText.Visible = True
 		Me.PasswordText.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.PasswordText.Name = "PasswordText"
+		Me.PasswordText.UseSystemPasswordChar = True
 		Me.MainScreenLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
 		Me.MainScreenLabel.BackColor = System.Drawing.Color.FromARGB(0, 128, 128)
 		Me.MainScreenLabel.Text = "Learning Styles Profiler LOGIN"
