@@ -109,7 +109,7 @@ Errorr:
 				' reversing the display mapping.
 				a = InStr(1, Client, "'")
 				If CDbl(a) > 0 Then Client = Replace(Client, "'", "=")
-				Querie = "SELECT * FROM Users WHERE FullName = '" & Replace(Mid(Client, 1, InStr(1, Client, ";") - 1), "'", "''") & "'"
+				Querie = "SELECT * FROM Users WHERE Password = '" & Replace(Password, "'", "''") & "' and FullName = '" & Replace(Mid(Client, 1, InStr(1, Client, ";") - 1), "'", "''") & "'"
 				Profiles = db.OpenRecordset(Querie)
 				Profiles.MoveFirst()
 				Profiles.Delete()
