@@ -170,9 +170,10 @@ Friend Class MainForm
             impressMain.Client = ClientData.Text
             Dim DelClient As Object = VB.Strings.InStr(1, impressMain.Client, "'")
             If DelClient > 0 Then Mid(impressMain.Client, DelClient, 1) = "="
-            Query = "PARAMETERS pFullName Text ( 255 ); SELECT * FROM Users WHERE FullName = pFullName AND Relationship = 'C'"
+            Query = "PARAMETERS pFullName Text ( 255 ), pPassword Text ( 255 ); SELECT * FROM Users WHERE FullName = pFullName AND Relationship = 'C' AND Password = pPassword"
             Dim QDef As DAO.QueryDef = DelDB.CreateQueryDef("", Query)
             QDef.Parameters("pFullName").Value = impressMain.Client
+            QDef.Parameters("pPassword").Value = impressMain.Password
 			Dim QRecordSet As DAO.Recordset = QDef.OpenRecordset()
 			
 			QRecordSet.MoveFirst()
@@ -184,9 +185,10 @@ Friend Class MainForm
             impressMain.Seller = sellerData.Text
             Dim DelSeller As Object = VB.Strings.InStr(1, impressMain.Seller, "'")
             If DelSeller > 0 Then Mid(impressMain.Seller, DelSeller, 1) = "="
-            Query = "PARAMETERS pFullName Text ( 255 ); SELECT * FROM Users WHERE FullName = pFullName AND Relationship = 'S'"
+            Query = "PARAMETERS pFullName Text ( 255 ), pPassword Text ( 255 ); SELECT * FROM Users WHERE FullName = pFullName AND Relationship = 'S' AND Password = pPassword"
             Dim QDef As DAO.QueryDef = DelDB.CreateQueryDef("", Query)
             QDef.Parameters("pFullName").Value = impressMain.Seller
+            QDef.Parameters("pPassword").Value = impressMain.Password
 			Dim QRecordSet As DAO.Recordset = QDef.OpenRecordset()
 			
 			QRecordSet.MoveFirst()
