@@ -128,16 +128,13 @@ Partial Module DALDARELMain
         comment(1) = "Reason: A ‘False’ answer indicates passion may be lacking for furthering  knowledge."
         Reason(1) = "Development: Acquiring new knowledge in areas of expertise is very valuable.  Try to view development as an investment."
         comment(2) = "Reason: A ‘False’ answer indicates that you like to avoid tricky situations that can lead to self-development."
-        ' Not every tip begins with "Development:". Entries 2, 4 and 74 begin with a space, and
-        ' entries 2 and 74 then go straight into the advice, so code that reads Reason(n) must not
-        ' depend on that prefix.
-        Reason(2) = " Try to view challenges as opportunities to learn rather than focussing on the potential to flounder.  Focus on the outcome.  Consider the benefits of overcoming new challenges that will extend current skills."
+        Reason(2) = "Development: Try to view challenges as opportunities to learn rather than focussing on the potential to flounder.  Focus on the outcome.  Consider the benefits of overcoming new challenges that will extend current skills."
         ' The statements whose feedback talks about a 'True' answer are 3, 8, 13 and so on, the
         ' same ones marked Reasoner with flag 1 in SetLoadingScales.
         comment(3) = "Reason: A 'True' answer indicates a focus on the present and a lack of interest in abstract issues. It is possible to feel emotionally in control to the extent that the problems of the future do seem worthwhile to consider."
         Reason(3) = "Development: Learning about many things which are not easy to control is useful.  Thinking beyond what is tangible can provide new learning opportunities. Development of imaginative problem-solving skills leads to greater emotional control."
         comment(4) = "Reason: A ‘False’ answer indicates a focus on practical success orientation, but insufficient love of learning concerning the deeper issues."
-        Reason(4) = " Most projects generally benefit from deep learning of issues. Try to conceptualize and understand the question at different levels, as opposed to focussing on the solution."
+        Reason(4) = "Development: Most projects generally benefit from deep learning of issues. Try to conceptualize and understand the question at different levels, as opposed to focussing on the solution."
         comment(5) = "Reason: A ‘False’ answer suggests need for development of autonomy, rationality and responsibility."
         Reason(5) = "Development: Try to learn to be more scientific in self-evaluation so that  strengths as well as weaknesses are considered. This objectivity will help build confidence in self as well."
         comment(6) = "Reason: A ‘False’ answer indicates a desire for safety and a lack of innovation and imagination which is beneficial to creative learning."
@@ -278,7 +275,7 @@ Partial Module DALDARELMain
         comment(73) = "Reason: A ‘True’ answer indicates a haphazard adoption of novel ideas, and does not demonstrate reasoned and emotionally intelligent action."
         Reason(73) = "Development: There are always advantages with new ideas but keep them in context by considering the problems association with the new ideas. In other words, be scientific and logical in the reasoning which is applied."
         comment(74) = "Reason: A ‘False’ answer indicates a practical success orientation, but one which is limited by a reluctance to engage in deep thinking and reflection."
-        Reason(74) = " Don’t be afraid to acquire knowledge for which there seems to be no immediate application.  Try to understand the value of varied knowledge which may or may not have an application at some later time."
+        Reason(74) = "Development: Don’t be afraid to acquire knowledge for which there seems to be no immediate application.  Try to understand the value of varied knowledge which may or may not have an application at some later time."
         comment(75) = "Reason: A ‘False’ answer indicates a focus on outcomes with insufficient attention to important planning in the process."
         Reason(75) = "Development: Try to consider decision making as a series of steps instead of jumping to the end goal.  Good decisions are made based on good information.  Try to conscientiously weigh up the information you have at your disposal."
     End Sub
