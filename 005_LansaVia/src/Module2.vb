@@ -142,7 +142,7 @@ Module Module2
 		st = "<li><font size =2> specific goals are set</li>"
 		st = st
 		Send(st)
-		st = "<li><font size =2> " & HSL & " strategic plans are considered important.</li>"
+		st = "<li><font size =2> " & HsHrL & " strategic plans are considered important.</li>"
 		st = st
 		Send(st)
 		st = "<li><font size =2> " & HSL & " is encouraged to take charge and provide direction.</li>"
