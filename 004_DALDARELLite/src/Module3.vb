@@ -37,7 +37,8 @@ Module Module3
     End Sub
 
     Sub footer3()
-        Dim FooterText As String = "<font size =2>It would be a good idea for " + Fname + " to pose these questions to the organizer of the learning activity so that " + HHL + " can choose the one most suited to " + HsHrL + " learning style and which will therefore be the most cost-effective form of learning."
+        Dim FooterText As String = "<font size =2>It would be a good idea for " + Fname + " to pose these questions to the organizer of the learning activity so that " + HSL + " can choose the one most suited to " + HsHrL + " learning style and which will therefore be the most cost-effective form of learning."
+        Send(FooterText)
     End Sub
     ''' <summary>
     ''' Writes the questions for the Goal achievement style.
