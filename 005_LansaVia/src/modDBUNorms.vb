@@ -103,6 +103,8 @@ Friend Module modDBUNorms
     Public Sub AddUNorm(ByVal N As String)
         Dim f As dao.Field
         Dim tdf As dao.TableDef
+        ' gtnmNew's NameReserved has closed the database.
+        If Not WaitToOpenDB(1) Then Exit Sub
         tdf = LSSDB.TableDefs("TeamTable")
         ' N becomes a TeamTable field name, so it must be unique and valid there, or the
         ' Append fails.
