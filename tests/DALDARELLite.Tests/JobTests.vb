@@ -43,8 +43,10 @@ Public Class JobTests
     <Fact>
     Public Sub DemoLoginShowsMainForm()
         StartProgram()
+        ChDir(ConfigDir) ' started from another folder, e.g. a shortcut's "Start in"
         Login("DEMO")
         Run(Sub()
+                Assert.Equal(ProgramDir, ProgramPath)
                 Assert.Equal("demo", Password)
                 Assert.True(Forms.MainForm.Visible)
                 Assert.False(Forms.LoginForm.Visible)
@@ -141,6 +143,7 @@ Public Class JobTests
         Dim html = File.ReadAllText(P("report.html"))
         Assert.Matches("Overall, Anna has a (very )?strong preference for being a Sensation seeker. This instinctive urge to learn is expressed through a (very )?strong preference", html)
         Assert.Contains("highly interested in setting goals", html)
+        Assert.Contains("to pose these questions to the organizer of the learning activity", html)
         Run(Sub() Assert.True(Forms.Form2.Visible))
         Assert.False(File.Exists(P("graph.html")))
     End Sub
@@ -188,6 +191,14 @@ Public Class JobTests
                 Assert.Contains("Anne O'Neil; anna@example.org", f.ClientData.Items.Cast(Of String)())
                 f.Close()
                 Assert.DoesNotContain("Anne O'Neil; anna@example.org", Forms.MainForm.ClientData.Items.Cast(Of String)())
+            End Sub)
+        Run(Sub()
+                Dim f = Forms.frmProfile
+                f.Show()
+                f.ClientData.SelectedIndex = 1
+                f.Surname.Text = "O'Neil-O'Hara" ' two apostrophes, for the delete below
+                Handler(f, "Command2_Click")
+                f.Close()
             End Sub)
         Answers.Enqueue("Yes")
         Run(Sub()

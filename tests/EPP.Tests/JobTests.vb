@@ -119,6 +119,12 @@ Friend Module Jobs
         Answers.Enqueue("OK")
         NewProfile("Bob", "Lee", "ann@example.org", "UK English (6)", 0, "N")
         Assert.Contains(Dialogs, Function(d) d.Contains("[ann@example.org#1]"))
+        ' An address that a stored one only begins with is no duplicate and is kept as typed.
+        Handler(Forms.ProfileComplete, "Command1_Click")
+        NewProfile("Cy", "Ray", "cy@example.org.uk", "UK English (6)", 0, "N")
+        Handler(Forms.ProfileComplete, "Command1_Click")
+        NewProfile("Cy", "Ray", "cy@example.org", "UK English (6)", 0, "N")
+        Assert.DoesNotContain(Dialogs, Function(d) d.Contains("[cy@example.org#"))
     End Sub
 
     Public Sub QuestionKeys()
@@ -246,6 +252,10 @@ Friend Module Jobs
     ' An edited profile is what its analysis reads; a hidden one leaves the main list.
     Public Sub EditProfiles()
         Behind()
+        ' Another administrator's profile of the same name, stored first.
+        Dim other = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))
+        other.Execute("INSERT INTO Profiles (FullName, FirstName, LastName, Password, ReplyTo) VALUES ('Ann Smith', 'Ann', 'Smith', 'boss', 'ann@boss.org')")
+        other.Close()
         NewProfile("Ann", "Smith", "ann@example.org", "UK English (6)", 0, "Y")
         Handler(Forms.ProfileComplete, "Command1_Click")
         EditFirst(Sub(ed)
@@ -271,6 +281,24 @@ Friend Module Jobs
                       Assert.Equal({"none"}, ed.ClientData.Items.Cast(Of String)())
                   End Sub)
         Assert.Contains("Are you sure you want to delete the selected profile?", Dialogs)
+        Dim db = DAODBEngine_definst.Workspaces(0).OpenDatabase(P("EPP.mdb"))
+        Dim rs = db.OpenRecordset("SELECT * FROM Profiles")
+        Assert.Equal("boss", rs.Fields("Password").Value)
+        rs.MoveNext()
+        Assert.True(rs.EOF)
+        rs.Close()
+        db.Close()
+        ' A name with two apostrophes is found again in the profile editor.
+        NewProfile("Dee", "O'Neil-D'Arcy", "dee@example.org", "UK English (6)", 0, "N")
+        Handler(Forms.ProfileComplete, "Command1_Click")
+        Answers.Enqueue(New Action(Of Form)(
+            Sub(f)
+                Dim ed = CType(f, frmProfile)
+                ed.ClientData.SelectedItem = "Dee O'Neil-D'Arcy; dee@example.org"
+                Assert.Equal("Engineer", ed.txtOccupation.Text)
+                ed.Close()
+            End Sub))
+        Handler(Forms.MainForm, "DeleteButton_Click")
     End Sub
 
     ' Works the profile editor (Edit Profile(s)) on the first profile listed.

@@ -7,6 +7,13 @@ Public Class QuestionnaireTests
                    mdi.mnuUserSet_Click(Nothing, EventArgs.Empty)
                    Dim s = Global.LansaVia.My.MyProject.Forms.frmUserSettings
                    Assert.True(s.Visible)
+                   ' Cancel keeps the setting, in the record and in the box shown next time
+                   Dim kept = modUserInformation.gUserRec.Language
+                   s.optLanguage(1 - kept).Checked = True
+                   Ui.Click(s.cmdUserSettings(1))
+                   Assert.Equal(kept, modUserInformation.gUserRec.Language)
+                   mdi.mnuUserSet_Click(Nothing, EventArgs.Empty)
+                   Assert.True(s.optLanguage(kept).Checked)
                    s.optReview(1).Checked = True
                    Ui.Check(s.chkShuffle, False)
                    Ui.Check(s.chkShowInstructions, True)
@@ -51,6 +58,9 @@ Public Class QuestionnaireTests
                        Assert.False(d.cmdResponse(0).Enabled) ' the age is still missing
                        d.txtAge.Text = "34"
                        Assert.True(d.cmdResponse(0).Enabled)
+                       d.txtFirstName.Text = "" ' a cleared name disables OK again
+                       Assert.False(d.cmdResponse(0).Enabled)
+                       d.txtFirstName.Text = "Ann"
                        Ui.Click(d.cmdResponse(0))
                        a.Saw("The Questionnaire Is Complete")
                    End Using

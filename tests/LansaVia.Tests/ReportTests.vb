@@ -127,6 +127,7 @@ Public Class ReportTests
                    Dim full = Report()
                    Assert.Contains("PART 5", full)
                    Assert.Contains("DEMO mode", full) ' unregistered
+                   Assert.Contains("to pose these questions to the organizer of the learning activity", full) ' section 3's footer
                    ' the list picture double-click: graph, plot and long report of the profile
                    IO.File.Delete(Path.Combine(Ui.Folder, "report.html"))
                    Pro.mnuRefresh_Click(Nothing, EventArgs.Empty)
@@ -188,6 +189,9 @@ Public Class ReportTests
                    Using a As New Answers("OK", "OK", "OK", "OK")
                        Pro.mnuInteractions_Click(Nothing, EventArgs.Empty)
                        Assert.Contains("Section 1: Rita and her interaction", Report())
+                       ' Rita's high GOA is set beside the team's GOA average (40, middle), not the Emotional Intelligence one (34, low)
+                       Assert.Contains("Being a high Goal Oriented Achiever in a team which is", Report())
+                       Assert.DoesNotContain("the team is only poor in this respect", Report())
                        Pro.mnuStrengths_Click(Nothing, EventArgs.Empty)
                        Assert.Contains("With a preference for the Sensation Seeker Style Rita will play an optimal role", Report())
                        Pro.mnuWeaknesses_Click(Nothing, EventArgs.Empty)
@@ -314,6 +318,26 @@ Public Class ReportTests
                    f.Hide()
                    modDBUNorms.delUNorm("RepNorm2")
                    Assert.False(modDBUNorms.UNormExists("RepNorm2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub LookupOfAMissingProfileKeepsTheDatabaseWritable()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   Dim tn As modGraph.TNmType : tn.Initialize()
+                   Using a As New Answers("OK")
+                       modDBProfile.gtrecProfile("Nobody Here", Norm, False, False, tn)
+                       a.Saw("No Records Match")
+                   End Using
+                   Try
+                       modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[Age],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm],[IconNormName]) VALUES ('Kept','Row',1,0,0,0,0,0,0,0,0,0,0,'" & Norm & "') ;")
+                       modDBProfile.WaitToOpenDB(1)
+                       Assert.Single(Ui.Rows("SELECT [FirstName] FROM [ProfileTable] WHERE [FirstName] = 'Kept' ;"))
+                   Finally
+                       modDBProfile.WaitToOpenDB(1)
+                       modProfileManager.LSSDB.Execute("DELETE FROM [ProfileTable] WHERE [FirstName] = 'Kept' ;")
+                   End Try
                End Sub)
     End Sub
 

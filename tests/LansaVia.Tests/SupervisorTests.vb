@@ -116,6 +116,7 @@ Public Class SupervisorTests
                        End Using
                        Assert.True(modSettings.gSuperRec.MultiUser)
                        Assert.Contains("GUEST", Enumerable.Range(0, f.lstUser.ListCount).Select(Function(i) Trim(f.lstUser.get_List(i))))
+                       Assert.Equal(Drawing.SystemColors.Window.ToArgb(), f.lstUser.BackColor.ToArgb()) ' the window colour, not near-black
 
                        ' add: the confirmation must match, the typed entries stay after the message
                        Using a As New Answers(UserInfo("Ann", "Lee", "ANN", "pw1", "pw2"), "OK", UserInfo(Nothing, Nothing, Nothing, "pw2"))
