@@ -14,10 +14,10 @@ Friend Class frmUserSettings
 	Dim SelTeam As Short
 	Dim SelFNorm As Short
 	
-	Dim OrigQReviewTp As Object
-	Dim OrigQShuffle As Object
-	Dim OrigShowInstructions As Object
-	Dim OrigLanguage As Object
+	Dim OrigQReviewTp As Short
+	Dim OrigQShuffle As Short
+	Dim OrigShowInstructions As Short
+	Dim OrigLanguage As Short
 	
 	Const clQuestionnaire As Short = 1
 	Const clLanguage As Short = 2
