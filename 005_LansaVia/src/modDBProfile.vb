@@ -210,20 +210,16 @@ Public Sub addProfile(ByRef R As NewProfileRecord)
                 Case MsgBoxResult.Ok
                     .PFirstName = TestName2
                     .PLastName = TestName3
-                    ' Values here are delimited with double quotes, so SqlText doubles double
-                    ' quotes; the order must match the column list on the next line.
-                    tempString = """" & SqlText(.PFirstName, """") & """,""" & SqlText(.PLastName, """") & """," & VB6.Format(.PAge) & "," & VB6.Format(.PMale) & ",""" & SqlText(.PCategory, """") & """," & VB6.Format(.PScore(0)) & "," & VB6.Format(.PScore(1)) & "," & VB6.Format(.PScore(2)) & "," & VB6.Format(.PScore(3)) & "," & VB6.Format(.PScore(4)) & "," & VB6.Format(.NmScore(0)) & "," & VB6.Format(.NmScore(1)) & "," & VB6.Format(.NmScore(2)) & "," & VB6.Format(.NmScore(3)) & "," & VB6.Format(.NmScore(4)) & ",""" & SqlText(.PQR, """") & """,""" & SqlText(.INorm, """") & """"
-                    TempStrSQL = "INSERT INTO [ProfileTable] (FirstName,LastName,Age,Male,Category,Activist,Reflector,Theorist,Pragmatist,GOA,ActivistNorm,ReflectorNorm,TheoristNorm,PragmatistNorm,GOANorm,QResponse,IconNormName)VALUES (" & tempString & ");"
-                    If Not WaitToOpenDB(1) Then Exit Sub
-                    LSSDB.Execute(TempStrSQL)
                 Case MsgBoxResult.Cancel
+                    Exit Sub
             End Select
-        Else
-            tempString = """" & SqlText(.PFirstName, """") & """,""" & SqlText(.PLastName, """") & """," & VB6.Format(.PAge) & "," & VB6.Format(.PMale) & ",""" & SqlText(.PCategory, """") & """," & VB6.Format(.PScore(0)) & "," & VB6.Format(.PScore(1)) & "," & VB6.Format(.PScore(2)) & "," & VB6.Format(.PScore(3)) & "," & VB6.Format(.PScore(4)) & "," & VB6.Format(.NmScore(0)) & "," & VB6.Format(.NmScore(1)) & "," & VB6.Format(.NmScore(2)) & "," & VB6.Format(.NmScore(3)) & "," & VB6.Format(.NmScore(4)) & ",""" & SqlText(.PQR, """") & """,""" & SqlText(.INorm, """") & """"
-            TempStrSQL = "INSERT INTO [ProfileTable] (FirstName,LastName,Age,Male,Category,Activist,Reflector,Theorist,Pragmatist,GOA,ActivistNorm,ReflectorNorm,TheoristNorm,PragmatistNorm,GOANorm,QResponse,IconNormName)VALUES (" & tempString & ");"
-            If Not WaitToOpenDB(1) Then Exit Sub
-            LSSDB.Execute(TempStrSQL)
         End If
+        ' Values here are delimited with double quotes, so SqlText doubles double
+        ' quotes; the order must match the column list on the next line.
+        tempString = """" & SqlText(.PFirstName, """") & """,""" & SqlText(.PLastName, """") & """," & VB6.Format(.PAge) & "," & VB6.Format(.PMale) & ",""" & SqlText(.PCategory, """") & """," & VB6.Format(.PScore(0)) & "," & VB6.Format(.PScore(1)) & "," & VB6.Format(.PScore(2)) & "," & VB6.Format(.PScore(3)) & "," & VB6.Format(.PScore(4)) & "," & VB6.Format(.NmScore(0)) & "," & VB6.Format(.NmScore(1)) & "," & VB6.Format(.NmScore(2)) & "," & VB6.Format(.NmScore(3)) & "," & VB6.Format(.NmScore(4)) & ",""" & SqlText(.PQR, """") & """,""" & SqlText(.INorm, """") & """"
+        TempStrSQL = "INSERT INTO [ProfileTable] (FirstName,LastName,Age,Male,Category,Activist,Reflector,Theorist,Pragmatist,GOA,ActivistNorm,ReflectorNorm,TheoristNorm,PragmatistNorm,GOANorm,QResponse,IconNormName)VALUES (" & tempString & ");"
+        If Not WaitToOpenDB(1) Then Exit Sub
+        LSSDB.Execute(TempStrSQL)
         LSSDB.Close()
     End With
 End Sub
