@@ -332,7 +332,6 @@ Public Class ReportTests
                    End Using
                    Try
                        modProfileManager.LSSDB.Execute("INSERT INTO [ProfileTable] ([FirstName],[LastName],[Age],[Activist],[Reflector],[Theorist],[Pragmatist],[GOA],[ActivistNorm],[ReflectorNorm],[TheoristNorm],[PragmatistNorm],[GOANorm],[IconNormName]) VALUES ('Kept','Row',1,0,0,0,0,0,0,0,0,0,0,'" & Norm & "') ;")
-                       modDBProfile.WaitToOpenDB(1)
                        Assert.Single(Ui.Rows("SELECT [FirstName] FROM [ProfileTable] WHERE [FirstName] = 'Kept' ;"))
                    Finally
                        modDBProfile.WaitToOpenDB(1)
