@@ -250,7 +250,7 @@ Friend Module WordyOutputs
         If InStr(1, QuestionSet, "N1", CompareMethod.Binary) > 0 And N_answers(0) > 60 And N_answers(0) <= 100 Then
             Send(HSU & " has quite low self-esteem which sometimes shows itself as nervousness or as a need to explain away failure even before something has gone wrong.  ")
         End If
-        If InStr(1, QuestionSet, "N1", CompareMethod.Binary) > 0 And N_answers(0) > 41 And N_answers(0) <= 75 Then
+        If InStr(1, QuestionSet, "N1", CompareMethod.Binary) > 0 And N_answers(0) > 41 And N_answers(0) <= 60 Then
             Send(HSU & " has average self-esteem.  ")
         End If
         If InStr(1, QuestionSet, "N1", CompareMethod.Binary) > 0 And N_answers(0) >= 0 And N_answers(0) <= 40 Then

@@ -221,6 +221,11 @@ Friend Module Jobs
         Handler(main, "Command4_Click")
         Assert.True(File.Exists(P("graph.html")))
         Assert.Contains("ACTIVITY AT WORK", File.ReadAllText(P("testoutput.html")))
+        ' An N1 score of 70 is low self-esteem only, not average too.
+        N_answers(0) = 70
+        SendLongOutput()
+        Assert.Contains("quite low self-esteem", File.ReadAllText(P("testoutput.html")))
+        Assert.DoesNotContain("average self-esteem", File.ReadAllText(P("testoutput.html")))
     End Sub
 
     Public Sub SaveReport()
