@@ -10,6 +10,7 @@ Module ImpressAnalysis
 		' errorflag is cleared here so that one failed run does not block the next call.
 		If errorflag = True Then
 			errorflag = False
+			result = MsgBox("The selected profile is no longer in the database.", 0, "Profile Not Found")
 			
 		Else
 			' Action must exactly match "Graph", "Analysis" or "Both". Any other value produces no
@@ -88,7 +89,9 @@ Module ImpressAnalysis
 		ClientString = ""
 		SellerString = ""
 		
-		' MoveFirst raises a DAO error when no user matches the password and name.
+		' MoveFirst raises a DAO error when no user matches the password and name, so such a run
+		' ends here with errorflag set.
+		If Users.EOF Then errorflag = True : Users.Close() : db.Close() : ws.Close() : Exit Sub
 		Users.MoveFirst()
 		If AnalysisType = "C" Then
 			ClientString = Users.Fields("Scores").Value
@@ -122,8 +125,8 @@ Module ImpressAnalysis
 		If AnalysisType = "D" Then
 			Do 
 				' The client and seller rows can come back in either order, so each row is tested
-				' against both people. The loop ends only once one row of each kind has been
-				' matched, so the result must hold a client row and a seller row.
+				' against both people. The loop ends once one row of each kind has been matched, or
+				' at the end of the result, when one of them is missing.
 				If Client = Users.Fields("FullName").Value And Users.Fields("Relationship").Value = "C" Then
 					ClientString = Users.Fields("Scores").Value
 					' In two-person mode the client's names go to Name, Sirname and Fullname,
@@ -154,7 +157,7 @@ Module ImpressAnalysis
 					BothFlagS = True
 				End If
 				Users.MoveNext()
-			Loop Until BothFlagC = True And BothFlagS = True
+			Loop Until (BothFlagC = True And BothFlagS = True) Or Users.EOF
 		End If
 		
 		' The score strings and details have already been copied into variables, so the recordset
@@ -162,6 +165,7 @@ Module ImpressAnalysis
 		Users.Close()
 		db.Close()
 		ws.Close()
+		If AnalysisType = "D" And Not (BothFlagC And BothFlagS) Then errorflag = True : Exit Sub
 		Const dlmter As String = ","
 		
 		If AnalysisType = "C" Or AnalysisType = "D" Then
@@ -588,13 +592,13 @@ Module ImpressAnalysis
 			If Answer(2) <= 25 Then
 				D1()
 			End If
-			If Answer(2) > 20 And Answer(2) < 50 Then D2()
+			If Answer(2) > 25 And Answer(2) < 50 Then D2()
 			If Answer(2) >= 50 And Answer(2) < 75 Then D3()
 			If Answer(2) >= 75 Then D4()
 			If Answer(1) <= 25 Then
 				A1()
 			End If
-			If Answer(1) > 20 And Answer(1) < 50 Then A2()
+			If Answer(1) > 25 And Answer(1) < 50 Then A2()
 			If Answer(1) >= 50 And Answer(1) < 75 Then
 				A3()
 			End If

@@ -263,6 +263,30 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub AnalysisWritesOneTextABandAndStopsAtAProfileNoLongerStored()
+        Ui.Run(Sub()
+                   WithProfiles("boss")
+                   ' Flexible answers summing to 16 give the percentile 22, which is in the lowest band only.
+                   AddProfile("Flo", "Firm", "F", "C", "2,3,3" & String.Concat(Enumerable.Repeat(",2", 25)), "boss")
+                   Login("boss")
+                   F.MainForm.ClientData.SelectedItem = "Flo Firm"
+                   F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
+                   Assert.Contains("uncompromising, rigid and dogmatic", F.Form2.Out.Text)
+                   Assert.DoesNotContain("own methods and tends to be quite rigid", F.Form2.Out.Text)
+                   ' A name that left the database after the lists were filled, alone and beside a seller.
+                   F.MainForm.ClientData.Items.Add("Gone Client")
+                   F.MainForm.ClientData.SelectedItem = "Gone Client"
+                   Using a As New Answers("OK", "OK")
+                       F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
+                       F.MainForm.sellerData.SelectedItem = "Sam Seller"
+                       F.MainForm.Command3_Click(Nothing, EventArgs.Empty)
+                       Assert.Equal(2, a.Seen.Count)
+                       Assert.True(a.Has("no longer in the database"))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FullAnalysisOfClientAndSellerGivesGraphAndSalesPlan()
         Ui.Run(Sub()
                    WithProfiles("demo")
