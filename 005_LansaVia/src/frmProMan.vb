@@ -336,6 +336,8 @@ Partial Friend Class frmPro
         Exit Sub
 ErrHandler: 
         Dim NalErMsg As Integer
+        ' The import file is closed here too when an error stops the import.
+        FileClose(fn)
         NalErMsg = Err.Number
         If NalErMsg = 32755 Then
             Exit Sub

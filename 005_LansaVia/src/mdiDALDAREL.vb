@@ -412,6 +412,8 @@ Friend Class mdiDALDAREL
         FileClose(FIn)
         Exit Sub
 ErrHandler:
+        ' The import file is closed here too when an error stops the import.
+        FileClose(FIn)
         Select Case Err.Number
             ' Error 32755 ends the import silently. Every other error is reported.
             Case 32755

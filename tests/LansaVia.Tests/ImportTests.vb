@@ -43,6 +43,19 @@ Public Class ImportTests
                        mdi.mnuImport_Click(Nothing, EventArgs.Empty)
                        a.Saw("The format of the import is not as expected")
                    End Using
+                   ' an age too large for the record stops the import with the error, and the file is closed
+                   Dim old = ImportFile("lv-age.txt", 1, New String("2"c, 75))
+                   File.WriteAllText(old, File.ReadAllText(old).Replace("Age: 41", "Age: 99999"))
+                   Using a As New Answers(Answers.PickFile(old), "OK", "OK", Answers.PickFile(old), "OK", "OK")
+                       mdi.mnuImport_Click(Nothing, EventArgs.Empty)
+                       ' and the same from the Profile Manager's import button
+                       If Not modSettings.ProManActive Then mdi.mnuProfileManager_Click(Nothing, EventArgs.Empty)
+                       Ui.Click(Global.LansaVia.My.MyProject.Forms.frmPro.Command2)
+                       mdi.mnuProfileManager_Click(Nothing, EventArgs.Empty)
+                       Assert.Equal(2, a.Seen.Where(Function(s) s.Contains("overflow")).Count())
+                   End Using
+                   Dim fds = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd/") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                   Assert.DoesNotContain("lv-age.txt", fds.StandardOutput.ReadToEnd())
                    Dim used = Ui.Rows("SELECT [FirstName] FROM [ProfileTable] ;").Count
                    Using a As New Answers(Answers.PickFile(ImportFile("lv-many.txt", 11, New String("2"c, 75))), "OK", "OK")
                        mdi.mnuImport_Click(Nothing, EventArgs.Empty)
