@@ -347,8 +347,11 @@ HoldIt:
                     ' The companion file name swaps the extension, e.g. "DALDAREL Backup(03).bdb"
                     ' becomes "DALDAREL Backup(03).hdb".
                     Mid(sS, iPE + 2, iLN + 1) = "hdb"
-                    ' The database must be closed before its files can be deleted.
+                    ' The database must be closed before its files can be deleted. A delete or rename
+                    ' that fails from here on leaves the files in part replaced, so it is reported as
+                    ' a missing or corrupted database.
                     CloseDatabase()
+                    On Error GoTo FileProblems
                     ' Each target is deleted first because Rename fails when the target exists.
                     ' Rename moves the backup files, so they are gone from their old names
                     ' afterwards.
