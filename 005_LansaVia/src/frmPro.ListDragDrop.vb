@@ -39,10 +39,12 @@ Partial Friend Class frmPro
             e.effect = 1
         Else
             e.effect = 0
+            GoTo DragDropExit
         End If
-        ' Format 1 carries the source control's array index as text. CInt turns it into the index,
-        ' and a non-numeric value raises an error.
+        ' Format 1 carries the source control's array index as text. Data from another program
+        ' holds no index there, and is not dropped.
         Frmt = CType(e.data, TListProLibCtl.ITListDataObject).GetData(1)
+        If Not IsNumeric(Frmt) Then GoTo DragDropExit
         SrcList = TList.Item(CInt(Frmt))
 
         ' If no control exists at that index, the drop does nothing.
@@ -298,7 +300,10 @@ DragDropExit:
         ' the value it arrived with.
         If CType(e.data, TListProLibCtl.ITListDataObject).GetData(GetType(AxTListProLibCtl.AxTList)) Is TList(index) Then e.effect = 1
 
+        ' Data from another program holds no list index in format 1.
+        If Not CType(e.data, TListProLibCtl.ITListDataObject).GetFormat(1) Then Exit Sub
         Frmt = CType(e.data, TListProLibCtl.ITListDataObject).GetData(1)
+        If Not IsNumeric(Frmt) Then Exit Sub
         SrcList = TList.Item(CInt(Frmt))
 
         Select Case TList.GetIndex(SrcList)
