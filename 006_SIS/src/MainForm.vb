@@ -176,8 +176,11 @@ Friend Class MainForm
             QDef.Parameters("pPassword").Value = impressMain.Password
 			Dim QRecordSet As DAO.Recordset = QDef.OpenRecordset()
 			
-			QRecordSet.MoveFirst()
-			QRecordSet.Delete()
+			' A name no longer stored has no row to delete.
+			If Not QRecordSet.EOF Then
+				QRecordSet.MoveFirst()
+				QRecordSet.Delete()
+			End If
 			QRecordSet.Close()
 		End If
 		
@@ -191,8 +194,11 @@ Friend Class MainForm
             QDef.Parameters("pPassword").Value = impressMain.Password
 			Dim QRecordSet As DAO.Recordset = QDef.OpenRecordset()
 			
-			QRecordSet.MoveFirst()
-			QRecordSet.Delete()
+			' A name no longer stored has no row to delete.
+			If Not QRecordSet.EOF Then
+				QRecordSet.MoveFirst()
+				QRecordSet.Delete()
+			End If
 			QRecordSet.Close()
 		End If
 		

@@ -283,6 +283,12 @@ Public Class JobTests
                        Assert.Equal(2, a.Seen.Count)
                        Assert.True(a.Has("no longer in the database"))
                    End Using
+                   ' Deleting it only refreshes the lists.
+                   F.MainForm.sellerData.SelectedItem = "none"
+                   Using New Answers("Yes")
+                       F.MainForm.DeleteButton_Click(Nothing, EventArgs.Empty)
+                   End Using
+                   Assert.DoesNotContain("Gone Client", F.MainForm.ClientData.Items.Cast(Of String)())
                End Sub)
     End Sub
 
