@@ -570,17 +570,17 @@ Module ImpressAnalysis
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				ElAl()
 			End If
-			If Answer(0) > 50 And Answer(3) > 50 Then
+			If Answer(0) >= 50 And Answer(3) >= 50 Then
 				gname = gname & "enthusiast.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				EhAh()
 			End If
-			If Answer(0) > 50 And Answer(3) < 50 Then
+			If Answer(0) >= 50 And Answer(3) < 50 Then
 				gname = gname & "teamplayer.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				EhAl()
 			End If
-			If Answer(0) < 50 And Answer(3) > 50 Then
+			If Answer(0) < 50 And Answer(3) >= 50 Then
 				gname = gname & "director.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				ElAh()
@@ -692,17 +692,17 @@ Module ImpressAnalysis
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				DElAl()
 			End If
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 Then
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 Then
 				gname = gname & "enthusiast.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				DEhAh()
 			End If
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 Then
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 Then
 				gname = gname & "teamplayer.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				DEhAl()
 			End If
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 Then
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 Then
 				gname = gname & "director.gif"
 				Form2.Picture1.Image = System.Drawing.Image.FromFile(gname)
 				DElAh()
@@ -717,15 +717,15 @@ Module ImpressAnalysis
 				gname = gname & "analyst.gif"
 				Form2.Picture2.Image = System.Drawing.Image.FromFile(gname)
 			End If
-			If SellerAnswer(0) > 50 And SellerAnswer(3) > 50 Then
+			If SellerAnswer(0) >= 50 And SellerAnswer(3) >= 50 Then
 				gname = gname & "enthusiast.gif"
 				Form2.Picture2.Image = System.Drawing.Image.FromFile(gname)
 			End If
-			If SellerAnswer(0) > 50 And SellerAnswer(3) < 50 Then
+			If SellerAnswer(0) >= 50 And SellerAnswer(3) < 50 Then
 				gname = gname & "teamplayer.gif"
 				Form2.Picture2.Image = System.Drawing.Image.FromFile(gname)
 			End If
-			If SellerAnswer(0) < 50 And SellerAnswer(3) > 50 Then
+			If SellerAnswer(0) < 50 And SellerAnswer(3) >= 50 Then
 				gname = gname & "director.gif"
 				Form2.Picture2.Image = System.Drawing.Image.FromFile(gname)
 			End If
@@ -736,24 +736,24 @@ Module ImpressAnalysis
 			Send("<p>")
 			' Each of the sixteen client/seller pairings runs one routine. The names read as
 			' client Emotional and Assertive, then seller Emotional and Assertive, with H meaning
-			' above 50 and L below 50. For example, LHHL means client Emotional < 50 and Assertive
-			' > 50, and seller Emotional > 50 and Assertive < 50.
+			' 50 or above and L below 50. For example, LHHL means client Emotional < 50 and Assertive
+			' >= 50, and seller Emotional >= 50 and Assertive < 50.
 			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then CElAlSElAl()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 And SellerAnswer(0) > 50 And SellerAnswer(3) > 50 Then CEhAhSEhAh()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) > 50 And SellerAnswer(3) > 50 Then CElAlSEhAh()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then CEhAhSElAl()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) > 50 Then LLLH()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 And SellerAnswer(0) > 50 And SellerAnswer(3) < 50 Then HHHL()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then LHLL()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 And SellerAnswer(0) > 50 And SellerAnswer(3) > 50 Then HLHH()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) > 50 And SellerAnswer(3) < 50 Then LLHL()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 And SellerAnswer(0) < 50 And SellerAnswer(3) > 50 Then HHLH()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then HLLL()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 And SellerAnswer(0) > 50 And SellerAnswer(3) > 50 Then LHHH()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 And SellerAnswer(0) > 50 And SellerAnswer(3) < 50 Then HLHL()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 And SellerAnswer(0) < 50 And SellerAnswer(3) > 50 Then LHLH()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) > 50 Then HLLH()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 And SellerAnswer(0) > 50 And SellerAnswer(3) < 50 Then LHHL()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) >= 50 Then CEhAhSEhAh()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) >= 50 Then CElAlSEhAh()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then CEhAhSElAl()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) >= 50 Then LLLH()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) < 50 Then HHHL()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then LHLL()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) >= 50 Then HLHH()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) < 50 Then LLHL()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) < 50 And SellerAnswer(3) >= 50 Then HHLH()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) < 50 Then HLLL()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) >= 50 Then LHHH()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) < 50 Then HLHL()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) < 50 And SellerAnswer(3) >= 50 Then LHLH()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 And SellerAnswer(0) < 50 And SellerAnswer(3) >= 50 Then HLLH()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 And SellerAnswer(0) >= 50 And SellerAnswer(3) < 50 Then LHHL()
 			Send("<P>")
 			Send("<b>")
 			Send("Key Selling Style elements")
@@ -763,9 +763,9 @@ Module ImpressAnalysis
 			Send("<p>")
 			' The closing advice depends only on the client's quadrant.
 			If ClientAnswer(0) < 50 And ClientAnswer(3) < 50 Then ElAlFinal()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) > 50 Then EhAhFinal()
-			If ClientAnswer(0) > 50 And ClientAnswer(3) < 50 Then EhAlFinal()
-			If ClientAnswer(0) < 50 And ClientAnswer(3) > 50 Then ElAhFinal()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) >= 50 Then EhAhFinal()
+			If ClientAnswer(0) >= 50 And ClientAnswer(3) < 50 Then EhAlFinal()
+			If ClientAnswer(0) < 50 And ClientAnswer(3) >= 50 Then ElAhFinal()
 			Send("<p>")
 			Send("<b>")
 			Send("Accuracy of report")

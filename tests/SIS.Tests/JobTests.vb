@@ -259,6 +259,10 @@ Public Class JobTests
                    Assert.Equal("Cara", r.Label1.Text)
                    Assert.NotNull(r.Picture1.Image)
                    Assert.False(File.Exists(Path.Combine(Ui.Folder, "testoutput.rtf")))
+                   ' DEMO scaling can give exactly 50, which counts as high.
+                   ClientAnswer(0) = 50 : ClientAnswer(3) = 50
+                   SendLongOutput()
+                   Assert.Contains("Enthusiast,", r.Out.Text)
                End Sub)
     End Sub
 
@@ -309,6 +313,9 @@ Public Class JobTests
                    Assert.Matches("Cara Client\s*cara@example.org - Cara Ltd; 40 yrs.", r.Out.Text)
                    Assert.Contains("Sam will need to be aware of her strengths", r.Out.Text)
                    Assert.Equal("Sam", r.Label2.Text)
+                   ClientAnswer(0) = 50 : ClientAnswer(3) = 50
+                   SendLongOutput()
+                   Assert.Contains("Sam should aim to generate social ties", r.Out.Text)
                End Sub)
     End Sub
 
